@@ -1,0 +1,576 @@
+Imports SAMSCheckToolTORBETIX.CheckToolDataSet
+Imports SAMSCheckToolTORBETIX.CheckToolDataSetTableAdapters
+Imports System.Windows.Forms
+Imports System.Data
+Imports System.Data.OleDb
+Imports iTextSharp.text
+Imports iTextSharp.text.pdf
+
+Partial Public Class LTSM
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Fills the supplementary order grid. The last four grid rows are summary rows (grand total,
+    ''' budget, textbook spend, remaining), and every row above them is an order line.
+    ''' </summary>
+    Public Sub EncapsulateSupplementary()
+        Dim Total As Double
+        Dim AmountSpentOnTextBooks As Double
+        Dim TotalPrice As Double = 0
+        Dim intRowCount As Integer
+        Dim i, x As Integer
+        Dim countRow As Integer = 0
+        Dim Qty As Double
+        intRowCount = dgvGenerateOrderSup.Rows.Count
+        ' Index of the last order line. With 10 rows, lines are 0..5 and summary rows are 6..9.
+        Dim last As Integer = intRowCount - 5
+
+        For i = countRow To last
+            For x = 2 To 4
+                If IsDBNull(dgvGenerateOrderSup.Rows(i).Cells(x).Value) Then
+                    dgvGenerateOrderSup.Rows(i).Cells(x).Value = 0
+                End If
+            Next
+            TotalPrice = (Convert.ToDouble(dgvGenerateOrderSup.Rows(i).Cells("SupQTY").Value) * (Convert.ToDouble(dgvGenerateOrderSup.Rows(i).Cells("SupPrice").Value)))
+            Total = Total + TotalPrice
+            dgvGenerateOrderSup.Rows(i).Cells("SupTotal").Value = TotalPrice.ToString("0.00")
+
+        Next
+
+        AmountSpentOnTextBooks = GetAmountSpentOnTextBooks(cmbOrderTypeSup.Text)
+        dbAmountSpentTB = CDbl(AmountSpentOnTextBooks)
+        ' Any other order type leaves the four summary rows unchanged.
+        If cmbOrderTypeSup.Text = "Grade R" Then
+            dgvGenerateOrderSup.Rows(intRowCount - 4).Cells("SupTotal").Value = Total.ToString("0.00") 'Grand total
+            dgvGenerateOrderSup.Rows(intRowCount - 3).Cells("SupTotal").Value = dbGradeRBudget.ToString("0.00") 'Budget
+            dgvGenerateOrderSup.Rows(intRowCount - 2).Cells("SupTotal").Value = AmountSpentOnTextBooks.ToString("0.00") 'Amount Spent on textbooks
+            dgvGenerateOrderSup.Rows(intRowCount - 1).Cells("SupTotal").Value = (dbGradeRBudget - (CDbl((Total + AmountSpentOnTextBooks).ToString("0.00")))).ToString("0.00") 'Grant total
+        ElseIf cmbOrderTypeSup.Text = "Other Grades" Then
+            dgvGenerateOrderSup.Rows(intRowCount - 4).Cells("SupTotal").Value = Total.ToString("0.00") 'Grand total
+            dgvGenerateOrderSup.Rows(intRowCount - 3).Cells("SupTotal").Value = dbBudget.ToString("0.00") 'Budget
+            dgvGenerateOrderSup.Rows(intRowCount - 2).Cells("SupTotal").Value = AmountSpentOnTextBooks.ToString("0.00") 'Amount Spent on textbooks
+            dgvGenerateOrderSup.Rows(intRowCount - 1).Cells("SupTotal").Value = (dbBudget - (CDbl((Total + AmountSpentOnTextBooks).ToString("0.00")))).ToString("0.00") 'Grant total
+        ElseIf cmbOrderTypeSup.Text = "Special Order" Then
+            dgvGenerateOrderSup.Rows(intRowCount - 4).Cells("SupTotal").Value = Total.ToString("0.00") 'Grand total
+            dgvGenerateOrderSup.Rows(intRowCount - 3).Cells("SupTotal").Value = dbSpecialBudget.ToString("0.00") 'Budget
+            dgvGenerateOrderSup.Rows(intRowCount - 2).Cells("SupTotal").Value = AmountSpentOnTextBooks.ToString("0.00") 'Amount Spent on textbooks
+            dgvGenerateOrderSup.Rows(intRowCount - 1).Cells("SupTotal").Value = (dbSpecialBudget - (CDbl((Total + AmountSpentOnTextBooks).ToString("0.00")))).ToString("0.00") 'Grant total
+        End If
+    End Sub
+    Public Sub DeleteOrders(ByVal intYear As Integer)
+        Dim intResult As Integer
+        Dim strUpdate As String
+        ' Keeps only the given year's rows and removes material orders from every other year.
+        strUpdate = "Delete * from MaterialOrders where DataYear <> " & intYear
+        intResult = Updater("CheckToolDataSet.mdb", strUpdate)
+    End Sub
+
+    ''' <summary>
+    ''' Header texts go in row 1, and grid row i goes in sheet row i + 2. Excel stays open and
+    ''' visible for the user.
+    ''' </summary>
+    Public Sub ExportToExcel(ByVal dgv As System.Windows.Forms.DataGridView)
+
+        System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
+        Dim x As Microsoft.Office.Interop.Excel.Application
+        Dim wb As Microsoft.Office.Interop.Excel.Workbook
+        Dim ws As Microsoft.Office.Interop.Excel.Worksheet
+        x = New Microsoft.Office.Interop.Excel.Application
+        ' Int16 counters limit the export to 32767 rows and columns. A larger grid overflows, and
+        ' the error is only shown in the message box.
+        Dim i As Int16
+        Dim c As Int16
+        Dim RC As Int16
+        Dim CC As Int16
+
+        Try
+            Dim CU As Int16
+            wb = x.Workbooks.Add
+            ws = wb.Worksheets(1)
+            x.Visible = True
+            RC = dgv.RowCount - 1
+            CC = dgv.Columns.Count - 1
+
+            With ws
+                .Cells.Select()
+                .Cells.Delete()
+                For CU = 0 To CC
+                    .Cells(1, CU + 1).Value = dgv.Columns(CU).HeaderText
+                Next
+
+                For i = 0 To RC
+                    For c = 0 To CC
+                        .Cells(i + 2, c + 1).value = dgv.Rows(i).Cells(c).Value
+                    Next
+                Next
+                .Rows("1:1").Font.FontStyle = "Bold"
+                .Rows("1:1").Font.Size = 10
+                .Cells.Columns.AutoFit()
+                .Cells.Select()
+                .Cells.EntireColumn.AutoFit()
+                .Cells(1, 1).Select()
+            End With
+        Catch ex As Exception
+            MsgBox("Export Excel Error " & ex.Message)
+        Finally
+            Cursor.Current = Cursors.Default
+            x = Nothing
+        End Try
+
+    End Sub
+
+    Public Sub UploadProgress(ByVal intTotalRows As Integer, ByVal intIndex As Integer)
+        Dim progress As Double
+        ' Percentage after finishing row intIndex, which starts at 0. Row 4 of 10 gives 50.
+        ' intTotalRows must be positive.
+        progress = ((intIndex + 1) / intTotalRows) * 100
+        pgUploads.Value = CInt(progress)
+    End Sub
+
+    Public Sub UpdateProgress(ByVal intTotalRows As Integer, ByVal intIndex As Integer)
+    End Sub
+
+    Public Sub DeleteStationeryOrder(ByVal strEmisNo As String)
+        Try
+            Dim objs As New ALTS.Service1
+            Dim intResults As Integer
+            intResults = objs.DeleteStationeryOrder(strEmisNo)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+    Public Sub UploadStationeryOrder(ByVal ds As DataSet, ByVal strEmisNo As String)
+        Try
+            Dim objs As New ALTS.Service1
+            Dim intResults, intRes As Integer
+            Dim strUpdate As String
+            intResults = objs.UploadLTSMStationeryOrders(ds, strEmisNo) 'Add
+
+            ' The local upload date and version are stamped only when the service reports at least
+            ' one record. This UPDATE has no WHERE, so every row in the table gets the same stamp.
+            If intResults > 0 Then
+                MessageBox.Show(intResults & " Record(s) succesfully uploaded!")
+                strUpdate = "Update tbl_OrderStationery Set UploadDate = #" & Date.Now.ToString & "# ,UploadVersion = '17.0.0'"
+                intRes = Updater(strPath, strUpdate)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Public Sub DeleteOrder(ByVal strEmisNo As String)
+        Try
+            Dim objs As New ALTS.Service1
+            Dim intResults As Integer
+            intResults = objs.DeleteOrder(strEmisNo)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Public Sub UploadOrder(ByVal ds As DataSet, ByVal strEmisNo As String)
+        Try
+            Dim objs As New ALTS.Service1
+            Dim intResults, uploaddate As Integer
+            Dim strUpdate As String
+            intResults = objs.UploadLTSMOrders(ds, strEmisNo) 'Add
+
+            ' Same rule as for stationery: a zero or negative result from the service leaves
+            ' tblOrders unstamped and shows nothing.
+            If intResults > 0 Then
+                MessageBox.Show(intResults & " Record(s) succesfully uploaded!")
+                strUpdate = "Update tblOrders Set UploadDate = #" & Date.Now.ToString & "# ,UploadVersion = '17.0.0'"
+                uploaddate = Updater(strPath, strUpdate)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+    Public Sub DeleteOrderSupplent(ByVal strEmisNo As String)
+        Try
+            Dim objs As New ALTS.Service1
+            Dim intResults As Integer
+            intResults = objs.DeleteSupplementaryOrder(strEmisNo)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+    Public Sub UploadOrderSupplement(ByVal ds As DataSet, ByVal strEmisNo As String)
+        Try
+            Dim objs As New ALTS.Service1
+            Dim intResults, uploadDate As Integer
+            Dim strUpdate As String
+            intResults = objs.UploadLTSMOrdersSupplementary(ds, strEmisNo) 'Add
+            ' Stamps all of tbl_Supplementary, and only after a positive service result.
+            If intResults > 0 Then
+                MessageBox.Show(intResults & " Records succesfully uploaded!")
+                strUpdate = "Update tbl_Supplementary Set UploadDate = #" & Date.Now.ToString & "# ,UploadVersion = '17.0.0'"
+                uploadDate = Updater(strPath, strUpdate)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Public Sub UploadTBInventory(ByVal ds As DataSet, ByVal strEmisNo As String)
+        Try
+            Dim objs As New ALTS.Service1
+            Dim intResults As Integer
+            intResults = objs.UploadLTSMInventory(ds, strEmisNo) 'Add
+            If intResults > 0 Then
+                MessageBox.Show(intResults & " Records succesfully uploaded!")
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Public Sub loadTypes()
+        Dim iCount, i As Integer
+        dsBookTypes = GetBookType()
+        iCount = dsBookTypes.Tables(0).Rows.Count
+        If iCount > 0 Then
+            ' The list is rebuilt only when types exist. Otherwise it keeps its earlier items. The
+            ' placeholder always sits at index 0.
+            cmbOrderType.Items.Clear()
+            cmbOrderType.Items.Add(" == Select Type == ")
+            For i = 0 To iCount - 1
+                cmbOrderType.Items.Add(dsBookTypes.Tables(0).Rows(i)(0).ToString.Trim)
+            Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Adds UploadVersion and UploadDate to tbl_OrderStationery in older databases. Both upload
+    ''' stamps need these columns.
+    ''' </summary>
+    Private Sub ModifyTable()
+        Dim conString, strOrderExist, strDateExist As String
+        Dim cmdOExist, cmdDExist As OleDbCommand
+        Dim connOExist, connDExist As OleDbConnection
+        Dim adptrOExist, adptrDExist As OleDbDataAdapter
+        Dim dsOExist, dsDExist As DataSet
+        Dim strColumn As String
+        Dim bByec As Boolean
+        Dim intResult As Integer
+
+        strOrderExist = "Select UploadVersion From tbl_OrderStationery"
+
+
+        conString = "Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & strPath & ";Jet OLEDB:Database Password=YourDatabasePassword;"
+        connOExist = New OleDbConnection(conString)
+        cmdOExist = New OleDbCommand()
+        cmdOExist.Connection = connOExist
+        cmdOExist.CommandText = strOrderExist
+        cmdOExist.CommandType = CommandType.Text
+        dsOExist = New DataSet()
+        adptrOExist = New OleDbDataAdapter(cmdOExist)
+        Try
+
+            ' In Access, selecting a column that does not exist fails with a "No value given..."
+            ' parameter error. That text is the only sign used for a missing column. Any other
+            ' failure is silently ignored.
+            adptrOExist.Fill(dsOExist)
+        Catch ex As Exception
+            bByec = ex.Message.Contains("No value")
+
+            If bByec = True Then
+                strColumn = "ALTER TABLE tbl_OrderStationery ADD COLUMN UploadVersion TEXT(255)"
+
+                intResult = Updater(strPath, strColumn)
+            End If
+        End Try
+
+        ' This check is separate from the first one, so a database missing just one of the two
+        ' columns still gets only that column added.
+        strDateExist = "Select UploadDate From tbl_OrderStationery"
+
+
+        connDExist = New OleDbConnection(conString)
+        cmdDExist = New OleDbCommand()
+        cmdDExist.Connection = connDExist
+        cmdDExist.CommandText = strDateExist
+        cmdDExist.CommandType = CommandType.Text
+        dsDExist = New DataSet()
+        adptrDExist = New OleDbDataAdapter(cmdDExist)
+        Try
+
+            adptrDExist.Fill(dsDExist)
+        Catch ex As Exception
+            bByec = ex.Message.Contains("No value")
+            If bByec = True Then
+                strColumn = "ALTER TABLE tbl_OrderStationery ADD COLUMN UploadDate DateTime"
+
+                intResult = Updater(strPath, strColumn)
+            End If
+
+
+        End Try
+
+    End Sub
+
+    'Starting of LTSM Code
+    Private Sub UploadBudgetTransfer()
+        Dim strInsert As String
+        Dim intResult, intExist As Integer
+        Dim AmountSpentOnStationery As Double
+        Dim AmountSpentOnTextBooks As Double
+        Dim dsTextBook As New DataSet
+        Dim dsSupplementary As New DataSet
+
+        intResult = 0
+        AmountSpentOnTextBooks = GetAmountSpentOnTextBooks(cmbTypeOfOrder.Text)
+        AmountSpentOnStationery = GetAmountSpentOnSupplementary(cmbTypeOfOrder.Text)
+
+
+        Try
+            If cmbTypeOfOrder.Text = "Other Grades" Then
+                ' Leftover = budget - (textbooks + stationery). With 1000, 600 and 100 it is 300.
+                ' CurrentBudget becomes 700 and 300 is added to StationeryBudget.
+                TransferAmount = dbBudget - (AmountSpentOnTextBooks + AmountSpentOnStationery) ' dictates the amount to be transferred
+
+                ' The BalanceTransfer=False condition makes this a one-time change. Running it
+                ' again updates 0 rows and shows "Transfer Already done!".
+                strInsert = "UPDATE FinancialPeriod SET BalanceTransfer= True,CurrentBudget = " & AmountSpentOnTextBooks + AmountSpentOnStationery & ",StationeryBudget=" & dbBudgetStationery + (TransferAmount) & " Where EmisNo = '" & strEmisCode & "' and BalanceTransfer=False"
+                intResult = Updater("CheckToolDataSet.mdb", strInsert)
+            ElseIf cmbTypeOfOrder.Text = "Grade R" Then
+                TransferAmount = dbGradeRBudget - (AmountSpentOnTextBooks + AmountSpentOnStationery) ' dictates the amount to be transferred
+
+                strInsert = "UPDATE FinancialPeriod SET BalanceTransferR= True,GradeRTextBook = " & AmountSpentOnTextBooks + AmountSpentOnStationery & ",GradeRStationery=" & dbGradeRStationery + (TransferAmount) & " Where EmisNo = '" & strEmisCode & "' and BalanceTransferR=False"
+                intResult = Updater("CheckToolDataSet.mdb", strInsert)
+            Else
+                ' -7 stands for an invalid order type, so neither result message below is shown.
+                intResult = -7
+                MessageBox.Show("Please select 'Grade R' or 'Other Grade'!")
+
+            End If
+
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+
+        If intResult > 0 Then
+            MessageBox.Show("Textbook balance Transfer succesfully!")
+        ElseIf intResult = 0 Then
+            MessageBox.Show("Transfer Already done!")
+
+        End If
+
+    End Sub
+    Public Sub TransferBalance(ByVal strPaths As String)
+        Dim strInsert, strMaterialID, strUpdate, strDescr, intEmis As String
+        Dim intResult, intColumn, updateResult, intMat, intOrderType, ISBN, intAvail, intQTY, intUpdate, intExist, intYear As Integer
+        Dim dbTP, dbUP As Double
+        Dim dtDates As DateTime
+        Dim dsCheck, dsCheck2, dsOrderChange As New DataSet
+
+        Dim TransferAmount2, Price As Double
+
+        Const strAuthor As String = ""
+        strDescr = ""
+        Dim strCategory, Title As String
+        Dim strPublisher As String = ""
+
+        'GetAmountSpentOnTextBooks
+        Dim AmountSpentOnTextBooks As Double
+
+        AmountSpentOnTextBooks = GetAmountSpentOnTextBooks(cmbTypeOfOrder.Text)
+        ' The balance is saved as an order line with MaterialID and ISBN 100000, using 1 as QTY
+        ' and the leftover as unit and total price. Grid totals that include it then add up to the
+        ' budget.
+        intMat = 100000
+        intEmis = strEmisCode
+
+
+        Title = "Balance Tranfer"
+        strCategory = "Financial"
+
+        strDescr = "Balance Transfer"
+        ISBN = 100000
+
+        intAvail = 0
+        intQTY = 0
+        intUpdate = 1
+        ' With budget 1000 and 600 spent on textbooks, the line is 1 x 400 = 400.
+        TransferAmount2 = dbBudget - AmountSpentOnTextBooks
+        Price = dbBudget - AmountSpentOnTextBooks
+        TransferAmount = dbBudget - AmountSpentOnTextBooks
+
+        Try
+            ' By column order, LearnerNo gets 0, BooksAvail gets 0 and QTY gets 1. Subject holds
+            ' the description and MType the category.
+            strInsert = _
+            "Insert Into tblOrders (MaterialID, OrderType, EmisNo, ISBN, TextBookDesc, Subject, MType, Author, Publisher, LearnerNo, BooksAvail, QTY, UnitPrice, TotalPrice, OrderDate, DataYear) " & _
+            "Values(" & intMat & ", '" & cmbTypeOfOrder.Text & "', '" & intEmis & "', '" & ISBN & "', '" & Title & "', '" & strDescr & "', '" & strCategory & "', '" & strAuthor & "', '" & strPublisher & _
+            "', " & intAvail & ", " & intQTY & ", " & intUpdate & ", " & TransferAmount2 & ", " & Price & ", '" & DateTime.Now.ToShortDateString & "', " & Convert.ToInt32(cmbOrderYear.Text) & ")"
+            intColumn = Updater(strPaths, strInsert)
+
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+        If intColumn > 0 Then
+            intExist += 1
+        End If
+        If intExist > 0 Then
+            MessageBox.Show("Transfer Saved succesfully!")
+            Encapsulate()
+            ResetControls()
+            btnUploadOrder.Enabled = True
+            btnPrintOrders.Enabled = True
+            btnExportOrder.Enabled = True
+            btnExportOrder.BackColor = Color.Yellow
+
+        End If
+    End Sub
+
+    'Ending of LTSM Code 
+
+#Region "Button Commands"
+    Private Sub BtnTransferBalance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnTransferBalance.Click
+        Dim frmTrans As New TransferBalance
+        Dim bCheck, boolRes As Boolean
+        frmTrans.ShowDialog()
+        ' Nothing happens unless the confirmation dialog set MyVar.boolTransfer.
+        If MyVar.boolTransfer = True Then
+            If cmbOrderYear.Text <> " == Select Year == " Then
+                If cmbTypeOfOrder.Text <> " == Select Type == " Then
+                    ' Curriculum Extension orders are saved without the over-expenditure check.
+                    ' Other types are saved only when CheckOverExpenditure returns True.
+                    If cmbTypeOfOrder.SelectedItem = "Curriculum Extension" Then
+                        btnUploadOrder.Enabled = True
+                        btnPrintOrders.Enabled = True
+                        btnExportOrder.Enabled = True
+                        Encapsulate()
+                        CheckFileExistance()
+                        UpdateOrders(strPath)
+                    Else
+                        Encapsulate()
+                        bCheck = CheckOverExpenditure()
+                        Select Case bCheck
+                            Case True
+                                CheckFileExistance()
+                                UpdateOrders(strPath)
+                            Case False
+                        End Select
+                    End If
+
+
+                    ' This runs whether or not the orders above were saved.
+                    UploadBudgetTransfer()
+
+                Else
+                    MessageBox.Show("Select Order Type")
+                End If
+
+            Else
+                MessageBox.Show("Select Year!")
+            End If
+        End If
+
+
+    End Sub
+
+    Private Sub cmbYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbYear.SelectedIndexChanged
+    End Sub
+
+    Private Sub dgvGenerateOrderSup_CellClick_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+
+    End Sub
+
+    Private Sub btnTransferSup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTransferSup.Click
+        MessageBox.Show("Transfer of balance can only be done on Textbooks!")
+    End Sub
+
+    Private Sub btnExportOrderSup_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExportOrderSup.Click
+
+    End Sub
+
+    Private Sub btnVerify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim cCatalog As New CatalogVerify
+        cCatalog.ShowDialog()
+    End Sub
+
+    Private Sub dgvTextBookList_CellContentClick_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvTextBookList.CellContentClick
+
+    End Sub
+
+
+    Private Sub GroupBox8_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub dgvSupplementaryList_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSupplementaryList.CellClick
+        Dim intRowInd, strMatID, intEmis, intAvail, intQty, intRes, intYear, intOrdType As Integer
+        Dim strType, strQty, strPrice, strTotal, strDate, strMDesc, strISBN, strPublisher, strOrdType As String
+        Dim dblAvail, dblQTY, dblPrice, dblTot As Double
+        Dim strInsert, strQuery, strUpdate As String
+
+        Dim bCheck As Boolean
+        bCheck = CheckOrderTypeSUP()
+        If bCheck = True Then
+            intAvail = 0
+            intQty = 0
+            intYear = 0
+            dblTot = 0
+
+            ' Clicking any cell adds the selected catalogue item as a new supplementary line.
+            intRowInd = dgvSupplementaryList.CurrentCell.RowIndex
+            strMatID = dgvSupplementaryList.Rows(intRowInd).Cells("RefNoSup").Value ' Determine temporary choice of material id
+            strMDesc = dgvSupplementaryList.Rows(intRowInd).Cells("MDescSup").Value.ToString
+            strISBN = dgvSupplementaryList.Rows(intRowInd).Cells("ISBNSup").Value.ToString
+            strPublisher = dgvSupplementaryList.Rows(intRowInd).Cells("PublisherSup").Value.ToString
+            dblPrice = Convert.ToDouble(dgvSupplementaryList.Rows(intRowInd).Cells("UPriceSup").Value)
+            strDate = FormatDateTime(Date.Now, DateFormat.ShortDate)
+
+            ' The line is inserted with quantity 0 (intYear is still 0) and total 0, to be filled
+            ' in later. The material id is an Integer, so it is written unquoted. Text fields
+            ' double their apostrophes.
+            strInsert = "Insert Into tbl_Supplementary (MaterialID, EmisNo, ISBN, Material_Desc, Publisher, QTY, UnitPrice, TotalPrice, OrderDate, DataYear, OrderType) values(" & _
+                            strMatID & ", '" & _
+                            strEmisCode & "', '" & _
+                            strISBN.Replace("'", "''") & "', '" & _
+                            strMDesc.Replace("'", "''") & "',  '" & _
+                            strPublisher.Replace("'", "''") & "', " & _
+                            intYear & ", " & _
+                            dblPrice & ", " & _
+                            dblTot & ", #" & _
+                            Date.Now.ToShortDateString & "#, " & _
+                            Convert.ToInt32(cmbOrderYearSup.Text) & ", '" & _
+                            cmbOrderTypeSup.Text & "')"
+
+
+            Try
+                intRes = Updater(strPath, strInsert)
+            Catch ex As Exception
+                ' An insert that breaks the table's unique key is reported as an item already on
+                ' an order.
+                If ex.Message.ToString.Contains("The Changes") Then
+                    MessageBox.Show("Selected Text Book is already added as part of an order!")
+                Else
+                    MessageBox.Show("Already Selected!")
+
+                End If
+
+            End Try
+
+            ' A failed insert leaves intRes at 0, so "Item not inserted!" follows the error
+            ' message.
+            If intRes > 0 Then
+                LoadOrderingSupplementary()
+                btnExportOrderSup.Enabled = False
+                btnDeleteOrderSup.Enabled = False
+            Else
+                MessageBox.Show("Item not inserted!")
+            End If
+            ' The list is reloaded on both success and failure, so the grid always matches the
+            ' table.
+            LoadOrderingSupplementary()
+            ResetControls()
+
+        Else
+            MessageBox.Show("Select Correct Order Type!")
+        End If
+    End Sub
+
+#End Region
+End Class
