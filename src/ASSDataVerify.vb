@@ -1085,10 +1085,10 @@ Public Class ASSDataVerify
 
         pdfDoc.Open()
 
-        pdfFontRed = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 12, iTextSharp.text.Font.BOLDITALIC, BaseColor.RED)
-        pdfFontName = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 12, iTextSharp.text.Font.BOLD, BaseColor.BLACK)
-        pdfFontbtn = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 7, iTextSharp.text.Font.NORMAL, BaseColor.BLACK)
-        pdfFontKWV = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.ZAPFDINGBATS, 12, iTextSharp.text.Font.BOLDITALIC, BaseColor.RED)
+        pdfFontRed = New iTextSharp.text.Font(iTextSharp.text.Font.TIMES_ROMAN, 12, iTextSharp.text.Font.BOLDITALIC, BaseColor.RED)
+        pdfFontName = New iTextSharp.text.Font(iTextSharp.text.Font.TIMES_ROMAN, 12, iTextSharp.text.Font.BOLD, BaseColor.BLACK)
+        pdfFontbtn = New iTextSharp.text.Font(iTextSharp.text.Font.TIMES_ROMAN, 7, iTextSharp.text.Font.NORMAL, BaseColor.BLACK)
+        pdfFontKWV = New iTextSharp.text.Font(iTextSharp.text.Font.ZAPFDINGBATS, 12, iTextSharp.text.Font.BOLDITALIC, BaseColor.RED)
 
         Dim phraseTitle As Phrase = New Phrase()
         phraseTitle = New Phrase(New Chunk("SAMS Check Tool Report\n : " + MyVar.strSchoolName + " : Emis No: " + MyVar.strEmisCode, pdfFontRed))

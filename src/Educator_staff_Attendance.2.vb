@@ -61,6 +61,27 @@ Partial Public Class Educator_staff_Attendance
 
     End Function
 
+    ''' <summary>
+    ''' Leave, attendance and termination work stays locked until the school's educator info is
+    ''' on the server; the update buttons and the Done buttons are never locked.
+    ''' </summary>
+    Sub EnableControls()
+        SetLeaveControls(True)
+    End Sub
+    Sub DisableControls()
+        SetLeaveControls(False)
+    End Sub
+    Private Sub SetLeaveControls(ByVal blnEnabled As Boolean)
+        For Each ctl As Control In New Control() {btnGo, btnPrintManifest, btnPrintCredit, RdbLeave, Rdb_Attendance, chkSelectAll, btnGo_Staff, btnPrintManifest_Staff, RdbLeave_Staff, RdbAttendanceStaff, chkSelectAll_Staff, BtnReverse, SaveTermination, BtnPrintTermination}
+            ctl.Enabled = blnEnabled
+        Next
+        ' Upload, save and print also need the week's attendance captured in SA SAMS, which the
+        ' attendance loaders record in chkvalue.
+        For Each ctl As Control In New Control() {btnUpload, btnSave, btnPrint, btnUploadStaff, btnSaveStaff, btnPrintStaff}
+            ctl.Enabled = blnEnabled AndAlso chkvalue = 1
+        Next
+    End Sub
+
     Public Function GetEducators() As DataSet
         Dim ds As New DataSet
         Dim StrEducators As String
@@ -81,6 +102,26 @@ Partial Public Class Educator_staff_Attendance
         Return ds
 
     End Function
+
+    ''' <summary>
+    ''' Fills the Movement tab's list. SaveTermination reads dsEducators by the list's index, so
+    ''' the list holds the names as plain text in the same order as the table.
+    ''' </summary>
+    Sub LoadEducators()
+        dsEducators = GetEducators()
+        cmbEducators.Items.Clear()
+        For Each dr As DataRow In dsEducators.Tables(0).Rows
+            cmbEducators.Items.Add(dr("FullName").ToString)
+        Next
+    End Sub
+    Sub LoadStaff()
+        ' Staff go into dsEducators too, since that is the table SaveTermination reads.
+        dsEducators = GetStaff()
+        cmbEducators.Items.Clear()
+        For Each dr As DataRow In dsEducators.Tables(0).Rows
+            cmbEducators.Items.Add(dr("FullName").ToString)
+        Next
+    End Sub
 
     Function GetUploadedLeave() As DataSet
         Dim ds As New DataSet
@@ -316,5 +357,71 @@ Partial Public Class Educator_staff_Attendance
         End Try
 
     End Function
+
+    ''' <summary>
+    ''' Shows the leave of current educators that starts on the transaction date, from the
+    ''' school's StaffLeave table. Save and print follow the upload button, which
+    ''' LoadGrid_Attendance and DisableControls set.
+    ''' </summary>
+    Public Sub LoadGrid()
+        LoadLeaveGrid(dgvLeave, "SELECT Educators.PersalNumber, Educators.Initials, Educators.SName, Educators.IDNumber, StaffLeave.Type AS LType, StaffLeave.DateStart, StaffLeave.DateEnd, StaffLeave.Days AS LDays, 0 AS Credits " & _
+                      "FROM StaffLeave INNER JOIN Educators ON StaffLeave.LinkId = Educators.EdID WHERE Educators.Status = 'C' AND StaffLeave.DateStart = ?", dtpTransDate.Value.Date)
+        btnSave.Enabled = btnUpload.Enabled
+        btnPrint.Enabled = btnUpload.Enabled
+    End Sub
+
+    ''' <summary>
+    ''' Binds the leave query to dgvLeave or dgvLeave_Staff, which have the same column order:
+    ''' 0 Approve, 1 Saved, 2 Uploaded, 3 persal, 7 leave type, 9 end date, 10 days, 11 credits.
+    ''' Credits are the type's credits in tbl_LeaveCredits less the days saved for that type;
+    ''' Saved and Uploaded (Uploaded = 2) come from the leave rows saved for the date.
+    ''' </summary>
+    Private Sub LoadLeaveGrid(ByVal dgv As DataGridView, ByVal strSQL As String, ByVal datDate As Date)
+        Dim ds As New DataSet
+        Dim dsCredits As DataSet = GetLeaveCredits()
+        Dim dsTypes As DataSet = GetLeaveTypes()
+        Dim dsTaken As DataSet = GetLeaveSummary()
+        Dim drFound() As DataRow
+        Dim intCredits As Integer
+        Dim strPersal, strType As String
+
+        Try
+            ds = libr.GetResult(strSourceDB, strSQL, datDate)
+            dsSavedLeaves = GetSavedLeaves(datDate)
+
+            For Each dr As DataRow In ds.Tables(0).Rows
+                strPersal = Replace(dr("PersalNumber").ToString, "'", "''")
+                strType = Replace(dr("LType").ToString, "'", "''")
+                intCredits = 0
+                drFound = dsTypes.Tables(0).Select("LeaveType = '" & strType & "'")
+                If drFound.Length > 0 Then
+                    For Each drCredit As DataRow In dsCredits.Tables(0).Select("Persal = '" & strPersal & "' and LeaveID = " & drFound(0)("ID").ToString)
+                        intCredits = Convert.ToInt32(drCredit("Credits"))
+                    Next
+                End If
+                For Each drTaken As DataRow In dsTaken.Tables(0).Select("PersalNumber = '" & strPersal & "' and LeaveType = '" & strType & "'")
+                    If Not IsDBNull(drTaken("SumOfLeaveDays")) Then
+                        intCredits = intCredits - Convert.ToInt32(drTaken("SumOfLeaveDays"))
+                    End If
+                Next
+                dr("Credits") = intCredits
+            Next
+
+            dgv.DataSource = ds.Tables(0)
+            For Each intCol As Integer In New Integer() {0, 1, 2, 7, 9, 10, 11}
+                dgv.Columns(intCol).Visible = True
+            Next
+
+            For Each dgvRow As DataGridViewRow In dgv.Rows
+                drFound = dsSavedLeaves.Tables(0).Select("PersalNumber = '" & Replace(dgvRow.Cells(3).Value.ToString, "'", "''") & "' and LeaveType = '" & Replace(dgvRow.Cells(7).Value.ToString, "'", "''") & "'")
+                If drFound.Length > 0 Then
+                    dgvRow.Cells(1).Value = True
+                    dgvRow.Cells(2).Value = (drFound(0)("Uploaded").ToString = "2")
+                End If
+            Next
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
 
 End Class

@@ -86,7 +86,7 @@ Partial Public Class Educator_staff_Attendance
             Me.dgvLeave_Staff.Columns("LeaveTypeStaff").Visible = False
             Me.dgvLeave_Staff.Columns("EndDateStaff").Visible = False
             Me.dgvLeave_Staff.Columns("DaysStaff").Visible = False
-            Me.dgvLeave_Staff.Columns("CreditsStaff").Visible = False
+            Me.dgvLeave_Staff.Columns("creditsStaff").Visible = False
 
             If ds_Staff.Tables(0).Rows.Count > 0 Then
                 For j As Integer = 0 To Me.dgvLeave_Staff.RowCount - 1
@@ -111,6 +111,17 @@ Partial Public Class Educator_staff_Attendance
         End Try
 
     End Function
+
+    ''' <summary>
+    ''' Staff twin of LoadGrid: leave of current staff with a persal number that starts on the
+    ''' transaction date. Save and print follow the staff upload button.
+    ''' </summary>
+    Public Sub LoadGrid_staff()
+        LoadLeaveGrid(dgvLeave_Staff, "SELECT StaffMembers.PersalNumber, StaffMembers.Initials, StaffMembers.SName, StaffMembers.IDNumber, StaffLeave.Type AS LType, StaffLeave.DateStart, StaffLeave.DateEnd, StaffLeave.Days AS LDays, 0 AS Credits " & _
+                      "FROM StaffLeave INNER JOIN StaffMembers ON StaffLeave.LinkId = StaffMembers.StaffID WHERE StaffMembers.Status = 'C' AND StaffMembers.PersalNumber <> '0' AND StaffMembers.PersalNumber <> '' AND StaffLeave.DateStart = ?", dtpTransDateStaff.Value.Date)
+        btnSaveStaff.Enabled = btnUploadStaff.Enabled
+        btnPrintStaff.Enabled = btnUploadStaff.Enabled
+    End Sub
     Function GetLeaveTypes() As DataSet
         Dim ds As New DataSet
         ' The file is named by strEmisCode, and CopyFile creates it from the template.
@@ -460,6 +471,15 @@ Partial Public Class Educator_staff_Attendance
 
         Return ds
     End Function
+    ''' <summary>
+    ''' The main menu already writes downloaded credits into tbl_LeaveCredits; a failed download
+    ''' gives a DataSet without tables, and then there is nothing to write.
+    ''' </summary>
+    Sub SaveLeaveCredits(ByVal dsLeaveCredits As DataSet)
+        If dsLeaveCredits.Tables.Count > 0 Then
+            MainMenu.SaveLeaveCredits(dsLeaveCredits)
+        End If
+    End Sub
     Function CheckCreditsAvail() As Boolean
         Dim dk As New DataSet
 
@@ -503,6 +523,20 @@ Partial Public Class Educator_staff_Attendance
         Return strTerminationID & "," & TerminationID
 
     End Function
+    ''' <summary>
+    ''' Gives each saved leave still lacking a barcode its BarcodeID, built as in GetTerminationID:
+    ''' strEmisCode minus 600100000, followed by the LeaveID.
+    ''' </summary>
+    Public Sub SaveLeaveID()
+        Dim ds As New DataSet
+        Dim intLeaveID As Integer
+
+        ds = libr.GetResult(strPath, "SELECT LeaveID FROM EducatorAttendance WHERE BarcodeID Is Null")
+        For Each dr As DataRow In ds.Tables(0).Rows
+            intLeaveID = Convert.ToInt32(dr("LeaveID"))
+            libr.Updater(strPath, "Update EducatorAttendance Set BarcodeID = ? Where LeaveID = ?", (Convert.ToInt32(MyVar.strEmisCode) - 600100000).ToString & intLeaveID.ToString, intLeaveID)
+        Next
+    End Sub
     Sub loadGrid_SavedTermination()
         Dim dsTerminated As DataSet = GetSaveTermination()
         Me.Dgv_Termination.DataSource = dsTerminated.Tables(0)

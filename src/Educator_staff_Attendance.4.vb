@@ -64,7 +64,7 @@ Partial Public Class Educator_staff_Attendance
         End If
         'Selest Data from AtteDan Table Where Dates are Informed
         Dim Strsql As String = "SELECT BarcodeID, EmisNo, Institution, PersalNumber, Initials + ' ' + SName As FullName, LeaveType, StartDate, EndDate, LeaveDays, Approval, '' As FormsNo, '' as District, '' As Circuit, ''as ManFrom, '' as ManTo, '' as SchoolTelNo FROM EducatorAttendance Where StartDate between #" & strManifestDFrom & "# And #" & strManifestDTo & "# and Uploaded<>13"
-        ds = GetResult3("C:\ExportData\EducatorAttendance" & strEmisCode & ".mdb", Strsql, "dtLeaveManifest")
+        ds = libr.GetResult3("C:\ExportData\EducatorAttendance" & strEmisCode & ".mdb", Strsql, "dtLeaveManifest")
         Dim i As Integer
         Dim intCount As Integer = ds.Tables(0).Rows.Count
         If intCount > 0 Then
@@ -93,7 +93,7 @@ Partial Public Class Educator_staff_Attendance
         Try
             ' Only current educators ("C") with a Persal number that is not blank or '0' are sent.
             Dim strsql As String = "SELECT PersalNumber, FName, SName, IDNumber, Race, BirthDate, Country, NatureofApointment, Remuneration, DateJoined, SACE, Actual, Remuneration FROM educators Where Status = 'C' and (PersalNumber<>'0' and PersalNumber<>'') "
-            ds = GetResult(strSourceDB, strsql)
+            ds = libr.GetResult(strSourceDB, strsql)
             Dim y As Integer
             Dim intCount As Integer = ds.Tables(0).Rows.Count
             For y = 0 To intCount - 1
@@ -151,6 +151,14 @@ Partial Public Class Educator_staff_Attendance
         End If
     End Sub
     ''' <summary>
+    ''' Clears the Approve tick on every educator row. Callers reset chkSelectAll themselves.
+    ''' </summary>
+    Private Sub UnCheckBoxes()
+        For x As Integer = 0 To dgvLeave.Rows.Count - 1
+            dgvLeave.Item(0, x).Value = False
+        Next
+    End Sub
+    ''' <summary>
     ''' The dates arrive as strings converted from Date, so their format follows the current
     ''' culture. Only the first educator with that Persal number is used. If that number is not
     ''' found, or no leave has the same type and start date, nothing is changed.
@@ -158,14 +166,14 @@ Partial Public Class Educator_staff_Attendance
     Private Sub UpdateOnSAMSEducator(ByVal strPersalNo As String, ByVal strLeaveType As String, ByVal strStartDate As String, ByVal strEndDate As String, ByVal intDays As Integer)
         Dim strsqlTotTicked As String = "Select * From Educators Where PersalNumber = '" & Replace(strPersalNo, "'", "''") & "'"
         Dim ds As New DataSet
-        ds = GetResult(strSourceDB, strsqlTotTicked)
+        ds = libr.GetResult(strSourceDB, strsqlTotTicked)
         Dim intCount As Integer = ds.Tables(0).Rows.Count
         If intCount > 0 Then
             'if data was found
             Dim strEdID As Integer = Convert.ToInt32(ds.Tables(0).Rows(0)("EdID"))
             'find all dates for a given educator ID for that leave type
             Dim strSQl As String = "Update StaffLeave Set DateEnd = #" & strEndDate & "#, Days = " & intDays & " Where LinkId = " & strEdID & " And Type = '" & Replace(strLeaveType, "'", "''") & "' And DateStart = #" & strStartDate & "#"
-            Dim res As Integer = Updater(strSourceDB, strSQl)
+            Dim res As Integer = libr.Updater(strSourceDB, strSQl)
         End If
     End Sub
 
@@ -176,14 +184,14 @@ Partial Public Class Educator_staff_Attendance
     Private Sub UpdateOnSAMSStaff(ByVal strPersalNo As String, ByVal strLeaveType As String, ByVal strStartDate As String, ByVal strEndDate As String, ByVal intDays As Integer)
         Dim strsqlTotTicked As String = "Select * From StaffMembers Where PersalNumber = '" & Replace(strPersalNo, "'", "''") & "'"
         Dim ds As New DataSet
-        ds = GetResult(strSourceDB, strsqlTotTicked)
+        ds = libr.GetResult(strSourceDB, strsqlTotTicked)
         Dim intCount As Integer = ds.Tables(0).Rows.Count
         If intCount > 0 Then
             'if data was found
             Dim strEdID As Integer = Convert.ToInt32(ds.Tables(0).Rows(0)("StaffID"))
             'find all dates for a given staff ID for that leave type
             Dim strSQl As String = "Update StaffLeave Set DateEnd = #" & strEndDate & "#, Days = " & intDays & " Where LinkId = " & strEdID & " And Type = '" & Replace(strLeaveType, "'", "''") & "' And DateStart = #" & strStartDate & "#"
-            Dim res As Integer = Updater(strSourceDB, strSQl)
+            Dim res As Integer = libr.Updater(strSourceDB, strSQl)
         End If
     End Sub
 
@@ -200,6 +208,29 @@ Partial Public Class Educator_staff_Attendance
 
         LoadGrid()
     End Sub
+
+    ''' <summary>
+    ''' Writes each ticked leave row that is not saved yet into EducatorAttendance as approved
+    ''' and not uploaded; SaveLeaveID then gives the new rows their barcodes.
+    ''' </summary>
+    Private Sub SaveLeaves()
+        SaveLeaveRows(dgvLeave)
+    End Sub
+    Private Sub SaveLeaveRows(ByVal dgv As DataGridView)
+        Dim drv As DataRowView
+        Dim strSQL As String = "Insert into EducatorAttendance (EmisNo, Institution, PersalNumber, Initials, SName, IDNumber, LeaveType, StartDate, EndDate, LeaveDays, Approval, TheDaTe, Uploaded) " & _
+                               "Values (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, 1, ?, 0)"
+        ' Column 0 is the Approve tick and column 1 the Saved tick in both leave grids. The tick
+        ' is read through EditedFormattedValue because the column's TrueValue and FalseValue are
+        ' both empty.
+        For Each dgvRow As DataGridViewRow In dgv.Rows
+            If CBool(dgvRow.Cells(0).EditedFormattedValue) AndAlso Not CBool(dgvRow.Cells(1).Value) Then
+                drv = CType(dgvRow.DataBoundItem, DataRowView)
+                libr.Updater(strPath, strSQL, MyVar.strEmisCode, MyVar.strSchoolName, drv("PersalNumber").ToString, drv("Initials").ToString, drv("SName").ToString, drv("IDNumber").ToString, _
+                             drv("LType").ToString, CDate(drv("DateStart")), CDate(drv("DateEnd")), CInt(drv("LDays")), dtpTransDate.Value.Date)
+            End If
+        Next
+    End Sub
     Private Function ManageHolidays(ByVal strStartDate As Date, ByVal strEndDate As Date) As Integer
         Dim intNoHol As Integer = 0
         ' The dates go into Access #...# literals as text in the current culture, and "between"
@@ -208,7 +239,7 @@ Partial Public Class Educator_staff_Attendance
         Dim ds As New DataSet
         ' The relative path is resolved against the process working directory, not the executable
         ' folder.
-        ds = GetResult("CheckToolDataSet.mdb", strHol)
+        ds = libr.GetResult("CheckToolDataSet.mdb", strHol)
         Dim counts As Integer = ds.Tables(0).Rows.Count
         Dim Weekedn As Integer = ds.Tables(0).Rows.Count
         For x As Integer = 0 To counts - 1
@@ -287,6 +318,54 @@ Partial Public Class Educator_staff_Attendance
         PrintLeaveStaff()
     End Sub
 
+    ''' <summary>
+    ''' Prints the leave form of each ticked row whose leave is saved. Each leave is one
+    ''' PrintLeave row; ManageLeaveTypes puts its dates and days into the columns of its type.
+    ''' </summary>
+    Private Sub PrintLeaveStaff()
+        PrintLeaveForms(dgvLeave_Staff)
+    End Sub
+    Private Sub PrintLeaveForms(ByVal dgv As DataGridView)
+        Dim dtPrint As New MYDataSet.PrintLeaveDataTable
+        Dim ds As New DataSet
+        Dim drv As DataRowView
+        Dim drPrint As DataRow
+        ' ManageLeaveTypes reads columns 6 to 9 as type, start, end and days.
+        Dim strSQL As String = "SELECT EducatorAttendance.BarcodeID, EducatorAttendance.EmisNo, EducatorAttendance.Institution, EducatorAttendance.PersalNumber, EducatorAttendance.Initials, EducatorAttendance.SName, " & _
+                               "EducatorAttendance.LeaveType, EducatorAttendance.StartDate, EducatorAttendance.EndDate, EducatorAttendance.LeaveDays, EducatorAttendance.TheDaTe AS TheDate, tbl_Educators.Address1 + ' ' + tbl_Educators.Address2 AS Address, tbl_Educators.Tel " & _
+                               "FROM EducatorAttendance LEFT JOIN tbl_Educators ON EducatorAttendance.PersalNumber = tbl_Educators.PersalNo " & _
+                               "WHERE EducatorAttendance.PersalNumber = ? AND EducatorAttendance.LeaveType = ? AND EducatorAttendance.StartDate = ?"
+
+        For Each dgvRow As DataGridViewRow In dgv.Rows
+            If CBool(dgvRow.Cells(0).EditedFormattedValue) Then
+                drv = CType(dgvRow.DataBoundItem, DataRowView)
+                ds = libr.GetResult(strPath, strSQL, drv("PersalNumber").ToString, drv("LType").ToString, CDate(drv("DateStart")))
+                If ds.Tables(0).Rows.Count > 0 Then
+                    ' The result gets the form's columns first, since ManageLeaveTypes writes into them.
+                    For Each col As DataColumn In dtPrint.Columns
+                        If Not ds.Tables(0).Columns.Contains(col.ColumnName) Then ds.Tables(0).Columns.Add(col.ColumnName)
+                    Next
+                    ds = ManageLeaveTypes(ds)
+                    ds.Tables(0).Rows(0)("BarCode") = "*" & ds.Tables(0).Rows(0)("BarcodeID").ToString & "*"
+                    drPrint = dtPrint.NewRow
+                    For Each col As DataColumn In dtPrint.Columns
+                        drPrint(col.ColumnName) = ds.Tables(0).Rows(0)(col.ColumnName).ToString
+                    Next
+                    dtPrint.Rows.Add(drPrint)
+                End If
+            End If
+        Next
+
+        If dtPrint.Rows.Count > 0 Then
+            dtPrintReport = dtPrint
+            strReportPath = "C:\Program Files\SAMSCheckToolTORBETIX\Reports\PrintLeave.rpt"
+            Dim pr As New PrintReport
+            pr.ShowDialog()
+        Else
+            MessageBox.Show("No data Found!")
+        End If
+    End Sub
+
     Private Sub btnGo_Staff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGo_Staff.Click
         ' Both branches reload the staff attendance grid. Only the leave branch also unlocks end
         ' dates and recalculates days, so pressing Go in leave mode already writes the new day
@@ -313,6 +392,21 @@ Partial Public Class Educator_staff_Attendance
             End If
             If dgvLeave_Staff.Rows(x).Cells("LeaveTypeStaff").Value.ToString = "Sick" Then
                 dgvLeave_Staff.Rows(x).Cells("EndDateStaff").ReadOnly = False
+            End If
+        Next
+    End Sub
+    ''' <summary>
+    ''' Educator twin of CheckMatenityLeaveStaff.
+    ''' </summary>
+    Private Sub CheckMatenityLeaveEducator()
+        Dim rowTotal As Integer = dgvLeave.RowCount
+        For x As Integer = 0 To rowTotal - 1
+            If dgvLeave.Rows(x).Cells("LeaveType").Value.ToString = "Maternity Leave" Then
+                dgvLeave.Rows(x).Cells("EndDate").ReadOnly = False
+                dgvLeave.Rows(x).DefaultCellStyle.BackColor = Color.Yellow
+            End If
+            If dgvLeave.Rows(x).Cells("LeaveType").Value.ToString = "Sick" Then
+                dgvLeave.Rows(x).Cells("EndDate").ReadOnly = False
             End If
         Next
     End Sub
@@ -382,6 +476,11 @@ Partial Public Class Educator_staff_Attendance
             Next
         End If
     End Sub
+    Private Sub UnCheckBoxesStaff()
+        For x As Integer = 0 To dgvLeave_Staff.Rows.Count - 1
+            dgvLeave_Staff.Item(0, x).Value = False
+        Next
+    End Sub
 
     Private Sub btnSaveStaff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveStaff.Click
         ManageMaternitySickDaysStaff()
@@ -389,6 +488,9 @@ Partial Public Class Educator_staff_Attendance
         SaveLeavesStaff()
         'Update AttendanceDan with Server Data
         SaveLeaveID()
+    End Sub
+    Private Sub SaveLeavesStaff()
+        SaveLeaveRows(dgvLeave_Staff)
     End Sub
 
 
@@ -401,7 +503,7 @@ Partial Public Class Educator_staff_Attendance
             ' Columns are aliased and padded with constants so the result has the same column
             ' names as the educator query in btnUpdateEducatorInfo_Click.
             Dim strsql As String = "SELECT PersalNumber, FName, SName, IDNumber, Race, BirthDate, 'RSA' as Country, EmployType As NatureofApointment, Remuneration, DateJoined, 0 as SACE, 'Staff' as Actual, Remuneration FROM StaffMembers Where Status = 'C'  and (PersalNumber<>'0' and PersalNumber<>'') "
-            ds = GetResult(strSourceDB, strsql)
+            ds = libr.GetResult(strSourceDB, strsql)
             Dim y As Integer
             Dim intCount As Integer = ds.Tables(0).Rows.Count
             For y = 0 To intCount - 1
@@ -472,7 +574,7 @@ Partial Public Class Educator_staff_Attendance
 
                 ' The local insert happens before the upload. If the service call fails or returns
                 ' 0, the termination stays recorded locally.
-                Response = Updater("C:\ExportData\EducatorAttendance" & strEmisCode & ".mdb", strIns)
+                Response = libr.Updater("C:\ExportData\EducatorAttendance" & strEmisCode & ".mdb", strIns)
 
                 strTer = (GetTerminationID()).Split(","c)
 
@@ -514,7 +616,7 @@ Partial Public Class Educator_staff_Attendance
         Dim Strsql As String = "SELECT Educators.Title, Educators.FName, Educators.SName, Educators.Initials, Educators.PersalNumber, Educators.Actual FROM Educators WHERE Actual='Principal'"
         Dim ds As New DataSet
 
-        dsPrinciple = GetResult(strSourceDB, Strsql)
+        dsPrinciple = libr.GetResult(strSourceDB, Strsql)
         If dsPrinciple.Tables(0).Rows.Count > 0 Then
             strPrinciple = dsPrinciple.Tables(0).Rows(0).Item("Actual").ToString
             Tittle = dsPrinciple.Tables(0).Rows(0).Item("Title").ToString
@@ -526,7 +628,7 @@ Partial Public Class Educator_staff_Attendance
         ' Every termination stored for this Persal number is printed, not only the selected grid
         ' row.
         strTermSQL = "Select BarCodeID, Tbl_Termination.Educator as FullName, Tbl_Termination.Reason, Tbl_Termination.PersalNumber, Tbl_Termination.TerminationDate ,'' as EmisNo,'' As Institution,  '' as District, '' As Circuit, '' as SchoolTelNo, '' As Principal, '' As Tittle FROM Tbl_Termination Where Tbl_Termination.PersalNumber='" & Replace(PersalNum, "'", "''") & "'"
-        ds = GetResult3("C:\ExportData\EducatorAttendance" & strEmisCode & ".mdb", strTermSQL, "dtTermination")
+        ds = libr.GetResult3("C:\ExportData\EducatorAttendance" & strEmisCode & ".mdb", strTermSQL, "dtTermination")
         DataCounts = ds.Tables(0).Rows.Count
 
         If DataCounts > 0 Then

@@ -10,7 +10,7 @@ Partial Public Class Educator_staff_Attendance
         Dim intRow As Integer = dgvLeave_Uploaded.CurrentRow.Index
         'Application ID
         MyVar.AppID = dgvLeave_Uploaded("BarcodeID", intRow).Value
-        MyVar.PersalNo = dgvLeave_Uploaded("PersalnoUploaded", intRow).Value
+        MyVar.PersalNo = dgvLeave_Uploaded("PersalNoUploaded", intRow).Value
         ' These cells are read by position, so changing the grid's column order changes what goes
         ' into MyVar.
         MyVar.Surname = dgvLeave_Uploaded.Item(1, intRow).Value & " " & dgvLeave_Uploaded.Item(2, intRow).Value
@@ -52,6 +52,33 @@ Partial Public Class Educator_staff_Attendance
                 MessageBox.Show(ex.Message.ToString, "Exception!", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End If
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' After an upload: marks the approved leave of the date as uploaded (2), records the date's
+    ''' absentees in Tbl_Absentees, and reloads the grids that show both.
+    ''' </summary>
+    Private Sub Update_uploadStatus()
+        Dim datDate As Date = dtpTransDate.Value.Date
+        Dim dsDone As DataSet = GetUploadedAbsentees(datDate)
+        Dim strPersal As String
+
+        libr.Updater(strPath, "Update EducatorAttendance Set Uploaded = 2 Where Approval > 0 And StartDate = ?", datDate)
+        ' The absentees are the ones GetAbsentees sent; one already recorded for the date is not
+        ' added again.
+        For Each dr As DataRow In GetAbsentees().Tables(0).Rows
+            strPersal = dr("PersalNumber").ToString
+            If dsDone.Tables(0).Select("PersalNo = '" & Replace(strPersal, "'", "''") & "'").Length = 0 Then
+                libr.Updater(strPath, "Insert into Tbl_Absentees (PersalNo, DateAbsent, DateUploaded) Values (?, ?, ?)", strPersal, datDate, Now)
+            End If
+        Next
+
+        If Rdb_Attendance.Checked Then
+            LoadGrid_Attendance()
+        Else
+            LoadGrid()
+        End If
+        loadGrid_Uploaded()
     End Sub
 
     Private Sub TbEducator_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles TbEducator.SelectedIndexChanged

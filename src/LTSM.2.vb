@@ -37,7 +37,7 @@ Partial Public Class LTSM
 
         Next
 
-        AmountSpentOnTextBooks = GetAmountSpentOnTextBooks(cmbOrderTypeSup.Text)
+        AmountSpentOnTextBooks = GetAmountSpentOnTextBooks(cmbOrderTypeSup.Text, cmbOrderYearSup.Text)
         dbAmountSpentTB = CDbl(AmountSpentOnTextBooks)
         ' Any other order type leaves the four summary rows unchanged.
         If cmbOrderTypeSup.Text = "Grade R" Then
@@ -62,7 +62,7 @@ Partial Public Class LTSM
         Dim strUpdate As String
         ' Keeps only the given year's rows and removes material orders from every other year.
         strUpdate = "Delete * from MaterialOrders where DataYear <> " & intYear
-        intResult = Updater("CheckToolDataSet.mdb", strUpdate)
+        intResult = libr.Updater("CheckToolDataSet.mdb", strUpdate)
     End Sub
 
     ''' <summary>
@@ -151,7 +151,7 @@ Partial Public Class LTSM
             If intResults > 0 Then
                 MessageBox.Show(intResults & " Record(s) succesfully uploaded!")
                 strUpdate = "Update tbl_OrderStationery Set UploadDate = #" & Date.Now.ToString & "# ,UploadVersion = '17.0.0'"
-                intRes = Updater(strPath, strUpdate)
+                intRes = libr.Updater(strPath, strUpdate)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -180,7 +180,7 @@ Partial Public Class LTSM
             If intResults > 0 Then
                 MessageBox.Show(intResults & " Record(s) succesfully uploaded!")
                 strUpdate = "Update tblOrders Set UploadDate = #" & Date.Now.ToString & "# ,UploadVersion = '17.0.0'"
-                uploaddate = Updater(strPath, strUpdate)
+                uploaddate = libr.Updater(strPath, strUpdate)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -205,7 +205,7 @@ Partial Public Class LTSM
             If intResults > 0 Then
                 MessageBox.Show(intResults & " Records succesfully uploaded!")
                 strUpdate = "Update tbl_Supplementary Set UploadDate = #" & Date.Now.ToString & "# ,UploadVersion = '17.0.0'"
-                uploadDate = Updater(strPath, strUpdate)
+                uploadDate = libr.Updater(strPath, strUpdate)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -277,7 +277,7 @@ Partial Public Class LTSM
             If bByec = True Then
                 strColumn = "ALTER TABLE tbl_OrderStationery ADD COLUMN UploadVersion TEXT(255)"
 
-                intResult = Updater(strPath, strColumn)
+                intResult = libr.Updater(strPath, strColumn)
             End If
         End Try
 
@@ -301,7 +301,7 @@ Partial Public Class LTSM
             If bByec = True Then
                 strColumn = "ALTER TABLE tbl_OrderStationery ADD COLUMN UploadDate DateTime"
 
-                intResult = Updater(strPath, strColumn)
+                intResult = libr.Updater(strPath, strColumn)
             End If
 
 
@@ -332,12 +332,12 @@ Partial Public Class LTSM
                 ' The BalanceTransfer=False condition makes this a one-time change. Running it
                 ' again updates 0 rows and shows "Transfer Already done!".
                 strInsert = "UPDATE FinancialPeriod SET BalanceTransfer= True,CurrentBudget = " & AmountSpentOnTextBooks + AmountSpentOnStationery & ",StationeryBudget=" & dbBudgetStationery + (TransferAmount) & " Where EmisNo = '" & strEmisCode & "' and BalanceTransfer=False"
-                intResult = Updater("CheckToolDataSet.mdb", strInsert)
+                intResult = libr.Updater("CheckToolDataSet.mdb", strInsert)
             ElseIf cmbTypeOfOrder.Text = "Grade R" Then
                 TransferAmount = dbGradeRBudget - (AmountSpentOnTextBooks + AmountSpentOnStationery) ' dictates the amount to be transferred
 
                 strInsert = "UPDATE FinancialPeriod SET BalanceTransferR= True,GradeRTextBook = " & AmountSpentOnTextBooks + AmountSpentOnStationery & ",GradeRStationery=" & dbGradeRStationery + (TransferAmount) & " Where EmisNo = '" & strEmisCode & "' and BalanceTransferR=False"
-                intResult = Updater("CheckToolDataSet.mdb", strInsert)
+                intResult = libr.Updater("CheckToolDataSet.mdb", strInsert)
             Else
                 ' -7 stands for an invalid order type, so neither result message below is shown.
                 intResult = -7
@@ -403,7 +403,7 @@ Partial Public Class LTSM
             "Insert Into tblOrders (MaterialID, OrderType, EmisNo, ISBN, TextBookDesc, Subject, MType, Author, Publisher, LearnerNo, BooksAvail, QTY, UnitPrice, TotalPrice, OrderDate, DataYear) " & _
             "Values(" & intMat & ", '" & cmbTypeOfOrder.Text & "', '" & intEmis & "', '" & ISBN & "', '" & Title & "', '" & strDescr & "', '" & strCategory & "', '" & strAuthor & "', '" & strPublisher & _
             "', " & intAvail & ", " & intQTY & ", " & intUpdate & ", " & TransferAmount2 & ", " & Price & ", '" & DateTime.Now.ToShortDateString & "', " & Convert.ToInt32(cmbOrderYear.Text) & ")"
-            intColumn = Updater(strPaths, strInsert)
+            intColumn = libr.Updater(strPaths, strInsert)
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -421,6 +421,187 @@ Partial Public Class LTSM
             btnExportOrder.BackColor = Color.Yellow
 
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The textbook twin of EncapsulateSupplementary, on dgvGenerateOrder. It works from the grid
+    ''' only, so QTY edits not yet saved count. The last four rows are summary rows (grand total,
+    ''' budget, supplementary spend, balance), and every row above them is an order line.
+    ''' </summary>
+    Public Sub Encapsulate()
+        Dim Total As Double
+        Dim AmountSpentOnSupplementary As Double
+        Dim TotalPrice As Double = 0
+        Dim dbOrderBudget As Double
+        Dim intRowCount As Integer
+        Dim i As Integer
+        Dim strCell As String
+        intRowCount = dgvGenerateOrder.Rows.Count
+        ' Index of the last order line, as in EncapsulateSupplementary.
+        Dim last As Integer = intRowCount - 5
+
+        For i = 0 To last
+            For Each strCell In New String() {"LearnerNo", "BookQTY", "QTY", "Price"}
+                If IsDBNull(dgvGenerateOrder.Rows(i).Cells(strCell).Value) OrElse dgvGenerateOrder.Rows(i).Cells(strCell).Value Is Nothing OrElse dgvGenerateOrder.Rows(i).Cells(strCell).Value.ToString.Trim = "" Then
+                    dgvGenerateOrder.Rows(i).Cells(strCell).Value = 0
+                End If
+            Next
+            TotalPrice = (Convert.ToDouble(dgvGenerateOrder.Rows(i).Cells("QTY").Value) * (Convert.ToDouble(dgvGenerateOrder.Rows(i).Cells("Price").Value)))
+            Total = Total + TotalPrice
+            dgvGenerateOrder.Rows(i).Cells("Tprice").Value = TotalPrice.ToString("0.00")
+        Next
+
+        AmountSpentOnSupplementary = GetAmountSpentOnSupplementary(cmbTypeOfOrder.Text)
+        dbAmountSpentTB = Total
+        dbAmountSpentSup = AmountSpentOnSupplementary
+        ' Curriculum extension has no budget, so its balance stays 0 and CheckOverExpenditure passes.
+        balanceTextBooks = 0
+        If cmbTypeOfOrder.Text = "Grade R" Then
+            dbOrderBudget = dbGradeRBudget
+        ElseIf cmbTypeOfOrder.Text = "Other Grades" Then
+            dbOrderBudget = dbBudget
+        End If
+
+        If intRowCount >= 4 Then
+            dgvGenerateOrder.Rows(intRowCount - 4).Cells("Tprice").Value = Total.ToString("0.00") 'Grand total
+            If cmbTypeOfOrder.Text = "Grade R" Or cmbTypeOfOrder.Text = "Other Grades" Then
+                balanceTextBooks = dbOrderBudget - (CDbl((Total + AmountSpentOnSupplementary).ToString("0.00")))
+                dgvGenerateOrder.Rows(intRowCount - 3).Cells("Tprice").Value = dbOrderBudget.ToString("0.00") 'Budget
+                dgvGenerateOrder.Rows(intRowCount - 2).Cells("Tprice").Value = AmountSpentOnSupplementary.ToString("0.00") 'Amount Spent on supplementary
+                dgvGenerateOrder.Rows(intRowCount - 1).Cells("Tprice").Value = balanceTextBooks.ToString("0.00") 'Balance
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Runs after Encapsulate. False, with a message, when the textbook total and the supplementary
+    ''' spend together are more than the order type's budget.
+    ''' </summary>
+    Public Function CheckOverExpenditure() As Boolean
+        If Math.Round(balanceTextBooks, 2) < 0 Then
+            MessageBox.Show("The order exceeds the budget by R" & (-balanceTextBooks).ToString("0.00") & "!")
+            Return False
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Sets the order database path if it is unset and copies the empty template there the first
+    ''' time, like MainMenu.CopyFile. LTSMIntegrator imports files named LTSMExport*.mdb.
+    ''' </summary>
+    Public Sub CheckFileExistance()
+        If strPath = "" Then
+            strPath = "C:\ExportData\LTSMExport" & strEmisCode & ".mdb"
+        End If
+        Try
+            If System.IO.File.Exists(strPath) = False Then
+                System.IO.File.Copy("LTSMExport.mdb", strPath)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Saves the QTY and total of every textbook order line (the rows above the four summary rows)
+    ''' into tblOrders of strPaths. Run Encapsulate first so the totals are current.
+    ''' </summary>
+    Public Sub UpdateOrders(ByVal strPaths As String)
+        Dim strUpdate As String
+        Dim intRowCount, i, intSaved As Integer
+        intRowCount = dgvGenerateOrder.Rows.Count
+        intSaved = 0
+
+        strUpdate = "Update tblOrders Set QTY = ?, TotalPrice = ? Where MaterialID = ? And DataYear = ? And OrderType = ?"
+        For i = 0 To intRowCount - 5
+            intSaved += libr.Updater(strPaths, strUpdate, _
+                            Convert.ToInt32(dgvGenerateOrder.Rows(i).Cells("QTY").Value), _
+                            Convert.ToDouble(dgvGenerateOrder.Rows(i).Cells("Tprice").Value), _
+                            Convert.ToInt32(dgvGenerateOrder.Rows(i).Cells("ID").Value), _
+                            Convert.ToInt32(cmbOrderYear.Text), _
+                            cmbTypeOfOrder.Text)
+        Next
+        MessageBox.Show(intSaved & " Record(s) succesfully saved!")
+    End Sub
+
+    ''' <summary>
+    ''' Sum of the saved textbook totals of one order type and year (the textbook tab's year unless
+    ''' one is given). The balance transfer line (MaterialID 100000) is not spending.
+    ''' </summary>
+    Public Function GetAmountSpentOnTextBooks(ByVal strOrderType As String, Optional ByVal strYear As String = Nothing) As Double
+        Dim ds As DataSet
+        Dim strQuery As String
+        If strYear Is Nothing Then strYear = cmbOrderYear.Text
+        If IsNumeric(strYear) = False Then Return 0
+
+        strQuery = "Select Sum(TotalPrice) From tblOrders Where OrderType = ? And DataYear = ? And MaterialID <> 100000"
+        ds = libr.GetResult(strPath, strQuery, strOrderType, Convert.ToInt32(strYear))
+        If ds.Tables.Count = 0 OrElse ds.Tables(0).Rows.Count = 0 OrElse IsDBNull(ds.Tables(0).Rows(0)(0)) Then Return 0
+        Return Convert.ToDouble(ds.Tables(0).Rows(0)(0))
+    End Function
+
+    ''' <summary>
+    ''' Sum of the saved supplementary totals of one order type for the textbook tab's year.
+    ''' </summary>
+    Public Function GetAmountSpentOnSupplementary(ByVal strOrderType As String) As Double
+        Dim ds As DataSet
+        Dim strQuery As String
+        If IsNumeric(cmbOrderYear.Text) = False Then Return 0
+
+        strQuery = "Select Sum(TotalPrice) From tbl_Supplementary Where OrderType = ? And DataYear = ?"
+        ds = libr.GetResult(strPath, strQuery, strOrderType, Convert.ToInt32(cmbOrderYear.Text))
+        If ds.Tables.Count = 0 OrElse ds.Tables(0).Rows.Count = 0 OrElse IsDBNull(ds.Tables(0).Rows(0)(0)) Then Return 0
+        Return Convert.ToDouble(ds.Tables(0).Rows(0)(0))
+    End Function
+
+    ''' <summary>
+    ''' The catalogue's material types, for loadTypes.
+    ''' </summary>
+    Public Function GetBookType() As DataSet
+        Return libr.GetResult("CheckToolDataSet.mdb", "Select Distinct MType From LearnerMaterial Order By MType")
+    End Function
+
+    ''' <summary>
+    ''' Reloads dgvGenerateOrderSup from tbl_Supplementary for the chosen year and type, appends the
+    ''' four summary rows EncapsulateSupplementary fills, and computes the totals.
+    ''' </summary>
+    Public Sub LoadOrderingSupplementary()
+        Dim dsOrderSup As New DataSet
+        Dim dtOrderSup As New DataTable
+        Dim strQuery As String
+        Dim strLabel As String
+        Dim cols As String() = New String(6) {"MaterialID", "Material_Desc", "ISBN", "Publisher", "QTY", "UnitPrice", "TotalPrice"}
+        Dim myCols As Integer() = New Integer(6) {0, 1, 2, 3, 4, 5, 6}
+
+        strQuery = "Select MaterialID, Material_Desc, ISBN, Publisher, QTY, UnitPrice, TotalPrice From tbl_Supplementary Where DataYear = ? And OrderType = ? Order By Material_Desc"
+        dsOrderSup = libr.GetResult(strPath, strQuery, Convert.ToInt32(cmbOrderYearSup.Text), cmbOrderTypeSup.Text)
+
+        dtOrderSup = CreateDataTable("SupplementaryOrder", cols)
+        If dsOrderSup.Tables.Count > 0 Then
+            dtOrderSup = AddDataRows(dtOrderSup, dsOrderSup, myCols)
+        End If
+        For Each strLabel In New String() {"Grand Total", "Budget", "Amount Spent on Textbooks", "Balance"}
+            dtOrderSup.Rows.Add(Nothing, strLabel)
+        Next
+        dgvGenerateOrderSup.DataSource = dtOrderSup
+
+        EncapsulateSupplementary()
+        btnSaveOrderSup.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Clears the per-item state after an item is added or a transfer is saved. The year and type
+    ''' combos stay, because the next click reads them again.
+    ''' </summary>
+    Public Sub ResetControls()
+        txtISBN.Text = ""
+        txtISBNSup.Text = ""
+        dgvGenerateOrder.ClearSelection()
+        dgvGenerateOrderSup.ClearSelection()
+        dgvOrderStationer.ClearSelection()
+        btnDeleteOrder.Enabled = False
+        btnDeleteOrderSup.Enabled = False
+        btnDeleteStationery.Enabled = False
     End Sub
 
     'Ending of LTSM Code 
@@ -540,7 +721,7 @@ Partial Public Class LTSM
 
 
             Try
-                intRes = Updater(strPath, strInsert)
+                intRes = libr.Updater(strPath, strInsert)
             Catch ex As Exception
                 ' An insert that breaks the table's unique key is reported as an item already on
                 ' an order.

@@ -72,6 +72,20 @@ Partial Public Class LTSM
 
     End Function
 
+    ''' <summary>
+    ''' The supplementary twin of ValidationSTOrderOptions: only a type from the list counts, and the
+    ''' year must be a number, because the insert converts it.
+    ''' </summary>
+    Public Function CheckOrderTypeSUP() As Boolean
+
+        If cmbOrderTypeSup.Items.Contains(cmbOrderTypeSup.Text) And IsNumeric(cmbOrderYearSup.Text) Then
+            Return True
+        Else
+            Return False
+        End If
+
+    End Function
+
 #End Region
 
     Private Sub dgvStationer_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvStationer.CellContentClick

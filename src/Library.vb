@@ -300,6 +300,42 @@ Public Class Library
 
     End Function
 
+    ''' <summary>
+    ''' Like GetResult, but the values go in as parameters, in order, one for each positional ?.
+    ''' </summary>
+    Function GetResult(ByVal strFileName As String, ByVal strSQLst As String, ByVal ParamArray objValues() As Object) As DataSet
+
+        Dim strCon As String = "Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & strFileName & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+
+        connect = New OleDbConnection(strCon)
+
+        Dim cmd As New OleDbCommand
+
+        cmd.Connection = connect
+        cmd.CommandText = strSQLst
+        cmd.CommandType = CommandType.Text
+
+        For i As Integer = 0 To objValues.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, objValues(i))
+        Next
+
+        Dim ds As New DataSet
+        Dim da As New OleDbDataAdapter(cmd)
+
+        Try
+
+            da.Fill(ds)
+
+        Catch ex As Exception
+
+            MsgBox(ex.Message)
+
+        End Try
+
+        Return ds
+
+    End Function
+
     Function GetCheckTbl(ByVal strFileName As String, ByVal strSQLst As String) As String
 
         Dim strCon As String = "Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & strFileName & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
@@ -352,6 +388,43 @@ Public Class Library
         ' the user, and the method returns 0.
         connect.Open()
 
+
+        Dim result As Integer
+
+        Try
+
+            result = cmd.ExecuteNonQuery
+
+        Catch ex As Exception
+
+            MsgBox(ex.Message.ToString)
+        End Try
+        connect.Close()
+
+        Return result
+
+    End Function
+
+    ''' <summary>
+    ''' Like Updater, but the values go in as parameters, in order, one for each positional ?.
+    ''' </summary>
+    Function Updater(ByVal strFileName As String, ByVal strSQLst As String, ByVal ParamArray objValues() As Object) As Integer
+
+        Dim strCon As String = "Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & strFileName & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;"
+
+        connect = New OleDbConnection(strCon)
+
+        Dim cmd As New OleDbCommand
+
+        cmd.Connection = connect
+        cmd.CommandText = strSQLst
+        cmd.CommandType = CommandType.Text
+
+        For i As Integer = 0 To objValues.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, objValues(i))
+        Next
+
+        connect.Open()
 
         Dim result As Integer
 

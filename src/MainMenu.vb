@@ -233,7 +233,8 @@ Public Class MainMenu
     End Sub
 
     Private Sub btnFixTask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFixTask.Click
-
+        Dim Merge_Schools As New TransferData
+        Merge_Schools.ShowDialog()
     End Sub
     Sub FixPatches()
         Dim resultID As Integer

@@ -456,7 +456,7 @@ Public Class TransferData
     End Sub
 
     Sub LinkLearnerParents()
-
+        btnLinkPL_Click(btnLinkPL, EventArgs.Empty)
     End Sub
 
     Sub AddEducators()
