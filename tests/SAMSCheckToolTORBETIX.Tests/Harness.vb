@@ -1,0 +1,49 @@
+Imports System.IO
+
+' Drives the program as a user would: a fresh working folder holding the program's own databases and the
+' sample school databases (named by the registry values), and a timer that answers the dialogs the code opens.
+Public Module Harness
+    Public ReadOnly RepoRoot As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."))
+    Public ReadOnly Messages As New List(Of String)
+    ' Answers for the program's own dialogs (not message boxes), in the order they open.
+    Public ReadOnly Answers As New Queue(Of Action(Of Form))
+    Public WorkFolder As String
+    Private WithEvents tmrAnswer As Timer
+
+    ' A new working folder with the built databases and the sample schools; the registry names school1.mdb.
+    Public Sub NewWorkFolder()
+        WorkFolder = Path.Combine(Path.GetTempPath(), "samstest-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(WorkFolder)
+        Dim strBuilt As String = Path.Combine(RepoRoot, "src/bin/Debug/net48")
+        For Each strFile As String In Directory.GetFiles(strBuilt, "*.mdb").Concat(Directory.GetFiles(strBuilt, "*.db"))
+            File.Copy(strFile, Path.Combine(WorkFolder, Path.GetFileName(strFile)))
+        Next
+        Dim psi As New ProcessStartInfo("bash", """" & Path.Combine(RepoRoot, "stubs/school/make.sh") & """ """ & WorkFolder & """") With {.UseShellExecute = False}
+        Process.Start(psi).WaitForExit()
+        Directory.SetCurrentDirectory(WorkFolder)
+        Messages.Clear()
+        Answers.Clear()
+        If tmrAnswer Is Nothing Then
+            tmrAnswer = New Timer With {.Interval = 200}
+            tmrAnswer.Start()
+        End If
+    End Sub
+
+    ' The last message box text seen, or "".
+    Public Function LastMessage() As String
+        Return If(Messages.Count = 0, "", Messages(Messages.Count - 1))
+    End Function
+
+    Private Sub tmrAnswer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrAnswer.Tick
+        Dim frmTop As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+        If frmTop Is Nothing Then Exit Sub
+        If frmTop.GetType().Name = "MessageBoxForm" Then
+            Dim fiText = frmTop.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Messages.Add(CStr(fiText.GetValue(frmTop)))
+            Dim btnAnswer As Button = frmTop.Controls.OfType(Of Button)().OrderBy(Function(b) If(b.DialogResult = DialogResult.OK Or b.DialogResult = DialogResult.Yes, 0, 1)).First()
+            btnAnswer.PerformClick()
+        ElseIf Answers.Count > 0 Then
+            Answers.Dequeue()(frmTop)
+        End If
+    End Sub
+End Module
