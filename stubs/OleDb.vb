@@ -1,8 +1,8 @@
 ' Stand-in for System.Data.OleDb (Access .mdb files through the ACE provider), which Mono does not
 ' implement. "Data Source=<file>" names an SQLite database file (the .mdb name is kept) opened through
 ' Mono.Data.Sqlite; the Access SQL the program sends is rewritten where SQLite differs, by the general
-' rules in AccessSql below. Dates are stored as text 'yyyy-MM-dd' (or 'yyyy-MM-dd HH:mm:ss' when they
-' have a time), Yes/No as 1/0. Members the program calls only.
+' rules in AccessSql below. Dates are stored as text 'yyyy-MM-dd HH:mm:ss' (as Mono.Data.Sqlite binds
+' them), Yes/No as 1/0. Members the program calls only.
 
 Namespace Global.System.Data.OleDb
 
@@ -187,7 +187,10 @@ Namespace Global.System.Data.OleDb
                       cbrSqlite As New Mono.Data.Sqlite.SqliteCommandBuilder(daSqlite)
                     AddHandler daSqlite.RowUpdating, Sub(sender As Object, e As Common.RowUpdatingEventArgs)
                                                          For Each prm As Mono.Data.Sqlite.SqliteParameter In e.Command.Parameters
-                                                             prm.Value = AccessSql.DbValue(prm.Value)
+                                                             If TypeOf prm.Value Is Date OrElse TypeOf prm.Value Is Boolean Then
+                                                                 prm.Value = AccessSql.DbValue(prm.Value)
+                                                                 prm.DbType = If(TypeOf prm.Value Is String, DbType.String, DbType.Int32)
+                                                             End If
                                                          Next
                                                      End Sub
                     Return daSqlite.Update(dataTable)
@@ -344,8 +347,7 @@ Namespace Global.System.Data.OleDb
         Shared Function DbValue(ByVal objValue As Object) As Object
             If objValue Is Nothing Then Return DBNull.Value
             If TypeOf objValue Is Date Then
-                Dim datValue As Date = CDate(objValue)
-                Return datValue.ToString(If(datValue.TimeOfDay = TimeSpan.Zero, "yyyy-MM-dd", "yyyy-MM-dd HH:mm:ss"), Globalization.CultureInfo.InvariantCulture)
+                Return CDate(objValue).ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
             End If
             If TypeOf objValue Is Boolean Then Return If(CBool(objValue), 1, 0)
             Return objValue
