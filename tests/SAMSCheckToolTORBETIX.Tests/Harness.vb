@@ -23,10 +23,10 @@ Public Module Harness
         Directory.SetCurrentDirectory(WorkFolder)
         Messages.Clear()
         Answers.Clear()
-        If tmrAnswer Is Nothing Then
-            tmrAnswer = New Timer With {.Interval = 200}
-            tmrAnswer.Start()
-        End If
+        ' A timer ticks on the thread that made it, so each test makes its own.
+        If tmrAnswer IsNot Nothing Then tmrAnswer.Dispose()
+        tmrAnswer = New Timer With {.Interval = 200}
+        tmrAnswer.Start()
     End Sub
 
     ' The last message box text seen, or "".
