@@ -82,7 +82,7 @@ Public Class CatalogVerify
         materialID = dgvTextBookList.Rows(curRow).Cells("RefNo").Value
         cmbBookType.Text = dgvTextBookList.Rows(curRow).Cells("MType").Value.ToString
         txtBookDesc.Text = dgvTextBookList.Rows(curRow).Cells("MDesc").Value.ToString
-        cmbSubject.Text = dgvTextBookList.Rows(curRow).Cells("Name").Value.ToString
+        cmbSubject.Text = dgvTextBookList.Rows(curRow).Cells("Subjects").Value.ToString
         txtISBN.Text = dgvTextBookList.Rows(curRow).Cells("ISBN").Value.ToString
         txtAuthor.Text = dgvTextBookList.Rows(curRow).Cells("Author").Value.ToString
         cmbPubs.Text = dgvTextBookList.Rows(curRow).Cells("Publisher").Value.ToString
@@ -100,7 +100,7 @@ Public Class CatalogVerify
         materialID = dgvTextBookList.Rows(curRow).Cells("RefNo").Value
         cmbBookType.Text = dgvTextBookList.Rows(curRow).Cells("MType").Value.ToString
         txtBookDesc.Text = dgvTextBookList.Rows(curRow).Cells("MDesc").Value.ToString
-        cmbSubject.Text = dgvTextBookList.Rows(curRow).Cells("Name").Value.ToString
+        cmbSubject.Text = dgvTextBookList.Rows(curRow).Cells("Subjects").Value.ToString
         txtISBN.Text = dgvTextBookList.Rows(curRow).Cells("ISBN").Value.ToString
         txtAuthor.Text = dgvTextBookList.Rows(curRow).Cells("Author").Value.ToString
         cmbPubs.Text = dgvTextBookList.Rows(curRow).Cells("Publisher").Value.ToString

@@ -863,7 +863,7 @@ ErrHandler:
             Dim StrAPO As String
             Dim iFailed As Integer = 0
             Dim iPassed As Integer = 0
-            For k = 1 To iRecCount - 1
+            For k = 0 To iRecCount - 1
                 StrAPO = dsDT.Tables("DQCriteria").Rows(k).Item("District").ToString
                 If strArea.IndexOf(StrAPO) = -1 Then
                     Dim dbRows() As DataRow = dsDT.Tables(0).Select("District = '" & StrAPO & "'")

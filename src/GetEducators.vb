@@ -97,7 +97,7 @@ Public Class GetEducators
                         strPosition = dsArch.Tables(0).Rows(x).Item("Actual").ToString
                         ' Values fill dt1's columns by position, not by name. The argument order
                         ' decides which header each value appears under.
-                        dt1.Rows.Add(strRegion, strDistrict, strCircuit, strSchool, strEMIS, strPayPoint, strComponent, strTelNumber, strName, strSurname, strInitials, strIDNumber, strpersal, strGender, strPosition)
+                        dt1.Rows.Add(strDistrict, strRegion, strCircuit, strEMIS, strSchool, strComponent, strPayPoint, strTelNumber, strSurname, strInitials, strName, strGender, strIDNumber, strpersal, strPosition)
 
                     Next
                 End If
@@ -312,5 +312,36 @@ Public Class GetEducators
 
     Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
         ExportToExcel()
+    End Sub
+
+    Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
+        Me.Close()
+    End Sub
+
+    Private Sub chbViewMax_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbViewMax.CheckedChanged
+        Call PanelPosition()
+    End Sub
+    Public Sub PanelPosition()
+        Dim ScreenWidth As Integer
+        Dim ScreenHeight As Integer
+        If chbViewMax.Checked = True Then
+            Me.WindowState = FormWindowState.Maximized
+            ScreenWidth = Me.Size.Width
+            ScreenHeight = Me.Size.Height
+            GroupBox1.Size = New Size(ScreenWidth - 40, ScreenHeight - 180)
+            dgvEducators.Size = New Size(ScreenWidth - 410, ScreenHeight - 210)
+            Lstdatabase.Height = ScreenHeight - 210
+            ProgressBar1.Location = New Point(12, ScreenHeight - 80)
+            btnExport.Location = New Point(ScreenWidth - 290, ScreenHeight - 80)
+            btnBack.Location = New Point(ScreenWidth - 130, ScreenHeight - 80)
+        Else
+            Me.WindowState = FormWindowState.Normal
+            GroupBox1.Size = New Size(1079, 358)
+            dgvEducators.Size = New Size(710, 329)
+            Lstdatabase.Size = New Size(347, 329)
+            ProgressBar1.Location = New Point(12, 458)
+            btnExport.Location = New Point(837, 458)
+            btnBack.Location = New Point(990, 458)
+        End If
     End Sub
 End Class

@@ -604,6 +604,99 @@ Partial Public Class LTSM
         btnDeleteStationery.Enabled = False
     End Sub
 
+    ''' <summary>
+    ''' Reloads dgvGenerateOrder from tblOrders for the chosen year and type, with the four summary
+    ''' rows Encapsulate fills, as LoadOrderingSupplementary does for the supplementary grid.
+    ''' </summary>
+    Public Sub LoadOrderingTextBooks()
+        Dim dsOrder As New DataSet
+        Dim dtOrder As New DataTable
+        Dim strQuery As String
+        Dim strLabel As String
+        Dim cols As String() = New String(9) {"MaterialID", "MType", "TextBookDesc", "ISBN", "Subject", "LearnerNo", "Available", "QTY", "UnitPrice", "TPrice"}
+        Dim myCols As Integer() = New Integer(9) {0, 1, 2, 3, 4, 5, 6, 7, 8, 9}
+
+        strQuery = "Select MaterialID, MType, TextBookDesc, ISBN, Subject, LearnerNo, BooksAvail, QTY, UnitPrice, TotalPrice From tblOrders Where DataYear = ? And OrderType = ? Order By TextBookDesc"
+        dsOrder = libr.GetResult(strPath, strQuery, Convert.ToInt32(cmbOrderYear.Text), cmbTypeOfOrder.Text)
+
+        dtOrder = CreateDataTable("TextBookOrder", cols)
+        If dsOrder.Tables.Count > 0 Then
+            dtOrder = AddDataRows(dtOrder, dsOrder, myCols)
+        End If
+        For Each strLabel In New String() {"Grand Total", "Budget", "Amount Spent on Supplementary", "Balance"}
+            dtOrder.Rows.Add(Nothing, Nothing, strLabel)
+        Next
+        dgvGenerateOrder.DataSource = dtOrder
+
+        Encapsulate()
+        btnValidateOrder.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Fills dgvTextBookList from the catalogue by material type, grade ("All" for every grade) and ISBN.
+    ''' </summary>
+    Public Sub LoadTextBookList()
+        Dim dsBooks As DataSet
+        Dim strQuery As String
+        strQuery = "SELECT LearnerMaterial.MaterialID, LearnerMaterial.MType, LearnerMaterial.MaterialDesc, LearnerMaterial.ISBN, tbl_Subjects.Name, LearnerMaterial.Author, LearnerMaterial.Publisher, LearnerMaterial.UnitPrice, LearnerMaterial.Grade" & _
+                " FROM tbl_Subjects INNER JOIN LearnerMaterial ON tbl_Subjects.Code = LearnerMaterial.SubjectCode Where LearnerMaterial.MType = ? And (? = 'All' Or LearnerMaterial.Grade = ?) And LearnerMaterial.ISBN Like ? Order By MaterialDesc"
+        dsBooks = libr.GetResult("CheckToolDataSet.mdb", strQuery, cmbOrderType.Text, cmbOrderGrade.Text, Val(cmbOrderGrade.Text), "%" & txtISBN.Text & "%")
+        dgvTextBookList.DataSource = dsBooks.Tables(0)
+        dgvTextBookList.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Fills dgvSupplementaryList from the supplementary catalogue, by ISBN.
+    ''' </summary>
+    Public Sub LoadSupplementaryList()
+        Dim dsSup As DataSet
+        dsSup = libr.GetResult("CheckToolDataSet.mdb", "Select MaterialID, Material_Desc, ISBN, Publisher, Phase, RType, Language, UnitPrice From SupplementaryMaterial Where ISBN Like ? Order By Material_Desc", "%" & txtISBNSup.Text & "%")
+        dgvSupplementaryList.DataSource = dsSup.Tables(0)
+    End Sub
+
+    ''' <summary>
+    ''' Reloads dgvOrderStationer from tbl_OrderStationery for the chosen year and type.
+    ''' </summary>
+    Public Sub LoadOrderingStationery()
+        dsStationeryOrder = libr.GetResult(strPath, "Select StationeryID, Description, LearnerNo, QTY, UnitPrice, TotalPrice From tbl_OrderStationery Where DataYear = ? And OrderType = ? Order By Description", Convert.ToInt32(cmbStatYear.Text), cmbOrderTypeSt.Text)
+        dgvOrderStationer.DataSource = dsStationeryOrder.Tables(0)
+    End Sub
+
+    ''' <summary>
+    ''' The school's current learners in a grade; 0 when the item has no grade.
+    ''' </summary>
+    Public Function GetLearnerNo(ByVal objGrade As Object) As Integer
+        Dim ds As DataSet
+        If IsDBNull(objGrade) Then Return 0
+        ds = libr.GetResult(strSourceDB, "Select Count(LearnerID) From Learner_Info Where Status = 'C' And Grade = ?", objGrade)
+        Return Convert.ToInt32(ds.Tables(0).Rows(0)(0))
+    End Function
+
+    ''' <summary>
+    ''' Shows an order table in PrintReport with the budget figures and the school's details on every row.
+    ''' </summary>
+    Public Sub PrintOrder(ByVal ds As DataSet, ByVal strTable As String, ByVal strReport As String, ByVal dbAlloc As Double, ByVal dbTotal As Double, ByVal dbBalance As Double)
+        Dim i As Integer
+        If ds.Tables(0).Rows.Count = 0 Then
+            MessageBox.Show("No data Found!")
+            Exit Sub
+        End If
+        For i = 0 To ds.Tables(0).Rows.Count - 1
+            ds.Tables(0).Rows(i).Item("BudgetAlloc") = dbAlloc
+            ds.Tables(0).Rows(i).Item("GrandTotal") = dbTotal
+            ds.Tables(0).Rows(i).Item("Balance") = dbBalance
+            ds.Tables(0).Rows(i).Item("SchoolName") = MyVar.strSchoolName
+            ds.Tables(0).Rows(i).Item("District") = MyVar.strDistrict
+            ds.Tables(0).Rows(i).Item("AreaOffice") = MyVar.strAPO
+            ds.Tables(0).Rows(i).Item("ReportName") = strReport
+        Next
+        ds.Tables(0).TableName = strTable
+        MyVar.dtPrintReport = ds.Tables(strTable)
+        MyVar.strReportPath = "C:\Program Files\SAMSCheckToolTORBETIX\Reports\" & strReport & ".rpt"
+        Dim PR As New PrintReport
+        PR.ShowDialog()
+    End Sub
+
     'Ending of LTSM Code 
 
 #Region "Button Commands"
@@ -654,8 +747,9 @@ Partial Public Class LTSM
     Private Sub cmbYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbYear.SelectedIndexChanged
     End Sub
 
-    Private Sub dgvGenerateOrderSup_CellClick_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
-
+    Private Sub dgvGenerateOrderSup_CellClick_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvGenerateOrderSup.CellClick
+        ' Only order lines can be deleted, not the four summary rows.
+        btnDeleteOrderSup.Enabled = (e.RowIndex >= 0 And e.RowIndex < dgvGenerateOrderSup.Rows.Count - 4)
     End Sub
 
     Private Sub btnTransferSup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTransferSup.Click
@@ -663,10 +757,10 @@ Partial Public Class LTSM
     End Sub
 
     Private Sub btnExportOrderSup_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExportOrderSup.Click
-
+        ExportToExcel(dgvGenerateOrderSup)
     End Sub
 
-    Private Sub btnVerify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnVerify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVerify.Click
         Dim cCatalog As New CatalogVerify
         cCatalog.ShowDialog()
     End Sub
@@ -751,6 +845,330 @@ Partial Public Class LTSM
         Else
             MessageBox.Show("Select Correct Order Type!")
         End If
+    End Sub
+
+    Private Sub LTSM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim dsFinancial As DataSet
+        Dim intYear, intRows As Integer
+
+        strSourceDB = GetSetting("MivatiaEmis", "Startup", "database", "")
+        lblSchoolInfo.Text = strSchoolName
+        CheckFileExistance()
+        ModifyTable()
+
+        ' The school's budgets; the latest financial year's row sets the budget values the orders use.
+        dsFinancial = libr.GetResult("CheckToolDataSet.mdb", "Select FYear, DateOpened, CurrentBudget, StationeryBudget, GradeRTextBook, GradeRStationery, SpecialSupp From FinancialPeriod Where EmisNo = ? Order By FYear", strEmisCode)
+        dgvFinancialYear.DataSource = dsFinancial.Tables(0)
+        intRows = dsFinancial.Tables(0).Rows.Count
+        If intRows > 0 Then
+            dbBudget = Convert.ToDouble(dsFinancial.Tables(0).Rows(intRows - 1)("CurrentBudget"))
+            dbBudgetStationery = Convert.ToDouble(dsFinancial.Tables(0).Rows(intRows - 1)("StationeryBudget"))
+            dbGradeRBudget = Convert.ToDouble(dsFinancial.Tables(0).Rows(intRows - 1)("GradeRTextBook"))
+            dbGradeRStationery = Convert.ToDouble(dsFinancial.Tables(0).Rows(intRows - 1)("GradeRStationery"))
+            dbSpecialBudget = Convert.ToDouble(dsFinancial.Tables(0).Rows(intRows - 1)("SpecialSupp"))
+        End If
+
+        For intYear = Date.Now.Year To Date.Now.Year + 1
+            cmbOrderYear.Items.Add(intYear.ToString)
+            cmbOrderYearSup.Items.Add(intYear.ToString)
+            cmbStatYear.Items.Add(intYear.ToString)
+        Next
+        loadTypes()
+    End Sub
+
+    Private Sub btnMainMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMainMenu.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ctLTSM_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctLTSM.SelectedIndexChanged
+        Dim dsInventory As DataSet
+        If ctLTSM.SelectedTab Is Stats Then
+            dsInventory = libr.GetResult(strSourceDB, "Select ItemID, Item, ISBN, MIQTY, Books, Avail, Loan, Returns, WriteOff, Learners, Price From LSMQuantities Order By Item")
+            dgvInventory.DataSource = dsInventory.Tables(0)
+            ' The inventory is sent to the web service once per opening of the form.
+            If intINventoryCheck = False Then
+                UploadTBInventory(dsInventory, strEmisCode)
+                intINventoryCheck = True
+            End If
+        End If
+    End Sub
+
+    Private Sub cmbOrderYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbOrderYear.SelectedIndexChanged
+        If cmbTypeOfOrder.SelectedIndex >= 0 Then
+            LoadOrderingTextBooks()
+        End If
+    End Sub
+
+    Private Sub cmbTypeOfOrder_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTypeOfOrder.SelectedIndexChanged
+        cmbOrderType.Enabled = True
+        BtnTransferBalance.Enabled = (cmbTypeOfOrder.Text = "Other Grades" Or cmbTypeOfOrder.Text = "Grade R")
+        If IsNumeric(cmbOrderYear.Text) Then
+            LoadOrderingTextBooks()
+        End If
+    End Sub
+
+    Private Sub cmbOrderType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbOrderType.SelectedIndexChanged
+        cmbOrderGrade.Enabled = True
+        If cmbOrderGrade.SelectedIndex >= 0 Then
+            LoadTextBookList()
+        End If
+    End Sub
+
+    Private Sub cmbOrderGrade_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbOrderGrade.SelectedIndexChanged
+        LoadTextBookList()
+    End Sub
+
+    Private Sub btnGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGo.Click
+        LoadTextBookList()
+    End Sub
+
+    Private Sub dgvTextBookList_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvTextBookList.CellClick
+        Dim drBook As DataRowView
+        Dim dsAvail As DataSet
+        Dim strInsert As String
+        Dim intRes As Integer
+        If e.RowIndex < 0 Then Exit Sub
+
+        If IsNumeric(cmbOrderYear.Text) And cmbTypeOfOrder.SelectedIndex >= 0 Then
+            ' The book is added with quantity 0; Save Order saves the quantities typed in the order grid.
+            drBook = dgvTextBookList.Rows(e.RowIndex).DataBoundItem
+            dsAvail = libr.GetResult(strSourceDB, "Select Sum(Avail) From LSMQuantities Where ISBN = ?", drBook("ISBN"))
+            strInsert = "Insert Into tblOrders (MaterialID, OrderType, EmisNo, ISBN, TextBookDesc, Subject, MType, Author, Publisher, LearnerNo, BooksAvail, QTY, UnitPrice, TotalPrice, OrderDate, DataYear) Values(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, 0, ?, 0, ?, ?)"
+            intRes = libr.Updater(strPath, strInsert, drBook("MaterialID"), cmbTypeOfOrder.Text, strEmisCode, drBook("ISBN"), drBook("MaterialDesc"), drBook("Name"), drBook("MType"), drBook("Author"), drBook("Publisher"), _
+                                  GetLearnerNo(drBook("Grade")), If(IsDBNull(dsAvail.Tables(0).Rows(0)(0)), 0, dsAvail.Tables(0).Rows(0)(0)), drBook("UnitPrice"), Date.Now.ToShortDateString, Convert.ToInt32(cmbOrderYear.Text))
+            If intRes > 0 Then
+                LoadOrderingTextBooks()
+            Else
+                MessageBox.Show("Item not inserted!")
+            End If
+            ResetControls()
+        Else
+            MessageBox.Show("Select Year and Order Type!")
+        End If
+    End Sub
+
+    Private Sub dgvGenerateOrder_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvGenerateOrder.CellClick
+        ' Only order lines can be deleted, not the four summary rows.
+        btnDeleteOrder.Enabled = (e.RowIndex >= 0 And e.RowIndex < dgvGenerateOrder.Rows.Count - 4)
+    End Sub
+
+    Private Sub btnValidateOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnValidateOrder.Click
+        If IsNumeric(cmbOrderYear.Text) And cmbTypeOfOrder.SelectedIndex >= 0 Then
+            ' As in BtnTransferBalance_Click: Curriculum extension has no budget to check.
+            Encapsulate()
+            If cmbTypeOfOrder.Text = "Curriculum extension" OrElse CheckOverExpenditure() Then
+                CheckFileExistance()
+                UpdateOrders(strPath)
+                btnUploadOrder.Enabled = True
+                btnPrintOrders.Enabled = True
+                btnExportOrder.Enabled = True
+            End If
+        Else
+            MessageBox.Show("Select Year and Order Type!")
+        End If
+    End Sub
+
+    Private Sub btnDeleteOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteOrder.Click
+        Dim intRowInd As Integer = dgvGenerateOrder.CurrentCell.RowIndex
+        libr.Updater(strPath, "Delete From tblOrders Where MaterialID = ? And DataYear = ? And OrderType = ?", Convert.ToInt32(dgvGenerateOrder.Rows(intRowInd).Cells("ID").Value), Convert.ToInt32(cmbOrderYear.Text), cmbTypeOfOrder.Text)
+        LoadOrderingTextBooks()
+        ResetControls()
+    End Sub
+
+    Private Sub btnExportOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExportOrder.Click
+        ExportToExcel(dgvGenerateOrder)
+    End Sub
+
+    Private Sub btnPrintOrders_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintOrders.Click
+        Dim ds As DataSet
+        Dim dbAlloc As Double
+        If cmbTypeOfOrder.Text = "Grade R" Then
+            dbAlloc = dbGradeRBudget
+        ElseIf cmbTypeOfOrder.Text = "Other Grades" Then
+            dbAlloc = dbBudget
+        End If
+        ds = libr.GetResult(strPath, "Select EmisNo, ISBN, TextBookDesc, Subject, MType, Author, PubYear, Publisher, QTY, UnitPrice, TotalPrice, DataYear, 0.0 As BudgetAlloc, 0.0 As GrandTotal, 0.0 As Balance, '' As SchoolName, '' As District, '' As AreaOffice, '' As ReportName, ? As AmountSpent, UploadDate, UploadVersion From tblOrders Where DataYear = ? And OrderType = ? Order By TextBookDesc", _
+                            dbAmountSpentSup, Convert.ToInt32(cmbOrderYear.Text), cmbTypeOfOrder.Text)
+        PrintOrder(ds, "dtSchoolOrder", "SchoolOrder", dbAlloc, dbAmountSpentTB, balanceTextBooks)
+    End Sub
+
+    Private Sub btnUploadOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUploadOrder.Click
+        Dim ds As DataSet
+        ' The service keeps one order per school: its rows are deleted, then all of tblOrders is sent.
+        ds = libr.GetResult(strPath, "Select OrderID, EmisNo, OrderType, ISBN, TextBookDesc, Subject, MType, Author, Publisher, LearnerNo, BooksAvail, QTY, UnitPrice, TotalPrice, OrderDate, DataYear From tblOrders")
+        DeleteOrder(strEmisCode)
+        UploadOrder(ds, strEmisCode)
+    End Sub
+
+    Private Sub cmbOrderYearSup_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbOrderYearSup.SelectedIndexChanged
+        If CheckOrderTypeSUP() Then
+            LoadOrderingSupplementary()
+        End If
+    End Sub
+
+    Private Sub cmbOrderTypeSup_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbOrderTypeSup.SelectedIndexChanged
+        LoadSupplementaryList()
+        dgvSupplementaryList.Enabled = True
+        If CheckOrderTypeSUP() Then
+            LoadOrderingSupplementary()
+        End If
+    End Sub
+
+    Private Sub btnGoSup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGoSup.Click
+        LoadSupplementaryList()
+    End Sub
+
+    Private Sub dgvSupplementaryList_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSupplementaryList.CellContentClick
+        ' dgvSupplementaryList_CellClick adds the item.
+    End Sub
+
+    Private Sub btnSaveOrderSup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveOrderSup.Click
+        Dim i, intRowCount, intSaved As Integer
+        Dim dbBalance As Double
+        EncapsulateSupplementary()
+        intRowCount = dgvGenerateOrderSup.Rows.Count
+        dbBalance = Val(dgvGenerateOrderSup.Rows(intRowCount - 1).Cells("SupTotal").Value.ToString)
+        If dbBalance < 0 Then
+            MessageBox.Show("The order exceeds the budget by R" & (-dbBalance).ToString("0.00") & "!")
+            Exit Sub
+        End If
+        For i = 0 To intRowCount - 5
+            intSaved += libr.Updater(strPath, "Update tbl_Supplementary Set QTY = ?, TotalPrice = ? Where MaterialID = ? And DataYear = ? And OrderType = ?", _
+                            Convert.ToInt32(dgvGenerateOrderSup.Rows(i).Cells("SupQTY").Value), _
+                            Convert.ToDouble(dgvGenerateOrderSup.Rows(i).Cells("SupTotal").Value), _
+                            Convert.ToInt32(dgvGenerateOrderSup.Rows(i).Cells("SupRefNo").Value), _
+                            Convert.ToInt32(cmbOrderYearSup.Text), cmbOrderTypeSup.Text)
+        Next
+        MessageBox.Show(intSaved & " Record(s) succesfully saved!")
+        btnExportOrderSup.Enabled = True
+    End Sub
+
+    Private Sub btnDeleteOrderSup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteOrderSup.Click
+        Dim intRowInd As Integer = dgvGenerateOrderSup.CurrentCell.RowIndex
+        libr.Updater(strPath, "Delete From tbl_Supplementary Where MaterialID = ? And DataYear = ? And OrderType = ?", Convert.ToInt32(dgvGenerateOrderSup.Rows(intRowInd).Cells("SupRefNo").Value), Convert.ToInt32(cmbOrderYearSup.Text), cmbOrderTypeSup.Text)
+        LoadOrderingSupplementary()
+        ResetControls()
+    End Sub
+
+    Private Sub btnPrintOrderSup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintOrderSup.Click
+        Dim ds As DataSet
+        Dim intRowCount As Integer = dgvGenerateOrderSup.Rows.Count
+        ds = libr.GetResult(strPath, "Select EmisNo, ISBN, Material_Desc, Publisher, QTY, UnitPrice, TotalPrice, DataYear, 0.0 As BudgetAlloc, 0.0 As GrandTotal, 0.0 As Balance, '' As SchoolName, '' As District, '' As AreaOffice, '' As ReportName, ? As AmountSpent, UploadDate, UploadVersion From tbl_Supplementary Where DataYear = ? And OrderType = ? Order By Material_Desc", _
+                            dbAmountSpentTB, Convert.ToInt32(cmbOrderYearSup.Text), cmbOrderTypeSup.Text)
+        ' The budget figures are the summary rows EncapsulateSupplementary filled.
+        PrintOrder(ds, "dtSchoolSupplementaryOrder", "SchoolSupplementaryOrder", Val(dgvGenerateOrderSup.Rows(intRowCount - 3).Cells("SupTotal").Value.ToString), _
+                   Val(dgvGenerateOrderSup.Rows(intRowCount - 4).Cells("SupTotal").Value.ToString), Val(dgvGenerateOrderSup.Rows(intRowCount - 1).Cells("SupTotal").Value.ToString))
+    End Sub
+
+    Private Sub btnUploadOrderSup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUploadOrderSup.Click
+        Dim ds As DataSet
+        ds = libr.GetResult(strPath, "Select SupplementaryID, EmisNo, OrderType, MaterialID, ISBN, Material_Desc, Publisher, QTY, UnitPrice, TotalPrice, OrderDate, DataYear From tbl_Supplementary")
+        DeleteOrderSupplent(strEmisCode)
+        UploadOrderSupplement(ds, strEmisCode)
+    End Sub
+
+    Private Sub cmbStatYear_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbStatYear.SelectedIndexChanged
+        If ValidationSTOrderOptions() Then
+            LoadOrderingStationery()
+        End If
+    End Sub
+
+    Private Sub cmbOrderTypeSt_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbOrderTypeSt.SelectedIndexChanged
+        If ValidationSTOrderOptions() Then
+            dgvStationer.Enabled = True
+            dgvOrderStationer.Enabled = True
+            If IsNumeric(cmbStatYear.Text) Then
+                LoadOrderingStationery()
+            End If
+        End If
+    End Sub
+
+    Private Sub cmbStationeryType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbStationeryType.SelectedIndexChanged
+        ' The first item lists every stationery type.
+        dsStationery = libr.GetResult("CheckToolDataSet.mdb", "Select StationeryID, Description, UnitPrice, Grade From StationeryMaterial Where (? = 0 Or StationeryType = ?) Order By Description", cmbStationeryType.SelectedIndex, cmbStationeryType.Text)
+        dgvStationer.DataSource = dsStationery.Tables(0)
+    End Sub
+
+    Private Sub dgvStationer_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvStationer.CellClick
+        Dim drItem As DataRowView
+        Dim intRes As Integer
+        If e.RowIndex < 0 Then Exit Sub
+
+        If ValidationSTOrderOptions() And IsNumeric(cmbStatYear.Text) Then
+            drItem = dgvStationer.Rows(e.RowIndex).DataBoundItem
+            intRes = libr.Updater(strPath, "Insert Into tbl_OrderStationery (StationeryID, EmisNo, Description, LearnerNo, QTY, UnitPrice, TotalPrice, OrderDate, DataYear, OrderType) Values(?, ?, ?, ?, 0, ?, 0, ?, ?, ?)", _
+                                  drItem("StationeryID"), strEmisCode, drItem("Description"), GetLearnerNo(drItem("Grade")), drItem("UnitPrice"), Date.Now, Convert.ToInt32(cmbStatYear.Text), cmbOrderTypeSt.Text)
+            If intRes > 0 Then
+                LoadOrderingStationery()
+            Else
+                MessageBox.Show("Item not inserted!")
+            End If
+            ResetControls()
+        Else
+            MessageBox.Show("Select Year and Order Type!")
+        End If
+    End Sub
+
+    Private Sub dgvOrderStationer_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvOrderStationer.CellClick
+        btnDeleteStationery.Enabled = (e.RowIndex >= 0)
+    End Sub
+
+    Private Sub btnSavStationeryOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavStationeryOrder.Click
+        Dim i, intSaved As Integer
+        Dim dbTotal, dbStBudget As Double
+        If cmbOrderTypeSt.Text = "Grade R" Then
+            dbStBudget = dbGradeRStationery
+        Else
+            dbStBudget = dbBudgetStationery
+        End If
+        For i = 0 To dgvOrderStationer.Rows.Count - 1
+            dgvOrderStationer.Rows(i).Cells("BTotal").Value = Convert.ToDouble(dgvOrderStationer.Rows(i).Cells("BQTY").Value) * Convert.ToDouble(dgvOrderStationer.Rows(i).Cells("PriceUnit").Value)
+            dbTotal = dbTotal + Convert.ToDouble(dgvOrderStationer.Rows(i).Cells("BTotal").Value)
+        Next
+        If Math.Round(dbTotal, 2) > dbStBudget Then
+            MessageBox.Show("The order exceeds the stationery budget by R" & (dbTotal - dbStBudget).ToString("0.00") & "!")
+            Exit Sub
+        End If
+        For i = 0 To dgvOrderStationer.Rows.Count - 1
+            intSaved += libr.Updater(strPath, "Update tbl_OrderStationery Set QTY = ?, TotalPrice = ? Where StationeryID = ? And DataYear = ? And OrderType = ?", _
+                            Convert.ToInt32(dgvOrderStationer.Rows(i).Cells("BQTY").Value), _
+                            Convert.ToDouble(dgvOrderStationer.Rows(i).Cells("BTotal").Value), _
+                            Convert.ToInt32(dgvOrderStationer.Rows(i).Cells("STOrderID").Value), _
+                            Convert.ToInt32(cmbStatYear.Text), cmbOrderTypeSt.Text)
+        Next
+        MessageBox.Show(intSaved & " Record(s) succesfully saved!")
+    End Sub
+
+    Private Sub btnDeleteStationery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteStationery.Click
+        Dim intRowInd As Integer = dgvOrderStationer.CurrentCell.RowIndex
+        libr.Updater(strPath, "Delete From tbl_OrderStationery Where StationeryID = ? And DataYear = ? And OrderType = ?", Convert.ToInt32(dgvOrderStationer.Rows(intRowInd).Cells("STOrderID").Value), Convert.ToInt32(cmbStatYear.Text), cmbOrderTypeSt.Text)
+        LoadOrderingStationery()
+        ResetControls()
+    End Sub
+
+    Private Sub btnExportStationery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExportStationery.Click
+        ExportToExcel(dgvOrderStationer)
+    End Sub
+
+    Private Sub btnPrintStationeryOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintStationeryOrder.Click
+        Dim ds As DataSet
+        Dim dbTotal, dbStBudget As Double
+        If cmbOrderTypeSt.Text = "Grade R" Then
+            dbStBudget = dbGradeRStationery
+        Else
+            dbStBudget = dbBudgetStationery
+        End If
+        ds = libr.GetResult(strPath, "Select EmisNo, Description, QTY, UnitPrice, TotalPrice, DataYear, 0.0 As BudgetAlloc, 0.0 As GrandTotal, 0.0 As Balance, '' As SchoolName, '' As District, '' As AreaOffice, '' As ReportName, UploadDate, UploadVersion From tbl_OrderStationery Where DataYear = ? And OrderType = ? Order By Description", _
+                            Convert.ToInt32(cmbStatYear.Text), cmbOrderTypeSt.Text)
+        If ds.Tables(0).Rows.Count > 0 Then dbTotal = Convert.ToDouble(ds.Tables(0).Compute("Sum(TotalPrice)", ""))
+        PrintOrder(ds, "dtSchoolStationeryOrder", "SchoolStationeryOrder", dbStBudget, dbTotal, dbStBudget - dbTotal)
+    End Sub
+
+    Private Sub btnUploadStationeryOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUploadStationeryOrder.Click
+        Dim ds As DataSet
+        ds = libr.GetResult(strPath, "Select OrderStationeryID, EmisNo, OrderType, StationeryID, Description, LearnerNo, QTY, UnitPrice, TotalPrice, OrderDate, DataYear From tbl_OrderStationery")
+        DeleteStationeryOrder(strEmisCode)
+        UploadStationeryOrder(ds, strEmisCode)
     End Sub
 
 #End Region

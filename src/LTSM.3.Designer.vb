@@ -66,4 +66,5 @@ Partial Class LTSM
     Friend WithEvents STationerDB As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents GradeRTB As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents GradeRST As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents btnVerify As System.Windows.Forms.Button
 End Class

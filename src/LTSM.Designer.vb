@@ -10,6 +10,7 @@ Partial Class LTSM
         Me.ctLTSM = New System.Windows.Forms.TabControl()
         Me.tpSystemSetup = New System.Windows.Forms.TabPage()
         Me.GroupBox8 = New System.Windows.Forms.GroupBox()
+        Me.btnVerify = New System.Windows.Forms.Button()
         Me.cmbYear = New System.Windows.Forms.ComboBox()
         Me.dgvFinancialYear = New System.Windows.Forms.DataGridView()
         Me.Column49 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -188,6 +189,7 @@ Partial Class LTSM
         Me.GroupBox8.Controls.Add(Me.txtCatalogPath)
         Me.GroupBox8.Controls.Add(Me.Label6)
         Me.GroupBox8.Controls.Add(Me.pgUploads)
+        Me.GroupBox8.Controls.Add(Me.btnVerify)
         Me.GroupBox8.Location = New System.Drawing.Point(13, 14)
         Me.GroupBox8.Name = "GroupBox8"
         Me.GroupBox8.Size = New System.Drawing.Size(1266, 638)
@@ -298,6 +300,15 @@ Partial Class LTSM
         Me.pgUploads.Name = "pgUploads"
         Me.pgUploads.Size = New System.Drawing.Size(1161, 25)
         Me.pgUploads.TabIndex = 10
+        '
+        'btnVerify
+        '
+        Me.btnVerify.Location = New System.Drawing.Point(1185, 73)
+        Me.btnVerify.Name = "btnVerify"
+        Me.btnVerify.Size = New System.Drawing.Size(75, 23)
+        Me.btnVerify.TabIndex = 11
+        Me.btnVerify.Text = "Verify"
+        Me.btnVerify.UseVisualStyleBackColor = True
         '
         'Stats
         '

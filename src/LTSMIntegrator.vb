@@ -10,6 +10,7 @@ Public Class LTSMIntegrator
     Dim dsPublisher As New DataSet
     Dim dsBudget As New DataSet
     Private Sub LTSMIntegrator_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        libr.LoadValues()
         LoadOrders()
         loadYears()
         LoadBookSellers()

@@ -13,7 +13,7 @@ fi
 dotnet build stubs/ALTS/Service -v q -nologo >/dev/null && dotnet build stubs/ALTS/Host -v q -nologo >/dev/null && rm -rf /tmp/alts-ci && bash stubs/ALTS/start.sh /tmp/alts-ci
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 cd tests/SAMSCheckToolTORBETIX.Tests/bin/Debug/net48
-mono "$runner" SAMSCheckToolTORBETIX.Tests.dll -parallel none -noshadow 2>&1 | tee /tmp/xunit.log
+mono "$runner" SAMSCheckToolTORBETIX.Tests.dll -parallel none -noshadow -appdomains required 2>&1 | tee /tmp/xunit.log
 cd "$top"
 bash stubs/ALTS/stop.sh /tmp/alts-ci
 [ -n "${xvfb:-}" ] && kill "$xvfb"

@@ -33,16 +33,6 @@ INSERT INTO tbl_BookSellers VALUES
   (2, 'Bojanala Educational Suppliers', '45 Fatima Bhayat Street, Rustenburg', 'T. Mahlangu', '014 597 2250', 'Bojanala'),
   (3, 'Mahikeng School Books', '8 Shippard Street, Mahikeng', 'O. Motsepe', '018 381 3300', 'Ngaka Modiri Molema');
 
--- Provincial orders: the schools' LTSM orders consolidated (what sp_UpdateImportOrders stores).
-CREATE TABLE tbl_Orders (OrderID INTEGER, EmisNo TEXT COLLATE NOCASE, BSID INTEGER, PubID INTEGER, ISBN TEXT, Material_Desc TEXT COLLATE NOCASE, MType TEXT COLLATE NOCASE, Author TEXT, QTY INTEGER, UnitPrice DOUBLE, TotalPrice DOUBLE, OrderDate TEXT, UserName TEXT, OStatusID INTEGER);
-INSERT INTO tbl_Orders VALUES
-  (1, '600100001', 1, 1, '9780636000011', 'Platinum Mathematics Grade 4', 'Textbook', 'Bowie', 40, 120.5, 4820, '2026-02-01 00:00:00', 'district', 1),
-  (2, '600100001', 1, 2, '9780195000022', 'Oxford English Grade 4', 'Textbook', 'Smith', 40, 98, 3920, '2026-02-01 00:00:00', 'district', 1),
-  (3, '600100002', 2, 1, '9780636000033', 'Platinum Life Sciences Grade 10', 'Textbook', 'Jacobs', 60, 150, 9000, '2026-02-03 00:00:00', 'district', 1),
-  (4, '600100003', 1, 5, '9781920000044', 'Siyavula Natural Sciences Grade 7', 'Textbook', 'Roux', 35, 87.25, 3053.75, '2026-02-05 00:00:00', 'district', 1),
-  (5, '600100004', 2, 2, '9780195000055', 'Oxford Setswana Grade 9', 'Textbook', 'Molefe', 50, 110, 5500, '2026-02-06 00:00:00', 'district', 1),
-  (6, '600100005', 3, 1, '9780636000066', 'Platinum Mathematics Grade 6', 'Textbook', 'Bowie', 80, 125, 10000, '2026-02-07 00:00:00', 'province', 1);
-
 -- Budgets per school and financial year (the LTSM budget, as FinancialPeriod holds it at the school).
 CREATE TABLE tbl_Budget (EmisNo TEXT COLLATE NOCASE, FYear INTEGER, CurrentBudget DOUBLE, StationeryBudget DOUBLE, GradeRTextBook DOUBLE, GradeRStationery DOUBLE, SpecialSupp DOUBLE);
 INSERT INTO tbl_Budget VALUES

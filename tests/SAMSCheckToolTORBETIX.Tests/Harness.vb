@@ -9,6 +9,11 @@ Public Module Harness
     Public ReadOnly Answers As New Queue(Of Action(Of Form))
     Public WorkFolder As String
     Private WithEvents tmrAnswer As Timer
+    Private frmAnswered As Form
+    Private objConfigSystem As Object
+    ' Dialogs the program opened and closed without disposing: Mono's finalizer of such a form fails when its owner
+    ' is finalized too, and ends the run; they are disposed before the next test.
+    Private ReadOnly lstDialogs As New List(Of Form)
 
     ' A new working folder with the built databases and the sample schools; the registry names school1.mdb.
     Public Sub NewWorkFolder()
@@ -21,6 +26,14 @@ Public Module Harness
         Dim psi As New ProcessStartInfo("bash", """" & Path.Combine(RepoRoot, "stubs/school/make.sh") & """ """ & WorkFolder & """") With {.UseShellExecute = False}
         Process.Start(psi).WaitForExit()
         Directory.SetCurrentDirectory(WorkFolder)
+        ' In the test's app domain, Mono's System.Web takes over the configuration once a web-service call has run;
+        ' each test starts again with the program's own App.config.
+        Dim fiConfigSystem As Reflection.FieldInfo = GetType(System.Configuration.ConfigurationManager).GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        If objConfigSystem Is Nothing Then objConfigSystem = fiConfigSystem.GetValue(Nothing) Else fiConfigSystem.SetValue(Nothing, objConfigSystem)
+        For Each frmDialog As Form In lstDialogs
+            If Not frmDialog.IsDisposed Then frmDialog.Dispose()
+        Next
+        lstDialogs.Clear()
         Messages.Clear()
         Answers.Clear()
         ' A timer ticks on the thread that made it, so each test makes its own.
@@ -37,13 +50,16 @@ Public Module Harness
     Private Sub tmrAnswer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrAnswer.Tick
         Dim frmTop As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If frmTop Is Nothing Then Exit Sub
+        If Not lstDialogs.Contains(frmTop) Then lstDialogs.Add(frmTop)
         If frmTop.GetType().Name = "MessageBoxForm" Then
             Dim fiText = frmTop.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Messages.Add(CStr(fiText.GetValue(frmTop)))
             Dim btnAnswer As Button = frmTop.Controls.OfType(Of Button)().OrderBy(Function(b) If(b.DialogResult = DialogResult.OK Or b.DialogResult = DialogResult.Yes, 0, 1)).First()
             btnAnswer.PerformClick()
-        ElseIf Answers.Count > 0 Then
-            Answers.Dequeue()(frmTop)
+        ElseIf Answers.Count > 0 AndAlso frmTop IsNot frmAnswered Then
+            frmAnswered = frmTop
+            ' Posted, so that a dialog the answer opens is answered too (a timer does not tick inside its own Tick).
+            frmTop.BeginInvoke(Answers.Dequeue(), frmTop)
         End If
     End Sub
 End Module
