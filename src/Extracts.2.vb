@@ -26,18 +26,23 @@ Partial Public Class Extracts
         ApoDG = GetData(SqlApoDistrict)
         DvsSubjects = GetData(SqlSubjects)
 
-        ' One district result feeds both district boxes, so they always offer the same values.
+        ' One district result feeds the three district boxes, so they always offer the same values.
         loadData(ApoDG, cmbDistrict)
         loadData(ApoDG, Me.cmbDistrict_T)
+        loadData(ApoDG, Me.cmbDistrict_L)
         loadData(DvsSubjects, cmbSubjects)
     End Sub
     ''' <summary>
     ''' Clearing first keeps files from an earlier pick out of the new lists. Only the exact text
-    ''' "Multiple" selects a folder; any other value opens a single file.
+    ''' "Multiple" in the clicked tab's count type selects a folder; any other value opens a single file.
     ''' </summary>
-    Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
+    Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click, btnBrowse_T.Click, btnBrowse_L.Click
+        Dim cmbType As ComboBox = cmbCountType
+        If sender Is btnBrowse_T Then cmbType = cmbCountType_T
+        If sender Is btnBrowse_L Then cmbType = ComboBox3
+
         Reset()
-        If cmbCountType.Text = "Multiple" Then
+        If cmbType.Text = "Multiple" Then
             FolderBrowserDialog1.ShowDialog()
             ' The same path goes into all three directory boxes so every tab shows one shared
             ' source.
@@ -52,6 +57,7 @@ Partial Public Class Extracts
             txtDirectory_T.Text = OpenFileDialog1.FileName
             Lstdatabase.Items.Add(OpenFileDialog1.FileName)
             Lstdatabase_T.Items.Add(OpenFileDialog1.FileName)
+            Lstdatabase_L.Items.Add(OpenFileDialog1.FileName)
             txtDirectory_L.Text = OpenFileDialog1.FileName
         End If
 

@@ -2,7 +2,10 @@ Imports excel = Microsoft.Office.Interop.Excel
 Partial Public Class Extracts
     Inherits System.Windows.Forms.Form
 
-    Private Sub btnSummary_Click(sender As Object, e As EventArgs) Handles btnSummary.Click
+    ''' <summary>
+    ''' "Summary (All Subjects)" runs the same summary with ValidateForm_ALL and no subject filter.
+    ''' </summary>
+    Private Sub btnSummary_Click(sender As Object, e As EventArgs) Handles btnSummary.Click, btnSummary_All.Click
         Dim SubjectG As Integer
         Dim SubjectID As Integer
         Dim learners As Integer
@@ -30,8 +33,15 @@ Partial Public Class Extracts
         Dim strYear As String
 
         Dim intIndex As Integer
+        Dim blnValid As Boolean
 
-        If ValidateForm() = True Then
+        If sender Is btnSummary_All Then
+            blnValid = ValidateForm_ALL()
+        Else
+            blnValid = ValidateForm()
+        End If
+
+        If blnValid = True Then
             dtGeneralInfo = New DataSet
             intSummaryCount = 0
 
@@ -54,6 +64,8 @@ Partial Public Class Extracts
             ' Quotes are doubled for the SQL literal. The subject sits inside LIKE '%…%', so it
             ' matches every subject name that contains the chosen text.
             strSubject = cmbSubjects.Text.Replace("'", "''")
+            ' LIKE '%%' matches every subject.
+            If sender Is btnSummary_All Then strSubject = ""
 
             'Get List of the Schools
             strSourcePath = ""
@@ -347,7 +359,7 @@ Partial Public Class Extracts
 
     End Sub
 
-    Sub GetSummaryResultTask(ByVal strSQL As String)
+    Sub GetSummaryResultTask(ByVal strSQL As String, ByVal ParamArray objValues() As Object)
         Dim intCount As Integer
         Dim intSummaryCount As Integer
         Dim dtSummary As New DataSet
@@ -361,7 +373,7 @@ Partial Public Class Extracts
         Dim Level_7 As Integer
 
         'Get values from Summaries
-        dtSummary = libr.GetResult("CheckToolDataSet.mdb", strSQL)
+        dtSummary = libr.GetResult("CheckToolDataSet.mdb", strSQL, objValues)
 
         'Display Values
         intSummaryCount = dtSummary.Tables(0).Rows.Count
@@ -397,12 +409,12 @@ Partial Public Class Extracts
     End Sub
 
 
-    Sub GetSummaryResultAttendance(ByVal strSQL As String)
+    Sub GetSummaryResultAttendance(ByVal strSQL As String, ByVal ParamArray objValues() As Object)
         Dim intSummaryCount As Integer
         Dim dtSummary As New DataSet
 
         'Get values from Summaries
-        dtSummary = libr.GetResult("CheckToolDataSet.mdb", strSQL)
+        dtSummary = libr.GetResult("CheckToolDataSet.mdb", strSQL, objValues)
 
         'Display Values
         intSummaryCount = dtSummary.Tables(0).Rows.Count
@@ -412,12 +424,12 @@ Partial Public Class Extracts
 
     End Sub
 
-    Sub GetSummaryResultAbstees(ByVal strSQL As String)
+    Sub GetSummaryResultAbstees(ByVal strSQL As String, ByVal ParamArray objValues() As Object)
         Dim intSummaryCount As Integer
         Dim dtSummary As New DataSet
 
         'Get values from Summaries
-        dtSummary = libr.GetResult("CheckToolDataSet.mdb", strSQL)
+        dtSummary = libr.GetResult("CheckToolDataSet.mdb", strSQL, objValues)
 
         'Display Values
         intSummaryCount = dtSummary.Tables(0).Rows.Count
@@ -427,15 +439,16 @@ Partial Public Class Extracts
 
     End Sub
 
-    Sub CountSchools(ByVal strSQL As String)
+    Sub CountSchools(ByVal strSQL As String, ByVal ParamArray objValues() As Object)
         Dim dt As New DataSet
 
-        dt = libr.GetResult("CheckToolDataSet.mdb", strSQL)
+        dt = libr.GetResult("CheckToolDataSet.mdb", strSQL, objValues)
 
         ' Each row of the query is one distinct EmisNo, so the row count is the number of schools
-        ' in the selection. Both tabs show it.
+        ' in the selection. All three tabs show it.
         txtSchoolNumber.Text = dt.Tables(0).Rows.Count & " School(s)"
         txtSchoolNumber_T.Text = dt.Tables(0).Rows.Count & " School(s)"
+        txtSchoolNumber_LL.Text = dt.Tables(0).Rows.Count & " School(s)"
     End Sub
 
     Sub DeleteRows()
@@ -461,7 +474,7 @@ Partial Public Class Extracts
 
     End Sub
 
-    Private Sub btnBack_Click(sender As Object, e As EventArgs) Handles btnBack.Click
+    Private Sub btnBack_Click(sender As Object, e As EventArgs) Handles btnBack.Click, Button6.Click, Button2.Click
 
         Me.Close()
 
@@ -643,6 +656,266 @@ Partial Public Class Extracts
 
         dgvEverything.DataSource = ds.Tables(0)
         ExportToExcel(dgvEverything)
+    End Sub
+
+    Private Sub dgvSummary_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvSummary.CellContentClick
+
+    End Sub
+
+    Private Sub txtSchoolNumber_L_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txtSchoolNumber_L.SelectedIndexChanged
+
+    End Sub
+
+    ' Task analysis tab ----------------------------------------------------------------------------
+
+    ' The task summary's columns, named as DgvSummaryTask's DataPropertyNames; the FROM part follows.
+    Const strTaskSummary As String = "SELECT Task, Sum(Level1) AS Level1, Sum(Level2) AS Level2, Sum(Level3) AS Level3, Sum(Level4) AS Level4, Sum(Level5) AS Level5, Sum(Level6) AS Level6, Sum(Level7) AS Level7, 0 AS Fifty, 0 AS Avrg, Sum(TotalMarks) AS TotalMarks, Sum(Tot_Learners) AS Tot_learners, Sum(TotAbsent) AS TotAbsent FROM Task_Performance "
+
+    ''' <summary>
+    ''' Only the subjects of the chosen grade are offered, and the tasks are chosen again.
+    ''' </summary>
+    Private Sub CmbGrade_T_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbGrade_T.SelectedIndexChanged
+        CmbSubject_T.Items.Clear()
+        CmbTask.Items.Clear()
+
+        loadData(libr.GetResult("CheckToolDataSet.mdb", "Select Distinct [Name] from Subjects Where Selected = 1 And SubjectGrade = ?", CmbGrade_T.Text), CmbSubject_T)
+    End Sub
+
+    ''' <summary>
+    ''' The tasks of the chosen subject, grade and term; Tasks holds "Term 2" as "Term2".
+    ''' </summary>
+    Private Sub CmbSubject_T_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbSubject_T.SelectedIndexChanged, CmbTerm_T.SelectedIndexChanged
+        CmbTask.Items.Clear()
+
+        loadData(libr.GetResult("CheckToolDataSet.mdb", "Select Distinct TaskDesc from Tasks Where Subject = ? And Grade = ? And Term = ?", CmbSubject_T.Text, CmbGrade_T.Text, CmbTerm_T.Text.Replace(" ", "")), CmbTask)
+    End Sub
+
+    Private Sub CmbTask_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbTask.SelectedIndexChanged
+
+    End Sub
+
+    ''' <summary>
+    ''' For each school: the chosen task's mark of every learner taking the subject that year, as a
+    ''' level 1-7 of its percentage (80% and more is 7, then one level per 10% down to 1 below 30%).
+    ''' A learner without a mark is absent. One Task_Performance row per school.
+    ''' </summary>
+    Private Sub BtnTaskAnalysis_Click(sender As Object, e As EventArgs) Handles BtnTaskAnalysis.Click
+        Dim dtGeneralInfo As DataSet
+        Dim dsMarks As DataSet
+        Dim intSchools As Integer
+        Dim intIndex As Integer
+        Dim intLevels(7) As Integer
+        Dim dblTotalMarks As Double
+        Dim intLearners As Integer
+        Dim intAbsent As Integer
+        Dim dblPercent As Double
+        Dim strSourcePath As String
+        Dim strEmis As String
+        Dim strTerm As String
+
+        If ValidateForm_T() = True Then
+            libr.Updater("CheckToolDataSet.mdb", "Delete * from Task_Performance")
+
+            intSchools = Lstdatabase_T.Items.Count
+            txtSchoolNumber_T.Text = intSchools & " School(s)"
+            strTerm = CmbTerm_T.Text.Replace("Term ", "")
+            strSourcePath = ""
+
+            For intIndex = 0 To intSchools - 1
+                Try
+                    strSourcePath = Lstdatabase_T.Items(intIndex).ToString
+
+                    dtGeneralInfo = libr.GetResult(strSourcePath, "Select * from General_Info")
+                    If dtGeneralInfo.Tables(0).Rows.Count > 0 Then
+                        strEmis = ToSqlNumber(dtGeneralInfo.Tables(0).Rows(0)("EmisCode").ToString)
+                    Else
+                        strEmis = "0"
+                    End If
+
+                    dsMarks = libr.GetResult(strSourcePath, "SELECT LearnerCass.Mark, SubjectCriteria.CriterionScore " & _
+                                             "FROM ((Subjects INNER JOIN SubjectCriteria ON Subjects.Id = SubjectCriteria.Subjectid) " & _
+                                             "INNER JOIN LearnerSubjects ON (SubjectCriteria.Subjectid = LearnerSubjects.SubjectId AND SubjectCriteria.DataYear = LearnerSubjects.Datayear)) " & _
+                                             "LEFT JOIN LearnerCass ON (SubjectCriteria.CriterionId = LearnerCass.CriterionId AND LearnerSubjects.LearnerId = LearnerCass.LearnerId) " & _
+                                             "WHERE Subjects.Name = ? AND SubjectCriteria.Grade = ? AND SubjectCriteria.SubHeading = ? AND SubjectCriteria.Description = ? AND SubjectCriteria.DataYear = ?",
+                                             CmbSubject_T.Text, CmbGrade_T.Text, "Term" & ToSqlNumber(strTerm), CmbTask.Text, CmbYear_T.Text)
+
+                    Array.Clear(intLevels, 0, intLevels.Length)
+                    dblTotalMarks = 0
+                    intLearners = 0
+                    intAbsent = 0
+                    For Each drMark As DataRow In dsMarks.Tables(0).Rows
+                        If IsDBNull(drMark("Mark")) Then
+                            intAbsent += 1
+                        Else
+                            dblPercent = drMark("Mark") * 100 / drMark("CriterionScore")
+                            intLevels(Math.Min(7, Math.Max(1, Int(dblPercent / 10) - 1))) += 1
+                            dblTotalMarks += dblPercent
+                            intLearners += 1
+                        End If
+                    Next
+
+                    libr.Updater("CheckToolDataSet.mdb", "Insert into Task_Performance (EmisNo, Grade, Subject, Term, DataYear, Task, Level1, Level2, Level3, Level4, Level5, Level6, Level7, TotalMarks, Tot_Learners, TotAbsent) Values (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
+                                 strEmis, CmbGrade_T.Text, CmbSubject_T.Text, ToSqlNumber(strTerm), ToSqlNumber(CmbYear_T.Text), CmbTask.Text,
+                                 intLevels(1), intLevels(2), intLevels(3), intLevels(4), intLevels(5), intLevels(6), intLevels(7), dblTotalMarks, intLearners, intAbsent)
+
+                    Progress(intIndex + 1, intSchools)
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message & strSourcePath)
+                End Try
+            Next
+
+            GetSummaryResultTask(strTaskSummary & "GROUP BY Task")
+        Else
+            MessageBox.Show("Select Filters!")
+        End If
+    End Sub
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+
+        ExportToExcel(DgvSummaryTask)
+
+    End Sub
+
+    Private Sub cmbDistrict_T_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDistrict_T.SelectedIndexChanged
+        cmbAPO_T.Items.Clear()
+        cmbCircuit_T.Items.Clear()
+
+        loadData(libr.GetResult("CheckToolDataSet.mdb", "Select Distinct APO From SchoolInfo Where District = ?", cmbDistrict_T.Text), cmbAPO_T)
+
+        GetSummaryResultTask(strTaskSummary & "INNER JOIN SchoolInfo ON Task_Performance.EmisNo = SchoolInfo.EMISNO WHERE SchoolInfo.DISTRICT = ? GROUP BY Task", cmbDistrict_T.Text)
+
+        CountSchools("SELECT DISTINCT Task_Performance.EmisNo FROM Task_Performance INNER JOIN SchoolInfo ON Task_Performance.EmisNo = SchoolInfo.EMISNO WHERE SchoolInfo.DISTRICT = ?", cmbDistrict_T.Text)
+    End Sub
+
+    Private Sub cmbAPO_T_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbAPO_T.SelectedIndexChanged
+        cmbCircuit_T.Items.Clear()
+
+        loadData(libr.GetResult("CheckToolDataSet.mdb", "Select Distinct CLUSTER From SchoolInfo Where APO = ?", cmbAPO_T.Text), cmbCircuit_T)
+
+        GetSummaryResultTask(strTaskSummary & "INNER JOIN SchoolInfo ON Task_Performance.EmisNo = SchoolInfo.EMISNO WHERE SchoolInfo.APO = ? GROUP BY Task", cmbAPO_T.Text)
+
+        CountSchools("SELECT DISTINCT Task_Performance.EmisNo FROM Task_Performance INNER JOIN SchoolInfo ON Task_Performance.EmisNo = SchoolInfo.EMISNO WHERE SchoolInfo.APO = ?", cmbAPO_T.Text)
+    End Sub
+
+    Private Sub cmbCircuit_T_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbCircuit_T.SelectedIndexChanged
+
+        GetSummaryResultTask(strTaskSummary & "INNER JOIN SchoolInfo ON Task_Performance.EmisNo = SchoolInfo.EMISNO WHERE SchoolInfo.CLUSTER = ? GROUP BY Task", cmbCircuit_T.Text)
+
+        CountSchools("SELECT DISTINCT Task_Performance.EmisNo FROM Task_Performance INNER JOIN SchoolInfo ON Task_Performance.EmisNo = SchoolInfo.EMISNO WHERE SchoolInfo.CLUSTER = ?", cmbCircuit_T.Text)
+    End Sub
+
+    Private Sub BtnExportAll_T_Click(sender As Object, e As EventArgs) Handles BtnExportAll_T.Click
+        Dim ds As New DataSet
+
+        ds = libr.GetResult("CheckToolDataSet.mdb", "SELECT Task_Performance.EmisNo, SchoolInfo.SCHOOLNAME, SchoolInfo.APO, SchoolInfo.CLUSTER, Task_Performance.Subject, Task_Performance.Grade, Task_Performance.Task, Level1, Level2, Level3, Level4, Level5, Level6, Level7, TotalMarks, Tot_Learners, TotAbsent, Task_Performance.Term FROM Task_Performance INNER JOIN SchoolInfo ON Task_Performance.EmisNo = SchoolInfo.EMISNO")
+
+        DvgEverything_T.DataSource = ds.Tables(0)
+        ExportToExcel(DvgEverything_T)
+    End Sub
+
+    ' Learner attendance tab -----------------------------------------------------------------------
+
+    ' The attendance per grade, and per school for the absentees' grid; the FROM part follows.
+    Const strAttendanceSummary As String = "SELECT LearnerAttendance.Grade, Sum(TotLearners) AS Learners, Sum(TotAbsent) AS [Learners Absent], Sum(DaysAbsent) AS [Days Absent] FROM LearnerAttendance "
+    Const strAbsenteesSummary As String = "SELECT LearnerAttendance.EmisNo, SchoolInfo.SCHOOLNAME, Sum(TotAbsent) AS [Learners Absent], Sum(DaysAbsent) AS [Days Absent] FROM LearnerAttendance "
+
+    ''' <summary>
+    ''' For each school and grade: the current learners, how many of them were absent in the term and
+    ''' on how many days. Nothing holds term dates, so Term n is the n-th quarter of this year (inferred).
+    ''' </summary>
+    Private Sub BtnGetLearnerAtt_Click(sender As Object, e As EventArgs) Handles BtnGetLearnerAtt.Click
+        Dim dtGeneralInfo As DataSet
+        Dim dsLearners As DataSet
+        Dim dsAbsent As DataSet
+        Dim drAbsent() As DataRow
+        Dim intSchools As Integer
+        Dim intIndex As Integer
+        Dim dteStart As Date
+        Dim strSourcePath As String
+        Dim strEmis As String
+        Dim strTerm As String
+
+        If txtDirectory_L.Text <> "" And CmbTerm_L.Text <> "" Then
+            libr.Updater("CheckToolDataSet.mdb", "Delete * from LearnerAttendance")
+
+            intSchools = Lstdatabase_L.Items.Count
+            txtSchoolNumber_LL.Text = intSchools & " School(s)"
+            strTerm = CmbTerm_L.Text.Replace("Term ", "")
+            strSourcePath = ""
+
+            For intIndex = 0 To intSchools - 1
+                Try
+                    strSourcePath = Lstdatabase_L.Items(intIndex).ToString
+                    dteStart = New Date(Now.Year, ToSqlNumber(strTerm) * 3 - 2, 1)
+
+                    dtGeneralInfo = libr.GetResult(strSourcePath, "Select * from General_Info")
+                    If dtGeneralInfo.Tables(0).Rows.Count > 0 Then
+                        strEmis = ToSqlNumber(dtGeneralInfo.Tables(0).Rows(0)("EmisCode").ToString)
+                    Else
+                        strEmis = "0"
+                    End If
+
+                    dsLearners = libr.GetResult(strSourcePath, "SELECT Grade, Count(ID) AS Learners FROM Learner_Info WHERE Status = 'C' GROUP BY Grade")
+                    ' One row per absent learner, with the learner's days absent in the term.
+                    dsAbsent = libr.GetResult(strSourcePath, "SELECT Learner_Info.Grade, Absentees.LearnerId, Count(Absentees.ID) AS Days FROM Absentees INNER JOIN Learner_Info ON Absentees.LearnerId = Learner_Info.ID " & _
+                                              "WHERE Learner_Info.Status = 'C' AND Absentees.DateAbsent >= ? AND Absentees.DateAbsent < ? GROUP BY Learner_Info.Grade, Absentees.LearnerId", dteStart, dteStart.AddMonths(3))
+
+                    For Each drGrade As DataRow In dsLearners.Tables(0).Rows
+                        drAbsent = dsAbsent.Tables(0).Select("Grade = " & drGrade("Grade"))
+                        libr.Updater("CheckToolDataSet.mdb", "Insert into LearnerAttendance (EmisNo, Grade, Term, DataYear, TotLearners, TotAbsent, DaysAbsent) Values (?, ?, ?, ?, ?, ?, ?)",
+                                     strEmis, drGrade("Grade"), ToSqlNumber(strTerm), Now.Year, drGrade("Learners"), drAbsent.Length, drAbsent.Sum(Function(dr) CInt(dr("Days"))))
+                    Next
+
+                    Progress(intIndex + 1, intSchools)
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message & strSourcePath)
+                End Try
+            Next
+
+            GetSummaryResultAttendance(strAttendanceSummary & "GROUP BY LearnerAttendance.Grade")
+            GetSummaryResultAbstees(strAbsenteesSummary & "LEFT JOIN SchoolInfo ON LearnerAttendance.EmisNo = SchoolInfo.EMISNO GROUP BY LearnerAttendance.EmisNo, SchoolInfo.SCHOOLNAME")
+        Else
+            MessageBox.Show("Select Filters!")
+        End If
+    End Sub
+
+    Private Sub CmbTerm_L_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CmbTerm_L.SelectedIndexChanged
+
+    End Sub
+
+    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
+
+    End Sub
+
+    Private Sub Lstdatabase_L_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Lstdatabase_L.SelectedIndexChanged
+
+    End Sub
+
+    Private Sub BtntoExcell_Click(sender As Object, e As EventArgs) Handles BtntoExcell.Click
+
+        ExportToExcel(DgvSummaryAttendance)
+
+    End Sub
+
+    Private Sub cmbDistrict_L_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDistrict_L.SelectedIndexChanged
+        cmbAPO_L.Items.Clear()
+        cmbCircuit_L.Items.Clear()
+
+        loadData(libr.GetResult("CheckToolDataSet.mdb", "Select Distinct APO From SchoolInfo Where District = ?", cmbDistrict_L.Text), cmbAPO_L)
+
+        GetSummaryResultAttendance(strAttendanceSummary & "INNER JOIN SchoolInfo ON LearnerAttendance.EmisNo = SchoolInfo.EMISNO WHERE SchoolInfo.DISTRICT = ? GROUP BY LearnerAttendance.Grade", cmbDistrict_L.Text)
+        GetSummaryResultAbstees(strAbsenteesSummary & "INNER JOIN SchoolInfo ON LearnerAttendance.EmisNo = SchoolInfo.EMISNO WHERE SchoolInfo.DISTRICT = ? GROUP BY LearnerAttendance.EmisNo, SchoolInfo.SCHOOLNAME", cmbDistrict_L.Text)
+
+        CountSchools("SELECT DISTINCT LearnerAttendance.EmisNo FROM LearnerAttendance INNER JOIN SchoolInfo ON LearnerAttendance.EmisNo = SchoolInfo.EMISNO WHERE SchoolInfo.DISTRICT = ?", cmbDistrict_L.Text)
+    End Sub
+
+    Private Sub BtnExportAll_L_Click(sender As Object, e As EventArgs) Handles BtnExportAll_L.Click
+        Dim ds As New DataSet
+
+        ds = libr.GetResult("CheckToolDataSet.mdb", "SELECT LearnerAttendance.EmisNo, SchoolInfo.SCHOOLNAME, SchoolInfo.APO, SchoolInfo.CLUSTER, LearnerAttendance.Grade, TotLearners, TotAbsent, DaysAbsent, LearnerAttendance.Term FROM LearnerAttendance INNER JOIN SchoolInfo ON LearnerAttendance.EmisNo = SchoolInfo.EMISNO")
+
+        DvgEverything_l.DataSource = ds.Tables(0)
+        ExportToExcel(DvgEverything_l)
     End Sub
 
 End Class

@@ -197,8 +197,8 @@ Public Class ExtractsTests
                         Find(Of Button)(frm, "BtnTaskAnalysis").PerformClick()
                         Assert.Equal({"Task 3|0|0|0|0|2|2|0|4|70|280|4|1"}, Rows(frm, "DgvSummaryTask"))
 
+                        ' The file chosen on tab 2 is tab 3's source too.
                         Find(Of TabControl)(frm, "txtSchoolNumber_L").SelectedIndex = 2
-                        Browse(frm, "btnBrowse_L", "ComboBox3", "Single", "schools/school1.mdb")
                         Pick(frm, "CmbTerm_L", "Term 1")
                         Find(Of Button)(frm, "BtnGetLearnerAtt").PerformClick()
                         Assert.Equal("1 School(s)", Find(Of TextBox)(frm, "txtSchoolNumber_LL").Text)

@@ -48,6 +48,8 @@ Public Module Harness
     End Function
 
     Private Sub tmrAnswer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrAnswer.Tick
+        ' Mono shows a file dialog again through the same form, so an answered form counts as new once it has closed.
+        If frmAnswered IsNot Nothing AndAlso Not frmAnswered.Visible Then frmAnswered = Nothing
         Dim frmTop As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If frmTop Is Nothing Then Exit Sub
         If Not lstDialogs.Contains(frmTop) Then lstDialogs.Add(frmTop)
