@@ -26,6 +26,7 @@ Public Class ASSDataVerify
         CheckDatabase(strSourceDB)
         CreateDataGrid()
         LoadEnrolmentNo()
+        LearnerAndEducatorLossGain()
     End Sub
 
     Private Sub btnProcess_Click(sender As Object, e As EventArgs) Handles btnProcess.Click
@@ -53,8 +54,10 @@ Public Class ASSDataVerify
             dgvErrors.DataSource = dt1
             If intErrorNo = 0 Then
                 btnAssCert.Enabled = True
+                btnUploadDB.Enabled = True
             Else
                 btnAssCert.Enabled = False
+                btnUploadDB.Enabled = False
             End If
 
         Else
@@ -1396,7 +1399,7 @@ Public Class ASSDataVerify
         Try
             Dim FileSelected As String = txtSourceDB.Text()
             Dim myUploadFile As Uri
-            Dim semicolonArray As String() = FileSelected.Split("\"c)
+            Dim semicolonArray As String() = FileSelected.Split(IO.Path.DirectorySeparatorChar)
             Dim intL As Integer = semicolonArray.Length
             Dim strFileName As String = semicolonArray(intL - 1)
 
@@ -1404,7 +1407,7 @@ Public Class ASSDataVerify
 
             ' Get the file to upload.
             Dim myMyDefaultNetworkCredentials As New System.Net.NetworkCredential("UPLOAD_USER", "UPLOAD_PASSWORD")
-            myUploadFile = New Uri("http://tracking.example/ltsm_2020/Uploads/" + strFileName)
+            myUploadFile = New Uri(System.Configuration.ConfigurationManager.AppSettings("UploadURL") + strFileName)
             myWebClient.Credentials = myMyDefaultNetworkCredentials
             Dim myStringWebResource As Byte() = myWebClient.UploadFile(myUploadFile, txtSourceDB.Text)
             MessageBox.Show(myStringWebResource.ToString(), "Test")

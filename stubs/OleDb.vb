@@ -99,8 +99,9 @@ Namespace Global.System.Data.OleDb
                     ' A computed column (no declared type) of whole numbers, e.g. Sum or 0 As X, is
                     ' Double, so that later rows and the caller can put fractions in it.
                     If rdr.GetDataTypeName(i) = "" AndAlso typColumn Is GetType(Long) Then typColumn = GetType(Double)
-                    ' A repeated name gets 1, 2, ... appended, as a DataAdapter does.
-                    Dim strName As String = rdr.GetName(i)
+                    ' A repeated name gets 1, 2, ... appended, as a DataAdapter does. SQLite names a
+                    ' column taken from a bracketed join by its place there (ID:1); Access by its name.
+                    Dim strName As String = Text.RegularExpressions.Regex.Replace(rdr.GetName(i), ":\d+$", "")
                     Dim intCopy As Integer = 0
                     While dt.Columns.Contains(If(intCopy = 0, strName, strName & intCopy))
                         intCopy += 1

@@ -4,6 +4,7 @@
 --  * learner 5 (Olebogeng Seitshiro): wrong ID number check digit;
 --  * learner 3 (Bakang Seitshiro): born 2012, too old for grade 1;
 --  * learner 13 (Lebogang Mothibi): same ID number as a learner of school 600100001;
+--  * learner 14 (Bonolo Dube): same ID number as learner 11 (Tumisang Kekana) of this school;
 --  * educator 3 (Nthabiseng Mokgatle): paid by the state but no Persal number.
 
 UPDATE General_Info SET EmisCode = '600100002', SchoolName = 'Reagile Combined School', Circuit = 'Rustenburg 2',
@@ -27,7 +28,7 @@ UPDATE Learner_Info SET SName = 'Ramokoka', FName = 'Mpho', Gender = 'Female', B
 UPDATE Learner_Info SET SName = 'Kekana', FName = 'Tumisang', Gender = 'Male', BirthDate = '20100130', IDNo = '1001305357086' WHERE ID = 11;
 UPDATE Learner_Info SET SName = 'Kekana', FName = 'Lerato', Gender = 'Female', BirthDate = '20100311', IDNo = '1003111364082' WHERE ID = 12;
 UPDATE Learner_Info SET SName = 'Mothibi', FName = 'Lebogang', Gender = 'Male', BirthDate = '20100919', IDNo = '1009195168083' WHERE ID = 13;
-UPDATE Learner_Info SET SName = 'Dube', FName = 'Bonolo', Gender = 'Male', BirthDate = '20100603', IDNo = '1006035371083' WHERE ID = 14;
+UPDATE Learner_Info SET SName = 'Dube', FName = 'Bonolo', Gender = 'Male', BirthDate = '20100130', IDNo = '1001305357086' WHERE ID = 14;
 UPDATE Learner_Info SET SName = 'Dube', FName = 'Naledi', Gender = 'Female', BirthDate = '20100814', IDNo = '1008141378085' WHERE ID = 15;
 
 UPDATE Learner_Info SET LearnerID = '5' || substr(LearnerID, 2), LuritsNumber = '600100002' || substr(LuritsNumber, 10),
