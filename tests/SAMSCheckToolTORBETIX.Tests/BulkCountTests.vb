@@ -100,8 +100,8 @@ Public Class BulkCountTests
         Assert.Equal(4, lstCert.Count)
         Assert.Contains("600100004|Mogwase Secondary School|Bojanala|Moses Kotane|Mogwase|15|0|0|0|0|Pass||", lstCert)
         Assert.Contains("600100005|Lotlamoreng Primary School|Ngaka Modiri Molema|Mahikeng|Mahikeng 1|15|0|1|1|0|Fail||", lstCert)
-        ' The shared learner and educator IDs under both schools, exported; the certificates are then disabled.
-        Assert.Equal({"1009195168083", "1009195168083", "7205145007082", "7205145007082"}, lstDup.Select(Function(s) s.Split("|"c)(0)))
+        ' The shared learner and educator IDs under both schools (and school2's own repeated ID), exported; the certificates are then disabled.
+        Assert.Equal({"1001305357086", "1001305357086", "1009195168083", "1009195168083", "7205145007082", "7205145007082"}, lstDup.Select(Function(s) s.Split("|"c)(0)))
         Assert.Contains("1009195168083,Mothibi,Lebogang,600100002,Reagile Combined School,Bojanala,Rustenburg 2,Rustenburg,Learner,10", Exported())
         Assert.False(blnCertificates)
     End Sub
@@ -181,8 +181,8 @@ Public Class BulkCountTests
             lstDup = Rows(CType(f, Duplicates).dgvDuplicates)
             CType(f, Duplicates).Cancel_Button.PerformClick()
         End Sub)
-        Assert.Equal(4, lstDup.Count)
-        Assert.Contains("1009195168083|Mothibi|Lebogang|600100001|Tlhabologo Combined School|Bojanala|Rustenburg 1|Rustenburg|Learner|10", lstDup(0) & lstDup(1))
+        Assert.Equal(6, lstDup.Count)
+        Assert.Contains("1009195168083|Mothibi|Lebogang|600100001|Tlhabologo Combined School|Bojanala|Rustenburg 1|Rustenburg|Learner|10", lstDup(2) & lstDup(3))
         ' View Max sizes the grids to the window (its state is the window manager's); back closes the form.
         Assert.Equal(500, intMax)
         Assert.Equal(873, intNormal)
