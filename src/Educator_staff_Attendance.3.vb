@@ -387,19 +387,17 @@ Partial Public Class Educator_staff_Attendance
 
         ds = libr.GetResult(SourceDB, sql)
 
-        item_count = Me.dgvLeave_Staff.Rows.Count
+        item_count = ds.Tables(0).Rows.Count
         If item_count > 0 Then
             ID = 0
             For counter = 0 To item_count - 1
-                ' Types are trimmed so padding in the grid does not stop the match against
-                ' tbl_LeaveTypes.
-                LeaveTyp = dgvLeave_Staff.Rows(counter).Cells("LeaveTypeStaff").Value.ToString().Trim()
+                ' Types are trimmed so padding does not stop the match against tbl_LeaveTypes.
+                LeaveTyp = ds.Tables(0).Rows(counter).Item(2).ToString().Trim()
                 Dim LTIn() As DataRow = df.Tables(0).Select("LeaveType = '" & LeaveTyp & "'")
                 For Each dr As DataRow In LTIn
                     ID = dr("ID").ToString()
                 Next
-                ' Grid row n writes into result row n, so the query must return the same rows in
-                ' the same order as the grid, and fewer rows throws. ID is set once before the
+                ' Each saved leave's type name is replaced by its ID. ID is set once before the
                 ' loop, so a type with no match keeps the previous row's ID, or "0" on the first
                 ' row. With several matches the last one wins.
                 ds.Tables(0).Rows(counter).Item(2) = ID

@@ -274,6 +274,19 @@ Partial Public Class Educator_staff_Attendance
         Me.Close()
     End Sub
 
+    Private Sub btnGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGo.Click
+        If Rdb_Attendance.Checked = True Then
+
+            LoadGrid_Attendance()
+        Else
+            LoadGrid_Attendance()
+            LoadGrid()
+            CheckMatenityLeaveEducator()
+            ManageMaternitySickDaysEducator()
+        End If
+        UnCheckBoxes()
+    End Sub
+
 #End Region
 
     Private Sub Rdb_Attendance_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rdb_Attendance.CheckedChanged
@@ -316,6 +329,9 @@ Partial Public Class Educator_staff_Attendance
 
     Private Sub btnPrintStaff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintStaff.Click
         PrintLeaveStaff()
+    End Sub
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        PrintLeaveForms(dgvLeave)
     End Sub
 
     ''' <summary>
@@ -488,6 +504,8 @@ Partial Public Class Educator_staff_Attendance
         SaveLeavesStaff()
         'Update AttendanceDan with Server Data
         SaveLeaveID()
+
+        LoadGrid_staff()
     End Sub
     Private Sub SaveLeavesStaff()
         SaveLeaveRows(dgvLeave_Staff)
@@ -618,7 +636,7 @@ Partial Public Class Educator_staff_Attendance
 
         dsPrinciple = libr.GetResult(strSourceDB, Strsql)
         If dsPrinciple.Tables(0).Rows.Count > 0 Then
-            strPrinciple = dsPrinciple.Tables(0).Rows(0).Item("Actual").ToString
+            strPrinciple = dsPrinciple.Tables(0).Rows(0).Item("Initials").ToString & " " & dsPrinciple.Tables(0).Rows(0).Item("SName").ToString
             Tittle = dsPrinciple.Tables(0).Rows(0).Item("Title").ToString
 
         End If

@@ -22,15 +22,15 @@ Partial Public Class Educator_staff_Attendance
         f.ShowDialog()
     End Sub
 
-    Private Sub btnUploadStaff_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnUploadStaff_Click(sender As System.Object, e As System.EventArgs) Handles btnUploadStaff.Click
         'upload Absentees only
         Dim dsStaff As New DataSet
         Dim dsAbsentees As New DataSet
         Dim ds As New DataSet
         Dim dsLive As New DataSet
 
-        dsStaff = UploadAttendance()
-        dsAbsentees = GetAbsentees()
+        dsStaff = UploadAttendance_Staff()
+        dsAbsentees = GetAbsenteesStaff()
 
         Try
             Dim s As New ALTS.Service1
@@ -39,7 +39,7 @@ Partial Public Class Educator_staff_Attendance
             ds = s.UpdateAttandance(dsStaff, dsAbsentees, MyVar.strEmisCode, dtpTransDate.Text)
             If ds.Tables.Count > 0 Then
                 MessageBox.Show("Information Uploaded Succesfully")
-                Update_uploadStatus() 'Update uploaded to True
+                Update_uploadStatus(dsAbsentees) 'Update uploaded to True
             Else
                 MessageBox.Show("Information Not Uploaded Succesfully, Please try to apload again!")
             End If
@@ -54,26 +54,58 @@ Partial Public Class Educator_staff_Attendance
         End Try
     End Sub
 
+    Private Sub btnUpload_Click(sender As System.Object, e As System.EventArgs) Handles btnUpload.Click
+        Dim dsEducators As New DataSet
+        Dim dsAbsentees As New DataSet
+        Dim ds As New DataSet
+
+        dsEducators = UploadAttendance()
+        dsAbsentees = GetAbsentees()
+
+        Try
+            Dim s As New ALTS.Service1
+            ds = s.UpdateAttandance(dsEducators, dsAbsentees, MyVar.strEmisCode, dtpTransDate.Text)
+            If ds.Tables.Count > 0 Then
+                MessageBox.Show("Information Uploaded Succesfully")
+                Update_uploadStatus(dsAbsentees) 'Update uploaded to True
+            Else
+                MessageBox.Show("Information Not Uploaded Succesfully, Please try to apload again!")
+            End If
+
+        Catch ex As Exception
+            If ex.Message.ToString.Contains("remote") Then
+                MessageBox.Show("Check Your Internet Connection and try again", "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Else
+                MessageBox.Show(ex.Message.ToString, "Exception!", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            End If
+        End Try
+    End Sub
+
     ''' <summary>
-    ''' After an upload: marks the approved leave of the date as uploaded (2), records the date's
-    ''' absentees in Tbl_Absentees, and reloads the grids that show both.
+    ''' After an upload: marks the approved leave of the date as uploaded (2), records the
+    ''' absentees that were sent in Tbl_Absentees, and reloads the grids of the tab in use.
     ''' </summary>
-    Private Sub Update_uploadStatus()
+    Private Sub Update_uploadStatus(ByVal dsAbsentees As DataSet)
         Dim datDate As Date = dtpTransDate.Value.Date
         Dim dsDone As DataSet = GetUploadedAbsentees(datDate)
         Dim strPersal As String
 
         libr.Updater(strPath, "Update EducatorAttendance Set Uploaded = 2 Where Approval > 0 And StartDate = ?", datDate)
-        ' The absentees are the ones GetAbsentees sent; one already recorded for the date is not
-        ' added again.
-        For Each dr As DataRow In GetAbsentees().Tables(0).Rows
+        ' One already recorded for the date is not added again.
+        For Each dr As DataRow In dsAbsentees.Tables(0).Rows
             strPersal = dr("PersalNumber").ToString
             If dsDone.Tables(0).Select("PersalNo = '" & Replace(strPersal, "'", "''") & "'").Length = 0 Then
                 libr.Updater(strPath, "Insert into Tbl_Absentees (PersalNo, DateAbsent, DateUploaded) Values (?, ?, ?)", strPersal, datDate, Now)
             End If
         Next
 
-        If Rdb_Attendance.Checked Then
+        If TbEducator.SelectedTab Is TbStaff Then
+            If RdbAttendanceStaff.Checked Then
+                LoadGrid_Attendance_Staff()
+            Else
+                LoadGrid_staff()
+            End If
+        ElseIf Rdb_Attendance.Checked Then
             LoadGrid_Attendance()
         Else
             LoadGrid()
@@ -174,8 +206,8 @@ Partial Public Class Educator_staff_Attendance
         dsTaken = GetLeaveSummary()
 
         'Getting credits
-        strSQL = "SELECT 0 As [No], tbl_LeaveCredits.[Persal], tbl_LeaveCredits.[LeaveID], tbl_LeaveCredits.[Credits], tbl_Educators.Initials + ' ' + tbl_Educators.SName As FullName, '' as SchoolName, '' As District, '' As Circuit, '' As EmisNo, '' As EducatorNo, '' As SchoolTel, '' As LeaveDaysTaken " & _
-        "FROM tbl_Educators INNER JOIN tbl_LeaveCredits ON tbl_Educators.PersalNo = tbl_LeaveCredits.Persal"
+        strSQL = "SELECT 0 As [No], tbl_LeaveCredits.[Persal], tbl_LeaveTypes.LeaveType, tbl_LeaveCredits.[Credits], tbl_Educators.Initials + ' ' + tbl_Educators.SName As FullName, '' as SchoolName, '' As District, '' As Circuit, '' As EmisNo, '' As EducatorNo, '' As SchoolTel, '' As LeaveDaysTaken " & _
+        "FROM (tbl_Educators INNER JOIN tbl_LeaveCredits ON tbl_Educators.PersalNo = tbl_LeaveCredits.Persal) INNER JOIN tbl_LeaveTypes ON tbl_LeaveCredits.LeaveID = tbl_LeaveTypes.ID"
         ds = libr.GetResultDT(strPath, "dsLeaveCredits", strSQL)
         intRows = ds.Tables(0).Rows.Count
         intCredits = 0
@@ -187,10 +219,9 @@ Partial Public Class Educator_staff_Attendance
 
                 'Finding taken leave
                 intT = 0
-                ' Quotes in the persal are doubled so the value cannot end the filter string
-                ' early. When several summary rows match, intT keeps the last row's sum, and no
-                ' match leaves it at 0.
-                DR = dsTaken.Tables(0).Select("PersalNumber = '" & Replace(varpersal, "'", "''") & "'")
+                ' Quotes in the persal and type are doubled so the value cannot end the filter
+                ' string early. No match leaves intT at 0.
+                DR = dsTaken.Tables(0).Select("PersalNumber = '" & Replace(varpersal, "'", "''") & "' and LeaveType = '" & Replace(ds.Tables(0).Rows(i).Item("LeaveType").ToString, "'", "''") & "'")
                 For Each dRow In DR
                     If IsDBNull(dRow.Item("SumOfLeaveDays")) Then
                         intT = 0

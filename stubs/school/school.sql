@@ -305,6 +305,24 @@ INSERT INTO StaffLeave (LinkId, Category, Type, DateStart, DateEnd, Days) VALUES
  (4, 'E', 'Family Responsibility Leave', '2026-12-02 00:00:00', '2026-12-02 00:00:00', 1),
  (102, 'S', 'Annual', '2026-11-18 00:00:00', '2026-11-20 00:00:00', 3);
 
+-- Wednesday 2026-10-14: two educators and two staff members absent and on leave. The days are
+-- calendar days as captured; the leave screen recounts sick and maternity days without weekends
+-- and holidays (4 and 55).
+INSERT INTO StaffAbsentees (Staffid, DateAbsent, Category, Reason) VALUES
+ (4, '2026-10-14 00:00:00', 'E', 'Family responsibility'),
+ (5, '2026-10-14 00:00:00', 'E', 'Sick'),
+ (5, '2026-10-15 00:00:00', 'E', 'Sick'),
+ (5, '2026-10-16 00:00:00', 'E', 'Sick'),
+ (5, '2026-10-19 00:00:00', 'E', 'Sick'),
+ (101, '2026-10-14 00:00:00', 'S', 'Sick'),
+ (103, '2026-10-14 00:00:00', 'S', 'Maternity');
+
+INSERT INTO StaffLeave (LinkId, Category, Type, DateStart, DateEnd, Days) VALUES
+ (4, 'E', 'Family Responsibility Leave', '2026-10-14 00:00:00', '2026-10-14 00:00:00', 1),
+ (5, 'E', 'Sick', '2026-10-14 00:00:00', '2026-10-19 00:00:00', 6),
+ (101, 'S', 'Sick', '2026-10-14 00:00:00', '2026-10-15 00:00:00', 2),
+ (103, 'S', 'Maternity Leave', '2026-10-14 00:00:00', '2026-12-31 00:00:00', 79);
+
 -- Other modules' last use -------------------------------------------------------------------
 
 INSERT INTO PhysicalInfrastructure (entrydate, Description) VALUES ('2026-02-10 00:00:00', 'Classroom block A');

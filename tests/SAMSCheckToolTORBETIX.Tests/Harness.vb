@@ -11,6 +11,8 @@ Public Module Harness
     Private WithEvents tmrAnswer As Timer
     Private frmAnswered As Form
     Private objConfigSystem As Object
+    Private frmWaiting As Form
+    Private datWaiting As Date
     ' Dialogs the program opened and closed without disposing: Mono's finalizer of such a form fails when its owner
     ' is finalized too, and ends the run; they are disposed before the next test.
     Private ReadOnly lstDialogs As New List(Of Form)
@@ -62,6 +64,14 @@ Public Module Harness
             frmAnswered = frmTop
             ' Posted, so that a dialog the answer opens is answered too (a timer does not tick inside its own Tick).
             frmTop.BeginInvoke(Answers.Dequeue(), frmTop)
+        ElseIf frmTop IsNot frmWaiting Then
+            frmWaiting = frmTop
+            datWaiting = Now
+        ElseIf Now.Subtract(datWaiting).TotalSeconds > 20 Then
+            ' A dialog that nothing answers is closed, so that the test fails instead of hanging.
+            Messages.Add("Unanswered " & frmTop.GetType().Name)
+            frmWaiting = Nothing
+            frmTop.Close()
         End If
     End Sub
 End Module

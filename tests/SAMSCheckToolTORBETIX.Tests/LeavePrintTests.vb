@@ -48,17 +48,35 @@ Public Class LeavePrintTests
                                 End Sub)
     End Sub
 
-    ' Shows the date's leave on a tab (leave radio), ticks every row, saves it and ticks again for printing.
-    Private Shared Sub SaveLeave(ByVal f As Form, ByVal strTab As String, ByVal datDate As Date)
-        Dim strSuffix As String = If(strTab = "Staff", "_Staff", "")
-        CType(Ctl(f, "TbEducator"), TabControl).SelectedIndex = If(strTab = "Staff", 1, 0)
+    ' Shows the date's leave on a tab (leave radio) with every row ticked.
+    Private Shared Sub ShowLeave(ByVal f As Form, ByVal strSuffix As String, ByVal datDate As Date)
+        CType(Ctl(f, "TbEducator"), TabControl).SelectedIndex = If(strSuffix = "", 0, 1)
         CType(Ctl(f, "dtpTransDate"), DateTimePicker).Value = datDate
         CType(Ctl(f, "RdbLeave" & strSuffix), RadioButton).Checked = True
         CType(Ctl(f, "chkSelectAll" & strSuffix), CheckBox).Checked = True
-        Ctl(f, "btnSave" & If(strTab = "Staff", "Staff", "")).PerformClick()
+    End Sub
+
+    ' Saves the date's leave on a tab and ticks it again for printing.
+    Private Shared Sub SaveLeave(ByVal f As Form, ByVal strSuffix As String, ByVal datDate As Date)
+        ShowLeave(f, strSuffix, datDate)
+        Ctl(f, "btnSave" & strSuffix.Replace("_", "")).PerformClick()
         CType(Ctl(f, "chkSelectAll" & strSuffix), CheckBox).Checked = False
         CType(Ctl(f, "chkSelectAll" & strSuffix), CheckBox).Checked = True
     End Sub
+
+    ' ManifestInput's answer: OK with the two dates, or Cancel when no dates are given.
+    Private Shared Sub ExpectDates(ByVal ParamArray datDates() As Date)
+        Harness.Answers.Enqueue(Sub(m)
+                                    If datDates.Length = 0 Then Ctl(m, "btnCancel").PerformClick() : Exit Sub
+                                    CType(Ctl(m, "dtpFrom"), DateTimePicker).Value = datDates(0)
+                                    CType(Ctl(m, "dtpTo"), DateTimePicker).Value = datDates(1)
+                                    Ctl(m, "btnOK").PerformClick()
+                                End Sub)
+    End Sub
+
+    Private Shared Function LeaveRows(ByVal strSQL As String) As DataRowCollection
+        Return New SAMSCheckToolTORBETIX.Library().GetResult(LeaveDB, strSQL).Tables(0).Rows
+    End Function
 
     Private Shared Function StoreCount(ByVal strSQL As String, ByVal ParamArray objValues() As Object) As Long
         ' The running web-service stand-in's store: <site>/App_Data/alts.db, the site being the host's last argument.
@@ -76,7 +94,12 @@ Public Class LeavePrintTests
 
     <Fact> Public Sub PrintLeaveFormOnBothTabs()
         OnAttendance(Sub(f)
-                         SaveLeave(f, "Educators", #11/18/2026#)
+                         ' Only saved leave prints.
+                         ShowLeave(f, "", #11/18/2026#)
+                         Ctl(f, "btnPrint").PerformClick()
+                         Assert.Equal("No data Found!", Harness.LastMessage())
+
+                         SaveLeave(f, "", #11/18/2026#)
                          ExpectReport()
                          Ctl(f, "btnPrint").PerformClick()
                          Assert.EndsWith("PrintLeave.rpt", strReport)
@@ -85,11 +108,122 @@ Public Class LeavePrintTests
                          Assert.Equal("2", dtReport.Rows(0)("SLDays"))
                          Assert.Equal("*11*", dtReport.Rows(0)("BarCode"))
 
-                         SaveLeave(f, "Staff", #11/18/2026#)
+                         SaveLeave(f, "_Staff", #11/18/2026#)
                          ExpectReport()
                          Ctl(f, "btnPrintStaff").PerformClick()
                          Assert.Equal("24418820", dtReport.Rows(0)("PersalNumber"))
                          Assert.Equal("3", dtReport.Rows(0)("ALDays"))
+                     End Sub)
+    End Sub
+
+    <Fact> Public Sub PrintLeaveControlSheetForThePeriod()
+        OnAttendance(Sub(f)
+                         SaveLeave(f, "", #11/18/2026#)
+                         ExpectDates(#11/1/2026#, #11/30/2026#)
+                         ExpectReport()
+                         Ctl(f, "btnPrintManifest").PerformClick()
+                         Assert.EndsWith("LeaveManifest.rpt", strReport)
+                         Assert.Equal("K. Sithole", dtReport.Rows.Cast(Of DataRow).Single()("FullName"))
+                         Assert.Equal("11", dtReport.Rows(0)("BarcodeID"))
+
+                         ' Another period, then no dates at all: nothing prints.
+                         ExpectDates(#12/1/2026#, #12/31/2026#)
+                         Ctl(f, "btnPrintManifest").PerformClick()
+                         Assert.Equal("No data Found!", Harness.LastMessage())
+                         ExpectDates()
+                         ExpectReport()
+                         Ctl(f, "btnPrintManifest").PerformClick()
+                         Assert.Equal("Please enter valid manifest dates", Harness.LastMessage())
+                         Assert.Null(strReport)
+                         Harness.Answers.Clear()
+
+                         SaveLeave(f, "_Staff", #11/18/2026#)
+                         ExpectDates(#11/1/2026#, #11/30/2026#)
+                         ExpectReport()
+                         Ctl(f, "btnPrintManifest_Staff").PerformClick()
+                         Assert.Equal(2, dtReport.Rows.Count)
+                     End Sub)
+    End Sub
+
+    <Fact> Public Sub PrintLeaveCreditsLeftPerType()
+        OnAttendance(Sub(f)
+                         SaveLeave(f, "", #11/18/2026#)
+                         ExpectReport()
+                         Ctl(f, "btnPrintCredit").PerformClick()
+                         Assert.EndsWith("PrintLeaveCredits.rpt", strReport)
+                         Dim drSick As DataRow = dtReport.Select("Persal = '23450912' and LeaveType = 'Sick'").Single()
+                         Assert.Equal("10", drSick("Credits").ToString)
+                         Assert.Equal("2", drSick("LeaveDaysTaken").ToString)
+                         Assert.Equal("22", dtReport.Select("Persal = '23450912' and LeaveType = 'Annual'").Single()("Credits").ToString)
+                     End Sub)
+    End Sub
+
+    <Fact> Public Sub ReverseUploadedLeave()
+        Dim strBarcode As String = "1" & Now.ToString("HHmmssfff")
+        Dim strLeaveID As String = Nothing
+        OnAttendance(Sub(f)
+                         ' An uploaded leave, in the leave database and on the web service.
+                         Call New SAMSCheckToolTORBETIX.Library().Updater(LeaveDB, "Insert into EducatorAttendance (BarcodeID, EmisNo, PersalNumber, Initials, SName, LeaveType, StartDate, EndDate, LeaveDays, Approval, Uploaded) " &
+                                                                 "Values (?, '600100001', '23450912', 'K.', 'Sithole', 'Sick', ?, ?, 2, 1, 2)", strBarcode, #11/18/2026#, #11/19/2026#)
+                         Dim dtLeave As New DataTable
+                         dtLeave.Columns.Add("BarcodeID")
+                         dtLeave.Rows.Add(strBarcode)
+                         Dim dsLeave As New DataSet
+                         dsLeave.Tables.Add(dtLeave)
+                         Dim srv As New SAMSCheckToolTORBETIX.ALTS.Service1
+                         srv.UpdateAttandance(dsLeave, New DataSet, "600100001", "LeavePrintTests")
+
+                         CType(Ctl(f, "TbEducator"), TabControl).SelectedIndex = 2
+                         CType(Ctl(f, "dtpStartdate"), DateTimePicker).Value = #11/1/2026#
+                         CType(Ctl(f, "dtpEnddate"), DateTimePicker).Value = #11/30/2026#
+                         Ctl(f, "BtnGo_Uploads").PerformClick()
+                         Dim dgv As DataGridView = Ctl(f, "dgvLeave_Uploaded")
+                         Assert.Equal(1, dgv.Rows.Count)
+                         dgv.CurrentCell = dgv(0, 0)
+                         Harness.Answers.Enqueue(Sub(r)
+                                                     strLeaveID = Ctl(r, "txtLeaveID").Text
+                                                     Ctl(r, "txtReason").Text = "Captured twice"
+                                                     Ctl(r, "BtnSave_Reversal").PerformClick()
+                                                     Ctl(r, "BtnDoneR").PerformClick()
+                                                 End Sub)
+                         Ctl(f, "BtnReverse").PerformClick()
+                         Assert.Equal(strBarcode, strLeaveID)
+                         Assert.Equal("Leave Application Reversed Succesfully!", Harness.LastMessage())
+                         Assert.Equal(1L, StoreCount("SELECT COUNT(*) FROM Leaves WHERE BarcodeID = @p0 AND Reversed = 'Yes' AND ReverseComment = 'Captured twice'", strBarcode))
+                         Dim drLeave As DataRow = LeaveRows("Select Uploaded, ReasonForReverse From EducatorAttendance")(0)
+                         Assert.Equal("13", drLeave("Uploaded").ToString)
+                         Assert.Equal("Captured twice", drLeave("ReasonForReverse"))
+
+                         Ctl(f, "BtnGo_Uploads").PerformClick()
+                         Assert.Equal(0, dgv.Rows.Count)
+                     End Sub)
+    End Sub
+
+    <Fact> Public Sub TerminationStoredSentAndNoticePrinted()
+        Dim strStart As String = Now.AddSeconds(-1).ToString("yyyy-MM-dd HH:mm:ss")
+        OnAttendance(Sub(f)
+                         CType(Ctl(f, "TbEducator"), TabControl).SelectedIndex = 3
+                         Dim cmb As ComboBox = Ctl(f, "cmbEducators")
+                         CType(Ctl(f, "RdButtonStaff"), RadioButton).Checked = True
+                         Assert.Equal({"Mmapula Seleke", "Dumisani Tau", "Refilwe Kgosi"}, cmb.Items.Cast(Of String))
+                         CType(Ctl(f, "RdButtonEducators"), RadioButton).Checked = True
+                         Assert.Equal(5, cmb.Items.Count)
+                         cmb.SelectedItem = "Kagiso Sithole"
+                         CType(Ctl(f, "cmbReason"), ComboBox).SelectedItem = "Transfer"
+                         CType(Ctl(f, "dtpMovDate"), DateTimePicker).Value = #12/31/2026#
+                         Ctl(f, "SaveTermination").PerformClick()
+                         Assert.Equal("Data Save and Uploaded Succesfully!!!", Harness.LastMessage())
+                         Assert.Equal(1L, StoreCount("SELECT COUNT(*) FROM Movements WHERE EmisNo = '600100001' AND PersalNumber = '23450912' AND Reason = 'Transfer' AND UploadDate >= @p0", strStart))
+                         Assert.Equal("11", LeaveRows("Select BarcodeID From Tbl_Termination Where Educator = 'Kagiso Sithole'")(0)("BarcodeID"))
+
+                         Dim dgv As DataGridView = Ctl(f, "Dgv_Termination")
+                         dgv.CurrentCell = dgv(0, 0)
+                         ExpectReport()
+                         Ctl(f, "BtnPrintTermination").PerformClick()
+                         Assert.EndsWith("TerminationNotice.rpt", strReport)
+                         Assert.Equal("*11*", dtReport.Rows(0)("BarCodeID"))
+                         Assert.Equal("T.J. Mokoena", dtReport.Rows(0)("Principal"))
+                         Assert.Equal("Mr", dtReport.Rows(0)("Tittle"))
                      End Sub)
     End Sub
 End Class
