@@ -10,12 +10,13 @@ if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:87
   sleep 2
 fi
-dotnet build stubs/ALTS/Service -v q -nologo >/dev/null && dotnet build stubs/ALTS/Host -v q -nologo >/dev/null && rm -rf /tmp/alts-ci && bash stubs/ALTS/start.sh /tmp/alts-ci
+export ALTS_SITE=/tmp/alts-ci
+dotnet build stubs/ALTS/Service -v q -nologo >/dev/null && dotnet build stubs/ALTS/Host -v q -nologo >/dev/null && rm -rf "$ALTS_SITE" && bash stubs/ALTS/start.sh "$ALTS_SITE"
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 cd tests/SAMSCheckToolTORBETIX.Tests/bin/Debug/net48
 mono "$runner" SAMSCheckToolTORBETIX.Tests.dll -parallel none -noshadow -appdomains required 2>&1 | tee /tmp/xunit.log
 cd "$top"
-bash stubs/ALTS/stop.sh /tmp/alts-ci
+bash stubs/ALTS/stop.sh "$ALTS_SITE"
 [ -n "${xvfb:-}" ] && kill "$xvfb"
 line=$(grep -E "Total: [0-9]+" /tmp/xunit.log | tail -1)
 total=$(echo "$line" | sed -E 's/.*Total: ([0-9]+).*/\1/'); failed=$(echo "$line" | sed -E 's/.*Failed: ([0-9]+).*/\1/')

@@ -211,7 +211,7 @@ Public Class DataVerifyTests
     End Sub
 
     <Fact> Public Sub UploadDatabaseSendsItToTheUploadStandIn()
-        Dim strUploaded As String = "/tmp/alts-shared/App_Data/Uploads/school1.mdb"
+        Dim strUploaded As String = IO.Path.Combine(Harness.AltsSite, "App_Data/Uploads/school1.mdb")
         File.Delete(strUploaded)
         RunVerify(Sub(frm)
                       Process(frm, "school2.mdb")

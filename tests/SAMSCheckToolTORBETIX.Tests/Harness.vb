@@ -5,6 +5,8 @@ Imports System.IO
 Public Module Harness
     Public ReadOnly RepoRoot As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."))
     Public ReadOnly Messages As New List(Of String)
+    ' The web-service stand-in's site folder (its store is App_Data/alts.db); tests/run.sh sets ALTS_SITE.
+    Public ReadOnly AltsSite As String = If(Environment.GetEnvironmentVariable("ALTS_SITE"), "/tmp/alts-site")
     ' Answers for the program's own dialogs (not message boxes), in the order they open.
     Public ReadOnly Answers As New Queue(Of Action(Of Form))
     Public WorkFolder As String

@@ -5,7 +5,7 @@ Imports SAMSCheckToolTORBETIX
 Public Class LTSMTests
     Private libr As New Library
     Private Const strOrderDB As String = "C:\ExportData\LTSMExport600100001.mdb"
-    Private Const strStore As String = "/tmp/alts-shared/App_Data/alts.db"
+    Private ReadOnly strStore As String = IO.Path.Combine(Harness.AltsSite, "App_Data/alts.db")
 
     Private Function Find(Of T As Control)(ByVal frm As Form, ByVal strName As String) As T
         Return CType(frm.Controls.Find(strName, True)(0), T)

@@ -79,10 +79,8 @@ Public Class LeavePrintTests
     End Function
 
     Private Shared Function StoreCount(ByVal strSQL As String, ByVal ParamArray objValues() As Object) As Long
-        ' The running web-service stand-in's store: <site>/App_Data/alts.db, the site being the host's last argument.
-        Dim strSite As String = (From d In Directory.GetDirectories("/proc") Let c = If(File.Exists(d & "/cmdline"), File.ReadAllText(d & "/cmdline"), "")
-                                 Where c.Contains("ALTSHost.exe") Select c.TrimEnd(ChrW(0)).Split(ChrW(0)).Last()).First()
-        Using con As New SqliteConnection("Data Source=" & Path.Combine(strSite, "App_Data/alts.db"))
+        ' The running web-service stand-in's store.
+        Using con As New SqliteConnection("Data Source=" & Path.Combine(Harness.AltsSite, "App_Data/alts.db"))
             con.Open()
             Dim cmd As New SqliteCommand(strSQL, con)
             For i As Integer = 0 To objValues.Length - 1

@@ -41,9 +41,7 @@ Public Class LeaveTests
 
     ' The first value a query gives on the running web-service stand-in's store (<site>/App_Data/alts.db).
     Private Function Store(ByVal strSQL As String) As String
-        Dim strSite As String = (From d In IO.Directory.GetDirectories("/proc") Let c = If(IO.File.Exists(d & "/cmdline"), IO.File.ReadAllText(d & "/cmdline"), "")
-                                 Where c.Contains("ALTSHost.exe") Select c.TrimEnd(ChrW(0)).Split(ChrW(0)).Last()).First()
-        Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(strSite, "App_Data/alts.db"))
+        Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Harness.AltsSite, "App_Data/alts.db"))
             con.Open()
             Return Convert.ToString(New Mono.Data.Sqlite.SqliteCommand(strSQL, con).ExecuteScalar())
         End Using
