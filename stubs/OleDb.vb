@@ -99,6 +99,8 @@ Namespace Global.System.Data.OleDb
                     ' A computed column (no declared type) of whole numbers, e.g. Sum or 0 As X, is
                     ' Double, so that later rows and the caller can put fractions in it.
                     If rdr.GetDataTypeName(i) = "" AndAlso typColumn Is GetType(Long) Then typColumn = GetType(Double)
+                    ' A declared whole-number column is Access's Long Integer: Int32.
+                    If typColumn Is GetType(Long) Then typColumn = GetType(Integer)
                     ' A repeated name gets 1, 2, ... appended, as a DataAdapter does. SQLite names a
                     ' column taken from a bracketed join by its place there (ID:1); Access by its name.
                     Dim strName As String = Text.RegularExpressions.Regex.Replace(rdr.GetName(i), ":\d+$", "")
