@@ -10,12 +10,8 @@ dotnet build stubs/ALTS/Service -v q -nologo >/dev/null && dotnet build stubs/AL
 out=$top/src/bin/Debug/net48
 [ -f "$out/school1.mdb" ] || bash stubs/school/make.sh "$out"
 bash stubs/ALTS/start.sh || exit 1
-if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :88 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!
-  export DISPLAY=:88
-  sleep 2
-fi
-cd "$out" && mono SAMSCheckToolTORBETIX.exe
+xvfb=()
+[ -z "${DISPLAY:-}" ] && xvfb=(xvfb-run -a -s "-screen 0 1280x1024x24")
+cd "$out" && "${xvfb[@]}" mono SAMSCheckToolTORBETIX.exe
 cd "$top" && bash stubs/ALTS/stop.sh
-[ -n "${xvfb:-}" ] && kill "$xvfb"
 exit 0

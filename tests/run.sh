@@ -8,7 +8,7 @@ dotnet build tests/SAMSCheckToolTORBETIX.Tests/SAMSCheckToolTORBETIX.Tests.vbpro
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :87 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!
   export DISPLAY=:87
-  sleep 2
+  for i in $(seq 1 20); do xdpyinfo >/dev/null 2>&1 && break; sleep 0.5; done
 fi
 export ALTS_SITE=/tmp/alts-ci
 dotnet build stubs/ALTS/Service -v q -nologo >/dev/null && dotnet build stubs/ALTS/Host -v q -nologo >/dev/null && rm -rf "$ALTS_SITE" && bash stubs/ALTS/start.sh "$ALTS_SITE"
