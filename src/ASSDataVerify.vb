@@ -34,6 +34,7 @@ Public Class ASSDataVerify
         Dim intErrorNo = 0
         If MyVar.dsLolt.Tables.Count > 0 And MyVar.dsPopulation.Tables.Count > 0 Then
             GetSubjects()
+            dgvErrors.DataSource = Nothing
             dt1.Rows.Clear()
             CheckLastPromotion()
             CheckLearnerAttendance()

@@ -72,6 +72,10 @@ Partial Public Class Extracts
         Lstdatabase_T.Items.Clear()
         pbCounter.Value = 0
 
+        ' Under Mono, Text = "" keeps the selected index, so choosing the same item again would raise no event.
+        For Each cmb As ComboBox In {cmbDistrict, cmbAPO, cmbCircuit, cmbAPO_T, cmbCircuit_T, cmbDistrict_T, CmbGrade_T, CmbSubject_T}
+            cmb.SelectedIndex = -1
+        Next
         cmbDistrict.Text = ""
         cmbAPO.Text = ""
         cmbCircuit.Text = ""

@@ -22,6 +22,7 @@ Public Class GetEducators
     Private Sub BtnCountValidate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCountValidate.Click
         ' Only rows are cleared. The columns built at load stay, so counting again replaces the
         ' table instead of adding to it.
+        dgvEducators.DataSource = Nothing
         dt1.Rows.Clear()
         Dim intCount As Integer = Lstdatabase.Items.Count - 1
         Dim intRows As Integer

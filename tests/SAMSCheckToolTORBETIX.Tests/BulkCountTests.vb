@@ -253,6 +253,26 @@ Public Class BulkCountTests
         Assert.Contains("Bojanala,Rustenburg,Rustenburg 2,600100002,Reagile Combined School,60010002,6001,0825550202,Gaborone,O.,Olebile,Male,7408195224082,22908816,Deputy Principal", Exported())
     End Sub
 
+    ' Counting a second folder shows exactly its educators.
+    <Fact> Public Sub GetEducatorsCountsTheSecondFolderAlone()
+        Harness.NewWorkFolder()
+        Dim strFolder As String = MakeSchools()
+        Dim strOther As String = Path.Combine(Harness.WorkFolder, "other")
+        Directory.CreateDirectory(strOther)
+        File.Copy("school2.mdb", Path.Combine(strOther, "school2.mdb"))
+        Dim lstRows As List(Of String)
+        RunTool("btnGetEducators", Sub(f)
+            Dim frm As GetEducators = CType(f, GetEducators)
+            frm.btnBrowseSource.PerformClick()
+            frm.BtnCountValidate.PerformClick()
+            frm.btnBrowseSource.PerformClick()
+            frm.BtnCountValidate.PerformClick()
+            lstRows = Rows(frm.dgvEducators)
+        End Sub, PickFolder(strFolder), PickFolder(strOther))
+        Assert.Equal(4, lstRows.Count)
+        Assert.All(lstRows, Sub(r) Assert.Contains("|600100002|", r))
+    End Sub
+
     <Fact> Public Sub GetEducatorsViewMaxAndBack()
         Harness.NewWorkFolder()
         Dim intMax, intNormal As Integer

@@ -195,6 +195,22 @@ Public Class DataVerifyTests
         Assert.Contains(strLines, Function(s) s.StartsWith("No Persal Number,Mokgatle Nthabiseng,Educator"))
     End Sub
 
+    ' Process on a second database: the grid and the export show exactly its errors table.
+    <Fact> Public Sub ProcessAgainShowsExactlyTheNewErrors()
+        Dim lstTable, lstGrid As List(Of String)
+        RunVerify(Sub(frm)
+                      Process(frm, "school2.mdb")
+                      Process(frm, "school1.mdb")
+                      Dim dgv As DataGridView = Find(Of DataGridView)(frm, "dgvErrors")
+                      lstTable = CType(dgv.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString() & "," & r(1).ToString()).ToList()
+                      lstGrid = dgv.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells(0).Value) & "," & Convert.ToString(r.Cells(1).Value)).ToList()
+                      Find(Of Button)(frm, "btnExport").PerformClick()
+                  End Sub)
+        Assert.Equal(lstTable, lstGrid)
+        Dim strLines() As String = File.ReadAllLines(Directory.GetFiles(Harness.WorkFolder, "Export*.csv").Single())
+        Assert.Equal(lstTable, strLines.Skip(1).Where(Function(s) s.Trim(","c) <> "").Select(Function(s) String.Join(",", s.Split(","c).Take(2))))
+    End Sub
+
     <Fact> Public Sub ExportReportWritesThePdfOfTheErrors()
         RunVerify(Sub(frm)
                       Process(frm, "school2.mdb")

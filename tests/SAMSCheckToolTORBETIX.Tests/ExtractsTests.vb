@@ -150,6 +150,36 @@ Public Class ExtractsTests
                     End Sub)
     End Sub
 
+    ' A second Browse clears the filters, so the same grade and subject, or the same district, can be chosen again
+    ' (a folder, then one file: Mono shows the same dialog form again only after a timer tick has seen it closed).
+    <Fact> Public Sub SameFiltersChosenAgainAfterASecondBrowse()
+        RunExtracts(Sub(frm)
+                        Find(Of TabControl)(frm, "txtSchoolNumber_L").SelectedIndex = 1
+                        Pick(frm, "CmbTerm_T", "Term 2")
+                        For Each strType As String In {"Multiple", "Single"}
+                            Browse(frm, "btnBrowse_T", "cmbCountType_T", strType, If(strType = "Multiple", "schools", "schools/school1.mdb"))
+                            Pick(frm, "CmbGrade_T", "4")
+                            Pick(frm, "CmbSubject_T", "Mathematics")
+                            Pick(frm, "CmbTask", "Task 3")
+                            Pick(frm, "CmbYear_T", "2026")
+                            Find(Of Button)(frm, "BtnTaskAnalysis").PerformClick()
+                            Assert.Equal(If(strType = "Multiple", "2 School(s)", "1 School(s)"), Find(Of TextBox)(frm, "txtSchoolNumber_T").Text)
+                        Next
+                        Find(Of TabControl)(frm, "txtSchoolNumber_L").SelectedIndex = 0
+                        Pick(frm, "cmbSubjects", "Mathematics")
+                        Pick(frm, "cmbTerms", "Term 1")
+                        Pick(frm, "cmbYears", "2026")
+                        For Each strType As String In {"Multiple", "Single"}
+                            Browse(frm, "btnBrowse", "cmbCountType", strType, If(strType = "Multiple", "schools", "schools/school1.mdb"))
+                            Find(Of Button)(frm, "btnSummary").PerformClick()
+                            Pick(frm, "cmbDistrict", "Ngaka Modiri Molema")
+                            Assert.Equal("0 School(s)", Find(Of TextBox)(frm, "txtSchoolNumber").Text)
+                        Next
+                        Find(Of Button)(frm, "btnBack").PerformClick()
+                    End Sub)
+        Assert.Empty(Harness.Messages)
+    End Sub
+
     ' X3: learner attendance of Term 4 over both schools (learners 6 and 12 absent on 2026-11-18 in each), district filter.
     <Fact> Public Sub LearnerAttendanceOfFolderFilterAndExports()
         RunExtracts(Sub(frm)
