@@ -1283,10 +1283,11 @@ Public Class ASSDataVerify
 
             For intGrad As Integer = 1 To intOthers - 1
                 Dim intGrade As Int16 = Convert.ToInt16(dse1.Tables("Enrol").Columns(intGrad).ColumnName)
+                ' The crosstab's rows come sorted by Gender (Female, then Male); a grade's Female column follows its Male one.
                 If dse1.Tables("Enrol").Rows.Count > 2 Then
-                    intGrade = (intGrade * 2) + intM
+                    intGrade = (intGrade * 2) + 1 - intM
                 Else
-                    If dse1.Tables("Enrol").Rows(0).Item(0).ToString = "Female" Then
+                    If dse1.Tables("Enrol").Rows(0).Item(0).ToString = "Male" Then
                         intGrade = (intGrade * 2) + 0
                     Else
                         intGrade = (intGrade * 2) + 1

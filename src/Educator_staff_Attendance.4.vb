@@ -578,7 +578,7 @@ Partial Public Class Educator_staff_Attendance
         Dim objService As New ALTS.Service1
         ' The combo index is used as the row index into dsEducators, and column 1 holds the Persal
         ' number. The combo items must therefore stay in the same order as the table.
-        Dim strPersal As String = dsEducators.Tables(0).Rows(cmbEducators.SelectedIndex).Item(1).ToString
+        Dim strPersal As String
         Dim strResInt As Integer
         Try
 

@@ -95,24 +95,41 @@ Public Class DataVerifyTests
         Assert.Empty(Harness.Messages)
     End Sub
 
-    <Fact> Public Sub CleanSchoolGetsTheCertificate()
-        Dim strReport As String = ""
-        Dim dtSchool As DataTable = Nothing
+    ' Process, then "SDV Certificate"; returns the report's file name and its tables 0 (school) and 2 (enrolment).
+    Private Function Certificate(Optional ByVal strSQL As String = "") As Tuple(Of String, DataTable, DataTable)
+        Dim tplReport As Tuple(Of String, DataTable, DataTable) = Nothing
         RunVerify(Sub(frm)
+                      If strSQL <> "" Then libr.Updater(Find(Of TextBox)(frm, "txtSourceDB").Text, strSQL)
                       Process(frm)
                       Assert.Empty(Errors(frm))
                       Assert.True(Find(Of Button)(frm, "btnAssCert").Enabled)
                       Harness.Answers.Enqueue(Sub(f)
-                                                  strReport = Find(Of Label)(f, "lblReport").Text
-                                                  dtSchool = CType(Find(Of DataGridView)(f, "dgvTable0").DataSource, DataTable)
+                                                  tplReport = Tuple.Create(Find(Of Label)(f, "lblReport").Text, CType(Find(Of DataGridView)(f, "dgvTable0").DataSource, DataTable),
+                                                                           CType(Find(Of DataGridView)(f, "dgvTable2").DataSource, DataTable))
                                                   Find(Of Button)(f, "btnDone").PerformClick()
                                               End Sub)
                       Find(Of Button)(frm, "btnAssCert").PerformClick()
                   End Sub)
-        Assert.Equal("C:\Program Files\SAMSCheckToolTORBETIX\Reports\SDVC.rpt", strReport)
+        Return tplReport
+    End Function
+
+    Private Function Enrolment(ByVal dtEnrol As DataTable) As String
+        Return String.Join(" ", {"GR1Male", "GR1Female", "GR4Male", "GR4Female", "GR10Male", "GR10Female", "TotGR1"}.Select(Function(s) dtEnrol.Rows(0)(s).ToString()))
+    End Function
+
+    <Fact> Public Sub CleanSchoolGetsTheCertificate()
+        Dim tplReport As Tuple(Of String, DataTable, DataTable) = Certificate()
+        Assert.Equal("C:\Program Files\SAMSCheckToolTORBETIX\Reports\SDVC.rpt", tplReport.Item1)
+        Dim dtSchool As DataTable = tplReport.Item2
         Assert.Equal("600100001", dtSchool.Rows(0)("EmisCode"))
         Assert.Equal("15", dtSchool.Rows(0)("LearnerNo").ToString())
         Assert.Equal("014 5921234 : 014 5925678", dtSchool.Rows(0)("Telelphone3"))
+        ' school1: grade 1 has 2 boys and 3 girls, grade 4 3 and 2, grade 10 2 and 3.
+        Assert.Equal("2 3 3 2 2 3 5", Enrolment(tplReport.Item3))
+    End Sub
+
+    <Fact> Public Sub CertificateOfAGirlsSchoolCountsGirlsAsFemale()
+        Assert.Equal("0 3 0 2 0 3 3", Enrolment(Certificate("DELETE FROM Learner_Info WHERE Gender = 'Male'").Item3))
     End Sub
 
     <Fact> Public Sub ProcessWithoutSettingsAsksForThem()

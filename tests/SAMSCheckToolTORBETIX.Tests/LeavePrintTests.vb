@@ -197,6 +197,16 @@ Public Class LeavePrintTests
                      End Sub)
     End Sub
 
+    <Fact> Public Sub TerminationWithoutEducatorAsksForOne()
+        OnAttendance(Sub(f)
+                         CType(Ctl(f, "TbEducator"), TabControl).SelectedIndex = 3
+                         CType(Ctl(f, "cmbReason"), ComboBox).SelectedItem = "Transfer"
+                         Ctl(f, "SaveTermination").PerformClick()
+                     End Sub)
+        Assert.Equal("Please Select educator & Reason for Termination", Harness.LastMessage())
+        Assert.Equal(0, LeaveRows("Select * From Tbl_Termination").Count)
+    End Sub
+
     <Fact> Public Sub TerminationStoredSentAndNoticePrinted()
         Dim strStart As String = Now.AddSeconds(-1).ToString("yyyy-MM-dd HH:mm:ss")
         OnAttendance(Sub(f)
