@@ -55,11 +55,30 @@ Namespace Global.System.Data.OleDb
                         intRows += cmd.ExecuteNonQuery()
                     End Using
                 Next
+                StoreYesNo()
             Catch ex As Mono.Data.Sqlite.SqliteException
                 Throw New Exception(AccessSql.AccessMessage(ex.Message))
             End Try
             Return intRows
         End Function
+
+        ' 'True'/'False' that an INSERT writes into a Yes/No column are stored as 1/0, as Access converts them;
+        ' a text column keeps the text.
+        Private Sub StoreYesNo()
+            Dim mInsert As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(CommandText, "^\s*INSERT\s+INTO\s+(\[[^\]]+\]|\w+).*'(?:True|False)'", AccessSql.RX)
+            If Not mInsert.Success Then Exit Sub
+            Dim lstYesNo As New List(Of String)
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand("SELECT * FROM " & mInsert.Groups(1).Value & " LIMIT 0", Connection.conSqlite), rdr As Mono.Data.Sqlite.SqliteDataReader = cmd.ExecuteReader()
+                For i As Integer = 0 To rdr.FieldCount - 1
+                    If rdr.GetFieldType(i) Is GetType(Boolean) Then lstYesNo.Add("[" & rdr.GetName(i) & "]")
+                Next
+            End Using
+            For Each strColumn As String In lstYesNo
+                Using cmd As New Mono.Data.Sqlite.SqliteCommand("UPDATE " & mInsert.Groups(1).Value & " SET " & strColumn & " = (" & strColumn & " = 'True') WHERE " & strColumn & " IN ('True', 'False')", Connection.conSqlite)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Sub
 
         ' The rows of the query, opening and closing the connection if it is closed. A statement that
         ' returns no rows (Fill of a DELETE) gives a table without columns.
@@ -99,8 +118,9 @@ Namespace Global.System.Data.OleDb
                     ' A computed column (no declared type) of whole numbers, e.g. Sum or 0 As X, is
                     ' Double, so that later rows and the caller can put fractions in it.
                     If rdr.GetDataTypeName(i) = "" AndAlso typColumn Is GetType(Long) Then typColumn = GetType(Double)
-                    ' A declared whole-number column is Access's Long Integer: Int32.
+                    ' A declared whole-number column is Access's Long Integer: Int32; a REAL column is Access's Double.
                     If typColumn Is GetType(Long) Then typColumn = GetType(Integer)
+                    If typColumn Is GetType(Single) Then typColumn = GetType(Double)
                     ' A repeated name gets 1, 2, ... appended, as a DataAdapter does. SQLite names a
                     ' column taken from a bracketed join by its place there (ID:1); Access by its name.
                     Dim strName As String = Text.RegularExpressions.Regex.Replace(rdr.GetName(i), ":\d+$", "")
@@ -115,7 +135,7 @@ Namespace Global.System.Data.OleDb
                     For i As Integer = 0 To rdr.FieldCount - 1
                         ' A value that does not fit its declared type (e.g. 0 in a date column) reads as Null.
                         Try
-                            objValues(i) = rdr.GetValue(i)
+                            objValues(i) = If(rdr.GetFieldType(i) Is GetType(Single), rdr.GetDouble(i), rdr.GetValue(i))
                         Catch ex As Exception
                             objValues(i) = DBNull.Value
                         End Try
@@ -252,14 +272,13 @@ Namespace Global.System.Data.OleDb
     Friend NotInheritable Class AccessSql
         ' An operand of & or + or of a comparison: masked literal, ?, number or (qualified) column.
         Private Const OPERAND As String = "(?:\x01\d+\x02|\?|\d+(?:\.\d+)?|(?:\[[^\]]+\]|[A-Za-z_]\w*)(?:\.(?:\[[^\]]+\]|[A-Za-z_]\w*))?)(?![\w\.])(?!\s*\()"
-        Private Const RX As Text.RegularExpressions.RegexOptions = Text.RegularExpressions.RegexOptions.IgnoreCase Or Text.RegularExpressions.RegexOptions.Singleline
+        Friend Const RX As Text.RegularExpressions.RegexOptions = Text.RegularExpressions.RegexOptions.IgnoreCase Or Text.RegularExpressions.RegexOptions.Singleline
 
         ' The SQLite statements for one Access statement. blnPivot: TRANSFORM gives two queries, the row
         ' headings and the cells, for Pivot.
         Shared Function Translate(ByVal strAccess As String, ByRef blnPivot As Boolean) As List(Of String)
             Dim lstLiterals As New List(Of String)
-            Dim blnInsert As Boolean = Test(strAccess, "^\s*INSERT\b")
-            Dim s As String = Text.RegularExpressions.Regex.Replace(strAccess, "'(?:[^']|'')*'", Function(m) Keep(lstLiterals, TextLiteral(m.Value, blnInsert)))
+            Dim s As String = Text.RegularExpressions.Regex.Replace(strAccess, "'(?:[^']|'')*'", Function(m) Keep(lstLiterals, TextLiteral(m.Value)))
             ' #date# literals (written in the current culture, with or without time) -> ISO text.
             s = Text.RegularExpressions.Regex.Replace(s, "#([^#\x01]+)#", Function(m) Keep(lstLiterals, DateLiteral(m)))
             s = s.Trim().TrimEnd(";"c).Trim()
@@ -324,11 +343,8 @@ Namespace Global.System.Data.OleDb
             Return Sub1(s, "((?:\[[^\]]+\]|\w+)\s+)(?:TEXT|MEMO)\b(\s*\(\s*\d+\s*\))?", "$1TEXT$2 COLLATE NOCASE")
         End Function
 
-        ' 'True'/'False' written into an INSERT are Yes/No values; a text that is a date in the current
-        ' culture's short (date) or general (date and time) form is a date.
-        Private Shared Function TextLiteral(ByVal strLiteral As String, ByVal blnInsert As Boolean) As String
-            If blnInsert AndAlso strLiteral = "'True'" Then Return "1"
-            If blnInsert AndAlso strLiteral = "'False'" Then Return "0"
+        ' A text that is a date in the current culture's short (date) or general (date and time) form is a date.
+        Private Shared Function TextLiteral(ByVal strLiteral As String) As String
             Dim fmt As Globalization.DateTimeFormatInfo = Globalization.CultureInfo.CurrentCulture.DateTimeFormat
             Dim datValue As Date
             If Date.TryParseExact(strLiteral.Trim("'"c), {fmt.ShortDatePattern & " " & fmt.LongTimePattern, fmt.ShortDatePattern}, fmt, Globalization.DateTimeStyles.None, datValue) Then

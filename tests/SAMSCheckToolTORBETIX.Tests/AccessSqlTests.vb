@@ -18,6 +18,20 @@ Public Class AccessSqlTests
         Assert.Equal(5, Rows("SELECT ID FROM Learner_Info WHERE AssignClass = False").Rows.Count)
     End Sub
 
+    <Fact> Public Sub TrueAndFalseTextIsYesNoOnlyInYesNoColumns()
+        Harness.NewWorkFolder()
+        libr.Updater("school1.mdb", "INSERT INTO Educators (FName, PreGradeR, GradeR) VALUES ('Lerato', 'True', 'False')")
+        libr.Updater("school1.mdb", "INSERT INTO Promotions (YearPromoted, Processed) VALUES (2026, 'False')")
+        Assert.Equal({"True", "False"}, Rows("SELECT PreGradeR, GradeR FROM Educators WHERE FName = 'Lerato'").Rows(0).ItemArray)
+        Assert.Equal(False, Rows("SELECT Processed FROM Promotions WHERE Processed = False").Rows.Cast(Of DataRow)().Single()(0))
+    End Sub
+
+    <Fact> Public Sub RealColumnsReadAsDouble()
+        Harness.NewWorkFolder()
+        libr.Updater("school1.mdb", "UPDATE LearnerCass SET Mark = 86.95 WHERE ID = 1")
+        Assert.Equal(86.95, CDbl(Rows("SELECT Mark FROM LearnerCass WHERE ID = 1").Rows(0)(0)))
+    End Sub
+
     <Fact> Public Sub TextJoinsIIfTopAndCaseInsensitiveComparison()
         Harness.NewWorkFolder()
         Dim dt As DataTable = Rows("SELECT TOP 1 Tel1Code + Tel1 AS Tel, FName & ' ' & SName AS FullName, IIf(Gender = 'Male', 'M', 'F') AS G FROM Educators WHERE FName = 'THABO'")
