@@ -8,7 +8,7 @@ top=$(pwd)
 dotnet build src/SAMSCheckToolTORBETIX.vbproj -v q -nologo || exit 1
 dotnet build stubs/ALTS/Service -v q -nologo >/dev/null && dotnet build stubs/ALTS/Host -v q -nologo >/dev/null || exit 1
 out=$top/src/bin/Debug/net48
-[ -f "$out/school1.mdb" ] || bash stubs/school/make.sh "$out"
+bash stubs/school/make.sh "$out"
 bash stubs/ALTS/start.sh || exit 1
 xvfb=()
 [ -z "${DISPLAY:-}" ] && xvfb=(xvfb-run -a -s "-screen 0 1280x1024x24")
