@@ -122,6 +122,15 @@ Public Class MainMenu
 
     Function GetOnlineLeaveCredits() As DataSet
         Dim ds As New DataSet
+        Try
+            ds = New ALTS.Service1().GetLeaveCredits(MyVar.strEmisCode)
+        Catch ex As Exception
+            If ex.Message.ToString.Contains("remote") Then
+                MessageBox.Show("Check Your Internet Connection and try again", "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            Else
+                MessageBox.Show(ex.Message.ToString, "Exception!", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
+            End If
+        End Try
         Return (ds)
     End Function
 

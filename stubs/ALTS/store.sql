@@ -1,5 +1,6 @@
 -- Stand-in for the provincial web service's reference data: the leave types (IDs as in the
--- program's tbl_LeaveTypes, src/EducatorAttendance.sql) and the yearly leave credit of each; start.sh loads it into a new store.
+-- program's tbl_LeaveTypes, src/EducatorAttendance.sql) and the yearly leave credit of each, and the register of
+-- the sample schools' employees (stubs/school: educators and staff with a Persal number); start.sh loads it into a new store.
 CREATE TABLE LeaveTypes (ID INTEGER PRIMARY KEY, LeaveType TEXT, Credits INTEGER);
 INSERT INTO LeaveTypes (ID, LeaveType, Credits) VALUES
 (1, 'Annual', 22),
@@ -29,3 +30,8 @@ INSERT INTO LeaveTypes (ID, LeaveType, Credits) VALUES
 (25, 'Unpaid Leave for continuity of service', 0),
 (26, 'Pre-natal', 0),
 (27, 'Incapacity Leave', 0);
+CREATE TABLE Employees (PersalNumber TEXT, EmisNo TEXT);
+INSERT INTO Employees (PersalNumber, EmisNo) VALUES
+('21843567', '600100001'), ('22019834', '600100001'), ('23450912', '600100001'), ('25507781', '600100001'), ('26631045', '600100001'),
+('27104456', '600100001'), ('24418820', '600100001'), ('28830127', '600100001'),
+('20117734', '600100002'), ('22908816', '600100002'), ('25992043', '600100002'), ('27719903', '600100002'), ('24650318', '600100002');

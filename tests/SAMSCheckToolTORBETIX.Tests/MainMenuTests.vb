@@ -37,6 +37,8 @@ Public Class MainMenuTests
         Assert.Equal("C:\ExportData\EducatorAttendance600100001.mdb", MyVar.strLeaveDB)
         Assert.True(IO.File.Exists(MyVar.strLeaveDB))
         Assert.Equal(8, libr.GetResult(MyVar.strLeaveDB, "SELECT PersalNo FROM tbl_Educators").Tables(0).Rows.Count)
+        ' The leave credits come down for the 5 educators and 3 staff, six leave types each.
+        Assert.Equal(48, libr.GetResult(MyVar.strLeaveDB, "SELECT tbl_LeaveCredits.Persal FROM tbl_LeaveCredits INNER JOIN tbl_Educators ON tbl_LeaveCredits.Persal = tbl_Educators.PersalNo").Tables(0).Rows.Count)
 
         ' Another start updates the educators it knows and inserts none twice.
         libr.Updater(MyVar.strDBPath, "UPDATE Educators SET FName = 'Thabang' WHERE PersalNumber = '21843567'")

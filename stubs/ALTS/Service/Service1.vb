@@ -24,11 +24,13 @@ Public Class Service1
 
     <WebMethod()>
     Public Function GetLeaveCredits(ByVal strEmisNo As String) As DataSet
-        ' One yearly credit per stored educator and leave type (LeaveTypes comes from store.sql).
+        ' One yearly credit per leave type for each of the school's employees in the register and each one uploaded
+        ' (LeaveTypes and Employees come from store.sql).
         Store.EnsureTable("Educators", "PersalNumber")
         Return Store.GetData("LeaveCredits", "SELECT e.PersalNumber AS Persal, t.ID AS LeaveID, t.LeaveType AS LeaveType, " &
-                             "t.Credits AS Credits, CAST(@p1 AS INTEGER) AS Year FROM Educators e, LeaveTypes t " &
-                             "WHERE e.EmisNo = @p0 AND t.Credits > 0 ORDER BY e.PersalNumber, t.ID", strEmisNo, Now.Year)
+                             "t.Credits AS Credits, CAST(@p1 AS INTEGER) AS Year FROM (SELECT PersalNumber FROM Employees WHERE EmisNo = @p0 " &
+                             "UNION SELECT PersalNumber FROM Educators WHERE EmisNo = @p0) e, LeaveTypes t " &
+                             "WHERE t.Credits > 0 ORDER BY e.PersalNumber, t.ID", strEmisNo, Now.Year)
     End Function
 
     <WebMethod()>
