@@ -213,7 +213,7 @@ Public Class BulkCountTests
     <Fact> Public Sub PassFailRules()
         Harness.NewWorkFolder()
         Dim strFolder As String = MakeSchools()
-        RunSql(Path.Combine(strFolder, "school3.mdb"), "DELETE FROM LearnerPromotion WHERE ReportId = 5 AND LearnerId = 1")
+        RunSql(Path.Combine(strFolder, "school3.mdb"), "DELETE FROM LearnerPromotion WHERE LearnerId = 1 AND ReportId = (SELECT CycleId FROM ReportCycles WHERE Term = 1 AND DataYear = '" & Now.Year & "')")
         RunSql("CheckToolDataSet.mdb", "UPDATE NWMasterList SET [FUNDING TYPE] = 'INDEPENDENT' WHERE [EMIS NUMBER] = 600100005")
         Dim lstTerm, lstMonthly As List(Of String)
         RunTool("btnBulkCount", Sub(f)

@@ -180,7 +180,7 @@ Public Class ExtractsTests
         Assert.Empty(Harness.Messages)
     End Sub
 
-    ' X3: learner attendance of Term 4 over both schools (learners 6 and 12 absent on 2026-11-18 in each), district filter.
+    ' X3: learner attendance of Term 4 over both schools (learners 6 and 12 absent on 18 November of the current year in each), district filter.
     <Fact> Public Sub LearnerAttendanceOfFolderFilterAndExports()
         RunExtracts(Sub(frm)
                         Find(Of TabControl)(frm, "txtSchoolNumber_L").SelectedIndex = 2
@@ -212,7 +212,7 @@ Public Class ExtractsTests
     End Sub
 
     ' One database chosen by file on tabs 2 and 3: a learner without the task's mark is absent and left out of the
-    ' average; Term 1's absentees are those of the first quarter (learner 2 of grade 1, on 2026-03-10).
+    ' average; Term 1's absentees are those of the first quarter (learner 2 of grade 1, on 10 March of the current year).
     <Fact> Public Sub OneDatabaseAbsentWithoutMarkAndTermQuarter()
         RunExtracts(Sub(frm)
                         Dim libr As New Library

@@ -12,7 +12,6 @@ Public Module Harness
     Public WorkFolder As String
     Private WithEvents tmrAnswer As Timer
     Private frmAnswered As Form
-    Private objConfigSystem As Object
     Private frmWaiting As Form
     Private datWaiting As Date
     ' Dialogs the program opened and closed without disposing: Mono's finalizer of such a form fails when its owner
@@ -30,10 +29,12 @@ Public Module Harness
         Dim psi As New ProcessStartInfo("bash", """" & Path.Combine(RepoRoot, "stubs/school/make.sh") & """ """ & WorkFolder & """") With {.UseShellExecute = False}
         Process.Start(psi).WaitForExit()
         Directory.SetCurrentDirectory(WorkFolder)
-        ' In the test's app domain, Mono's System.Web takes over the configuration once a web-service call has run;
-        ' each test starts again with the program's own App.config.
+        ' In the test's app domain (not in the program's), Mono's System.Web takes over the configuration at the first
+        ' web-service call and then finds no appSettings: the take-over is made here, before the test, and each test
+        ' starts again with the program's own App.config.
+        Dim objWebServices As Object = System.Web.Services.Configuration.WebServicesSection.Current
         Dim fiConfigSystem As Reflection.FieldInfo = GetType(System.Configuration.ConfigurationManager).GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
-        If objConfigSystem Is Nothing Then objConfigSystem = fiConfigSystem.GetValue(Nothing) Else fiConfigSystem.SetValue(Nothing, objConfigSystem)
+        fiConfigSystem.SetValue(Nothing, Activator.CreateInstance(GetType(System.Configuration.ConfigurationManager).Assembly.GetType("System.Configuration.ClientConfigurationSystem"), True))
         For Each frmDialog As Form In lstDialogs
             If Not frmDialog.IsDisposed Then frmDialog.Dispose()
         Next

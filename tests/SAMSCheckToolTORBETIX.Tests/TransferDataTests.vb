@@ -99,7 +99,8 @@ Public Class TransferDataTests
         Merge(Sub(f) Click(f, "btnTransfer"))
         Assert.Equal("Data Transfered", Harness.LastMessage())
         Assert.Equal(8L, Sql(strDest, "SELECT count(*) FROM Absentees"))
-        Assert.Equal(208L, Sql(strDest, "SELECT count(*) FROM StaffAbsenteeStatistics"))
+        ' Both schools capture every week from 2026 to the end of the current year (104 rows in 2026).
+        Assert.Equal(2 * Sql(strSource, "SELECT count(*) FROM StaffAbsenteeStatistics"), Sql(strDest, "SELECT count(*) FROM StaffAbsenteeStatistics"))
         Assert.Equal(2L, Sql(strDest, "SELECT count(*) FROM StaffLeave WHERE Type = 'Maternity Leave' AND DateStart = '2026-08-03 00:00:00' AND Days = 84"))
     End Sub
 
