@@ -223,7 +223,7 @@ ORDER BY ls.LearnerId, c.CriterionId;
 
 -- The report cycles of the years with marks and of the current year (promotions are looked up in it).
 INSERT INTO ReportCycles (Name, Term, DataYear)
-SELECT 'Term ' || t.n, t.n, y.column1 FROM (SELECT '2022' AS column1 UNION SELECT '2026' UNION SELECT strftime('%Y', 'now')) y,
+SELECT 'Term ' || t.n, t.n, y.column1 FROM (SELECT '2022' AS column1 UNION SELECT '2026' UNION SELECT strftime('%Y', 'now', 'localtime')) y,
      (SELECT 1 AS n UNION SELECT 2 UNION SELECT 3 UNION SELECT 4) t
 ORDER BY y.column1, t.n;
 
@@ -239,14 +239,14 @@ JOIN ReportCycles r ON m.SubHeading = 'Term' || r.Term AND r.DataYear = m.DataYe
 ORDER BY r.CycleId, m.LearnerId, m.Subjectid;
 
 INSERT INTO LearnerPromotion (LearnerId, ReportId, PromotionDecision)
-SELECT l.ID, r.CycleId, 'Promoted' FROM Learner_Info l, ReportCycles r WHERE r.DataYear = strftime('%Y', 'now') ORDER BY r.CycleId, l.ID;
+SELECT l.ID, r.CycleId, 'Promoted' FROM Learner_Info l, ReportCycles r WHERE r.DataYear = strftime('%Y', 'now', 'localtime') ORDER BY r.CycleId, l.ID;
 
 INSERT INTO Promotions (YearPromoted, Processed) VALUES (2024, 1), (2025, 1);
 
 -- Learners absent in the current year (the attendance analysis takes the terms as its quarters).
 INSERT INTO Absentees (LearnerId, DateAbsent, Reason) VALUES
- (2, strftime('%Y-03-10 00:00:00', 'now'), 'Sick'), (7, strftime('%Y-05-12 00:00:00', 'now'), 'Sick'),
- (6, strftime('%Y-11-18 00:00:00', 'now'), 'Sick'), (12, strftime('%Y-11-18 00:00:00', 'now'), 'Family matters');
+ (2, strftime('%Y-03-10 00:00:00', 'now', 'localtime'), 'Sick'), (7, strftime('%Y-05-12 00:00:00', 'now', 'localtime'), 'Sick'),
+ (6, strftime('%Y-11-18 00:00:00', 'now', 'localtime'), 'Sick'), (12, strftime('%Y-11-18 00:00:00', 'now', 'localtime'), 'Family matters');
 
 INSERT INTO DisciplinaryRecords (LearnerId, [Date], Description) VALUES (12, '2026-06-03 00:00:00', 'Late coming');
 
@@ -275,7 +275,7 @@ INSERT INTO EducatorSubjectsTaught (EducatorId, SubjectId, SubjectCode, DataYear
 SELECT v.column1, s.Id, s.Code, y.column1
 FROM (VALUES (1, 17), (2, 1), (2, 2), (2, 3), (2, 4), (3, 13), (3, 15), (3, 16), (4, 5), (4, 6), (4, 7), (4, 8), (4, 9), (4, 10),
              (5, 11), (5, 12), (5, 14)) v
-JOIN Subjects s ON s.Id = v.column2, (SELECT CAST(strftime('%Y', 'now') + column1 AS TEXT) AS column1 FROM (VALUES (-1), (0), (1))) y
+JOIN Subjects s ON s.Id = v.column2, (SELECT CAST(strftime('%Y', 'now', 'localtime') + column1 AS TEXT) AS column1 FROM (VALUES (-1), (0), (1))) y
 ORDER BY y.column1, v.column1, s.Id;
 
 INSERT INTO StaffMembers (StaffID, PersalNumber, Initials, FName, SName, Title, Gender, BirthDate, IDNumber, PersonnelCategory, DateJoined) VALUES
@@ -289,7 +289,7 @@ UPDATE StaffMembers SET Race = 'African/Black', Status = 'C', EmployType = 'Perm
 -- Attendance and leave ----------------------------------------------------------------------
 
 -- Every week from 2026 to the end of the current year captured for educators (E) and staff (S).
-WITH RECURSIVE f(d) AS (SELECT '2026-01-02' UNION ALL SELECT date(d, '+7 days') FROM f WHERE d < max('2026-12-25', date('now', 'start of year', '+1 year', '-7 days')))
+WITH RECURSIVE f(d) AS (SELECT '2026-01-02' UNION ALL SELECT date(d, '+7 days') FROM f WHERE d < max('2026-12-25', date('now', 'localtime', 'start of year', '+1 year', '-7 days')))
 INSERT INTO StaffAbsenteeStatistics (WeekId, Category)
 SELECT f.d || ' 00:00:00', c.column1 FROM f, (VALUES ('E'), ('S')) c ORDER BY f.d, c.column1;
 
