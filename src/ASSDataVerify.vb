@@ -776,6 +776,10 @@ Public Class ASSDataVerify
 
     End Sub
 
+    Private Sub ASSDataVerify_SizeChanged(sender As Object, e As EventArgs) Handles MyBase.SizeChanged
+        If chbViewMax.Checked Then PanelPosition()
+    End Sub
+
     Private Sub chbViewMax_CheckedChanged(sender As Object, e As EventArgs) Handles chbViewMax.CheckedChanged
         PanelPosition()
     End Sub

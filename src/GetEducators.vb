@@ -319,6 +319,10 @@ Public Class GetEducators
         Me.Close()
     End Sub
 
+    Private Sub GetEducators_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
+        If chbViewMax.Checked Then PanelPosition()
+    End Sub
+
     Private Sub chbViewMax_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbViewMax.CheckedChanged
         Call PanelPosition()
     End Sub

@@ -280,6 +280,8 @@ Public Class BulkCountTests
             Dim frm As GetEducators = CType(f, GetEducators)
             frm.chbViewMax.Checked = True
             intMax = frm.Width - frm.dgvEducators.Width
+            frm.Size = New Size(1100, 800)
+            Assert.Equal(New Size(690, 590), frm.dgvEducators.Size)
             frm.chbViewMax.Checked = False
             intNormal = frm.dgvEducators.Width
         End Sub)

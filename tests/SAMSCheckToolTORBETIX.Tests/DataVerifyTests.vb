@@ -260,6 +260,8 @@ Public Class DataVerifyTests
         RunVerify(Sub(frm)
                       Find(Of CheckBox)(frm, "chbViewMax").Checked = True
                       Assert.Equal(frm.Width - 50, Find(Of DataGridView)(frm, "dgvErrors").Width)
+                      frm.Size = New Size(1100, 800)
+                      Assert.Equal(New Size(1050, 550), Find(Of DataGridView)(frm, "dgvErrors").Size)
                       Find(Of CheckBox)(frm, "chbViewMax").Checked = False
                       Assert.Equal(904, Find(Of DataGridView)(frm, "dgvErrors").Width)
                   End Sub)
