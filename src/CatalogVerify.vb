@@ -86,7 +86,7 @@ Public Class CatalogVerify
         txtISBN.Text = dgvTextBookList.Rows(curRow).Cells("ISBN").Value.ToString
         txtAuthor.Text = dgvTextBookList.Rows(curRow).Cells("Author").Value.ToString
         cmbPubs.Text = dgvTextBookList.Rows(curRow).Cells("Publisher").Value.ToString
-        txtPrice.Text = Convert.ToDouble(dgvTextBookList.Rows(curRow).Cells("UPrice").Value)
+        txtPrice.Text = If(IsDBNull(dgvTextBookList.Rows(curRow).Cells("UPrice").Value), "", Convert.ToDouble(dgvTextBookList.Rows(curRow).Cells("UPrice").Value).ToString())
     End Sub
 
     ''' <summary>
@@ -104,7 +104,7 @@ Public Class CatalogVerify
         txtISBN.Text = dgvTextBookList.Rows(curRow).Cells("ISBN").Value.ToString
         txtAuthor.Text = dgvTextBookList.Rows(curRow).Cells("Author").Value.ToString
         cmbPubs.Text = dgvTextBookList.Rows(curRow).Cells("Publisher").Value.ToString
-        txtPrice.Text = Convert.ToDouble(dgvTextBookList.Rows(curRow).Cells("UPrice").Value)
+        txtPrice.Text = If(IsDBNull(dgvTextBookList.Rows(curRow).Cells("UPrice").Value), "", Convert.ToDouble(dgvTextBookList.Rows(curRow).Cells("UPrice").Value).ToString())
     End Sub
 
     Function GetOrderingBooks() As DataSet
