@@ -54,7 +54,8 @@ Partial Public Class Educator_staff_Attendance
             End If
 
         Catch ex As Exception
-            ex.Message.ToString()
+            MessageBox.Show(ex.Message)
+            Return False
         End Try
 
         Return True
@@ -281,13 +282,13 @@ Partial Public Class Educator_staff_Attendance
             ' and Sunday (1) gives +5 to the following Friday.
             iDayofweek = 6 - (Weekday(dtpTransDate.Value))
             DayofWeekCheck2 = iDayofweek
-            strweekend = Convert.ToDateTime(DateAdd(DateInterval.Day, DayofWeekCheck2, dtpTransDate.Value.Date)).ToShortDateString()
+            strweekend = Convert.ToDateTime(DateAdd(DateInterval.Day, DayofWeekCheck2, dtpTransDate.Value.Date)).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
 
             ' The WHERE tests StaffAbsentees columns, so only educators with an absence row on the
             ' chosen date are returned. The 'N/A' and 0 literals fill the leave columns that an
             ' absence row does not have.
-            strAbsent = "SELECT Educators.PersalNumber, Educators.Initials, Educators.SName,IDNumber, 'N/A' AS LType,  StaffAbsentees.DateAbsent, 'N/A' AS DateEnd, 'N/A' AS Ldays, 0 AS Credits FROM StaffAbsentees RIGHT JOIN Educators ON StaffAbsentees.Staffid = Educators.EdID Where StaffAbsentees.DateAbsent = #" & strStartDate & "# and Educators.Status ='C' and StaffAbsentees.Category='E'"
+            strAbsent = "SELECT Educators.PersalNumber, Educators.Initials, Educators.SName,IDNumber, 'N/A' AS LType,  StaffAbsentees.DateAbsent, 'N/A' AS DateEnd, 'N/A' AS Ldays, 0 AS Credits FROM StaffAbsentees RIGHT JOIN Educators ON StaffAbsentees.Staffid = Educators.EdID Where StaffAbsentees.DateAbsent = #" & Convert.ToDateTime(strStartDate).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and Educators.Status ='C' and StaffAbsentees.Category='E'"
 
             ' The week counts as captured only if StaffAbsenteeStatistics holds a category 'E' row
             ' whose WeekId is exactly that Friday.

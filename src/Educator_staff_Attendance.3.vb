@@ -32,10 +32,9 @@ Partial Public Class Educator_staff_Attendance
             ' Saturday gives -1, one day back.
             Dim int6 As Integer = 6 - Weekday(Me.dtpTransDateStaff.Value, vbSunday)
 
-            CurrentWeekDate = (Convert.ToDateTime(DateAdd(DateInterval.Day, int6, Me.dtpTransDateStaff.Value.Date))).ToShortDateString()
+            CurrentWeekDate = (Convert.ToDateTime(DateAdd(DateInterval.Day, int6, Me.dtpTransDateStaff.Value.Date))).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
-            ' The date goes into an Access #...# literal as a culture-dependent short date string,
-            ' so that string must be one the database reads as the same day.
+            ' Access reads a #...# literal month first, so the queries write the date that way.
             CurrentDateTransacted = Convert.ToDateTime(Me.dtpTransDate.Text).ToShortDateString()
 
             ' The WHERE conditions on StaffAbsentees columns drop staff with no absence row, so
@@ -44,7 +43,7 @@ Partial Public Class Educator_staff_Attendance
             Staff_SQLString = "SELECT StaffMembers.PersalNumber, StaffMembers.Initials, StaffMembers.SName," & _
                             "StaffMembers.IDNumber, 'N/A' AS LType, StaffAbsentees.DateAbsent, 'N/A' AS DateStart, 'N/A' AS DateEnd, " & _
                             "'N/A' AS Ldays, 0 AS Credits FROM StaffAbsentees RIGHT JOIN StaffMembers ON StaffAbsentees.Staffid = StaffMembers.StaffID " & _
-                            "Where StaffAbsentees.DateAbsent = #" & CurrentDateTransacted & "# and StaffMembers.Status ='C' and StaffMembers.PersalNumber<>'0' and StaffMembers.PersalNumber<>'' and StaffAbsentees.Category='S'"
+                            "Where StaffAbsentees.DateAbsent = #" & Convert.ToDateTime(CurrentDateTransacted).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and StaffMembers.Status ='C' and StaffMembers.PersalNumber<>'0' and StaffMembers.PersalNumber<>'' and StaffAbsentees.Category='S'"
 
             ' The week is keyed by its Friday date. Only a Category 'S' row for that Friday shows
             ' staff attendance was saved for the week, even when nobody was absent.
@@ -411,7 +410,7 @@ Partial Public Class Educator_staff_Attendance
         Dim ds As New DataSet
         Dim SourceDB As String = strSourceDB
 
-        Dim TheDate As String = Convert.ToDateTime(Me.dtpTransDate.Text).ToShortDateString()
+        Dim TheDate As String = Convert.ToDateTime(Me.dtpTransDate.Text).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
         ' Joins Educators on EdID and takes absences of every category for the day in
         ' dtpTransDate.
@@ -425,7 +424,7 @@ Partial Public Class Educator_staff_Attendance
         Dim ds As New DataSet
         Dim SourceDB As String = strSourceDB
 
-        Dim TheDate As String = Convert.ToDateTime(Me.dtpTransDate.Text).ToShortDateString()
+        Dim TheDate As String = Convert.ToDateTime(Me.dtpTransDate.Text).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
         ' Same as GetAbsentees but joined to StaffMembers on StaffID, still using dtpTransDate
         ' rather than the staff picker.

@@ -279,7 +279,7 @@ Namespace Global.System.Data.OleDb
         Shared Function Translate(ByVal strAccess As String, ByRef blnPivot As Boolean) As List(Of String)
             Dim lstLiterals As New List(Of String)
             Dim s As String = Text.RegularExpressions.Regex.Replace(strAccess, "'(?:[^']|'')*'", Function(m) Keep(lstLiterals, TextLiteral(m.Value)))
-            ' #date# literals (written in the current culture, with or without time) -> ISO text.
+            ' #date# literals (read month first as Access does, else in the current culture; with or without time) -> ISO text.
             s = Text.RegularExpressions.Regex.Replace(s, "#([^#\x01]+)#", Function(m) Keep(lstLiterals, DateLiteral(m)))
             s = s.Trim().TrimEnd(";"c).Trim()
             ' Named parameters are positional in OleDb.
@@ -355,8 +355,8 @@ Namespace Global.System.Data.OleDb
 
         Private Shared Function DateLiteral(ByVal m As Text.RegularExpressions.Match) As String
             Dim datValue As Date
-            If Date.TryParse(m.Groups(1).Value, Globalization.CultureInfo.CurrentCulture, Globalization.DateTimeStyles.AllowWhiteSpaces, datValue) OrElse
-               Date.TryParse(m.Groups(1).Value, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.AllowWhiteSpaces, datValue) Then
+            If Date.TryParse(m.Groups(1).Value, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.AllowWhiteSpaces, datValue) OrElse
+               Date.TryParse(m.Groups(1).Value, Globalization.CultureInfo.CurrentCulture, Globalization.DateTimeStyles.AllowWhiteSpaces, datValue) Then
                 Return "'" & DbValue(datValue).ToString & "'"
             End If
             Return m.Value
