@@ -5,8 +5,9 @@ Partial Public Class Educator_staff_Attendance
 
     Private Sub BtnReverse_Click(sender As System.Object, e As System.EventArgs) Handles BtnReverse.Click
         Dim f As New ReverseLeave
-        ' A current row is required. With an empty grid CurrentRow is Nothing and the lookup
-        ' fails.
+        ' A current row is required. With an empty grid CurrentRow is Nothing and nothing is
+        ' done.
+        If dgvLeave_Uploaded.CurrentRow Is Nothing Then Exit Sub
         Dim intRow As Integer = dgvLeave_Uploaded.CurrentRow.Index
         'Application ID
         MyVar.AppID = dgvLeave_Uploaded("BarcodeID", intRow).Value
