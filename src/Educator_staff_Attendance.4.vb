@@ -221,8 +221,8 @@ Partial Public Class Educator_staff_Attendance
         Dim strSQL As String = "Insert into EducatorAttendance (EmisNo, Institution, PersalNumber, Initials, SName, IDNumber, LeaveType, StartDate, EndDate, LeaveDays, Approval, TheDaTe, Uploaded) " & _
                                "Values (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, 1, ?, 0)"
         ' Column 0 is the Approve tick and column 1 the Saved tick in both leave grids. The tick
-        ' is read through EditedFormattedValue because the column's TrueValue and FalseValue are
-        ' both empty.
+        ' is read through EditedFormattedValue because an unticked cell holds the column's
+        ' FalseValue, an empty string.
         For Each dgvRow As DataGridViewRow In dgv.Rows
             If CBool(dgvRow.Cells(0).EditedFormattedValue) AndAlso Not CBool(dgvRow.Cells(1).Value) Then
                 drv = CType(dgvRow.DataBoundItem, DataRowView)

@@ -349,7 +349,7 @@ Partial Class Educator_staff_Attendance
         Me.Approve.FalseValue = ""
         Me.Approve.HeaderText = "Approve"
         Me.Approve.Name = "Approve"
-        Me.Approve.TrueValue = ""
+        Me.Approve.TrueValue = True
         Me.Approve.Width = 50
         '
         'Saved
