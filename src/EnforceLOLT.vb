@@ -5,6 +5,7 @@ Public Class EnforceLOLT
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         Dim intUpdatedRows As Integer
+        Dim strErrors As String = ""
 
         Dim intRow, intClass, intLanguageID As Integer
         Dim drLanguage As DataRow()
@@ -20,9 +21,8 @@ Public Class EnforceLOLT
                 Dim drgCombo As DataGridViewComboBoxCell = _
                     DirectCast((dgvLOLT.Rows(I).Cells(2)), DataGridViewComboBoxCell)
 
-                ' A cell with no language chosen holds Nothing, so Trim throws and the Catch skips
-                ' that class.
-                strLanguageName = (drgCombo.Value)
+                ' A cell with no language chosen reads as an empty string, so that class is skipped.
+                strLanguageName = Convert.ToString(drgCombo.Value)
                 If strLanguageName.Trim <> "" Then
 
                     drLanguage = dsLanguages.Tables(0).Select("Name = '" & strLanguageName & "'")
@@ -48,11 +48,13 @@ Public Class EnforceLOLT
                     End If
                 End If
             Catch ex As Exception
-
+                strErrors &= ex.Message & vbCrLf
             End Try
         Next
-        ' intRow rises at most once per class, so this always holds.
-        If intRow <= rowsClasses Then
+        ' Success is reported only when some class was updated and none failed.
+        If strErrors <> "" Then
+            MessageBox.Show("Some classes were not updated:" & vbCrLf & strErrors)
+        ElseIf intRow > 0 Then
             MessageBox.Show("LOLT is enforced to all learner")
         End If
         Me.Close()
