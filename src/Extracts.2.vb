@@ -43,7 +43,7 @@ Partial Public Class Extracts
 
         Reset()
         If cmbType.Text = "Multiple" Then
-            FolderBrowserDialog1.ShowDialog()
+            If FolderBrowserDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             ' The same path goes into all three directory boxes so every tab shows one shared
             ' source.
             txtDirectory.Text = FolderBrowserDialog1.SelectedPath
@@ -52,7 +52,7 @@ Partial Public Class Extracts
             ' The folder is read from txtDirectory, so that box must be set before this call.
             GetFilesDirectory()
         Else
-            OpenFileDialog1.ShowDialog()
+            If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             txtDirectory.Text = OpenFileDialog1.FileName
             txtDirectory_T.Text = OpenFileDialog1.FileName
             Lstdatabase.Items.Add(OpenFileDialog1.FileName)
@@ -98,9 +98,8 @@ Partial Public Class Extracts
 
         For Each file In files
             fileX = file
-            ' Contains compares case-sensitively and looks at the whole path, not just the
-            ' extension, so ".MDB" does not pass.
-            If fileX.Contains(".mdb") Then
+            ' Only the file's extension is compared, ignoring case, so ".MDB" also passes.
+            If System.IO.Path.GetExtension(fileX).Equals(".mdb", StringComparison.OrdinalIgnoreCase) Then
 
                 Lstdatabase.Items.Add(file)
                 Lstdatabase_T.Items.Add(file)
