@@ -111,6 +111,7 @@ Partial Public Class Extracts
                                 learners = Convert.ToInt32(dsSummary.Tables(0).Rows(intCount).Item("TLearners"))
                             Catch ex As Exception
                                 MsgBox(ex.ToString & strSourcePath)
+                                Continue For
                             End Try
 
                             Try
