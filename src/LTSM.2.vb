@@ -819,7 +819,7 @@ Partial Public Class LTSM
             Catch ex As Exception
                 ' An insert that breaks the table's unique key is reported as an item already on
                 ' an order.
-                If ex.Message.ToString.Contains("The Changes") Then
+                If ex.Message.ToString.IndexOf("The changes", StringComparison.OrdinalIgnoreCase) >= 0 Then
                     MessageBox.Show("Selected Text Book is already added as part of an order!")
                 Else
                     MessageBox.Show("Already Selected!")
