@@ -47,6 +47,7 @@ Public Class LTSMIntegrator
     Public Sub ListOrderExports()
         Try
             Dim arrFiles As String() = Directory.GetFiles(txtLTSMOrdersFolder.Text)
+            lsbLTSMOrders.Items.Clear()
             For Each File As String In arrFiles
                 If ValidateFile(File) = True Then
                     lsbLTSMOrders.Items.Add(File)
@@ -111,6 +112,7 @@ Public Class LTSMIntegrator
                         Dim MType As String = dsOrders.Tables(0).Rows(j).Item(13).ToString
                         ' The publisher is matched by exact name in a DataTable filter. When
                         ' several rows match, the last one's ID is kept.
+                        PubID = 0
                         Dim publishers() As DataRow = dsPublisher.Tables(0).Select("PubName = '" & SqlText(Publisher) & "'")
                         For Each dtrow As DataRow In publishers
                             PubID = dtrow("PublisherID")
@@ -125,7 +127,7 @@ Public Class LTSMIntegrator
                                 ' BSID starts at 0, so each imported order is unassigned until
                                 ' Link Orders sets a seller. EmisNo is not quoted, which is why it
                                 ' must pass IsDigits first.
-                                StrSql = StrSql & "VALUES(" & OrderID & ", " & EmisNo & ", 0 ," & PubID & ",'" & SqlText(ISBN) & "','" & SqlText(TextBookDesc) & "','" & SqlText(MType) & "','" & SqlText(Author) & "', " & QTY & ", " & Unitprice & ", " & TotalPrice & ",'" & SqlText(OrderDate) & "', " & LearnerNo & "," & BooksAvail & ")"
+                                StrSql = StrSql & "VALUES(" & OrderID & ", " & EmisNo & ", 0 ," & PubID & ",'" & SqlText(ISBN) & "','" & SqlText(TextBookDesc) & "','" & SqlText(MType) & "','" & SqlText(Author) & "', " & QTY & ", " & Unitprice.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & TotalPrice.ToString(System.Globalization.CultureInfo.InvariantCulture) & ",'" & SqlText(OrderDate) & "', " & LearnerNo & "," & BooksAvail & ")"
                                 intRes = libr.Updater("LTSM_Consolidate.mdb", StrSql)
                             End If
                         Catch ex As Exception
@@ -196,7 +198,7 @@ Public Class LTSMIntegrator
         dsLoadOrders = GetOrders()
 
         Dim cols As String() = New String(2) {"ID", "TextBook", "ISBN"}
-        Dim myCols As Integer() = New Integer(2) {0, 1, 3}
+        Dim myCols As Integer() = New Integer(2) {0, 5, 4}
 
         ' AddDataRows writes one target column per index, so both arrays must have the same
         ' length.
@@ -244,7 +246,8 @@ Public Class LTSMIntegrator
     End Function
     Public Function GetCircuit(ByVal strDistrict As String, ByVal strApo As String) As DataSet
         Dim dsCircuit As New DataSet
-        Dim strSql As String = "SELECT DISTINCT tbl_SchoolInfo.Circuit FROM tbl_SchoolInfo Where APO = '" & SqlText(cmbAPO.Text) & "'"
+        Dim strSql As String = "SELECT DISTINCT tbl_SchoolInfo.Circuit FROM tbl_SchoolInfo Where APO = '" & SqlText(strApo) & "'"
+        If strApo = "" Then strSql = "SELECT DISTINCT tbl_SchoolInfo.Circuit FROM tbl_SchoolInfo Where District = '" & SqlText(strDistrict) & "'"
         dsCircuit = libr.GetResult("LTSM_Consolidate.mdb", strSql)
         Return dsCircuit
     End Function
@@ -265,7 +268,7 @@ Public Class LTSMIntegrator
         Dim intCount = dsApo.Tables(0).Rows.Count
         If intCount > 0 Then
             For i As Integer = 0 To intCount - 1
-                cmbAPO.Items.Add(dsApo.Tables(0).Rows(i).Item(0).ToString)
+                If Not cmbAPO.Items.Contains(dsApo.Tables(0).Rows(i).Item(0).ToString) Then cmbAPO.Items.Add(dsApo.Tables(0).Rows(i).Item(0).ToString)
             Next
         End If
     End Sub
@@ -331,6 +334,10 @@ Public Class LTSMIntegrator
         ' LoadBookSellers adds one item per row in row order, so sorting or filtering the list
         ' would link orders to the wrong seller.
         Dim CurrentBook As Integer = lsbBookSellers.SelectedIndex
+        If CurrentBook < 0 Then
+            MessageBox.Show("Select a book seller!")
+            Exit Sub
+        End If
         dbSellerID = CInt(dsBookSeller.Tables(0).Rows(CurrentBook).Item(0))
         Dim intLines = dsOrderInstitution.Tables(0).Rows.Count
         If intLines > 0 Then

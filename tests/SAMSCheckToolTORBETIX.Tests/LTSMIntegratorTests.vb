@@ -78,27 +78,29 @@ Public Class LTSMIntegratorTests
 
     <Fact> Public Sub LoadShowsOrdersYearsSellersAndDistrict()
         Harness.NewWorkFolder()
-        libr.Updater("LTSM_Consolidate.mdb", "INSERT INTO tbl_Orders (OrderID, EmisNo, ISBN, QTY) VALUES (7, '600100001', '9780636141004', 40)")
-        Dim intOrders As Integer
+        libr.Updater("LTSM_Consolidate.mdb", "INSERT INTO tbl_Orders (OrderID, EmisNo, PubID, ISBN, Material_Desc, QTY) VALUES (7, '600100001', 1, '9780636141004', 'Platinum Mathematics Grade 4 Learners Book', 40)")
+        Dim arrOrders As String()
         Dim lstSellers, lstYears As New List(Of String)
         Dim strDistrict As String = ""
         OpenIntegrator(Sub(f)
-                           intOrders = CType(f.dgvAssignOrders.DataSource, DataTable).Rows.Count
+                           arrOrders = Rows(CType(f.dgvAssignOrders.DataSource, DataTable)).ToArray
                            lstSellers.AddRange(f.lsbBookSellers.Items.Cast(Of String))
                            lstYears.AddRange(f.cmbYear.Items.Cast(Of String))
                            strDistrict = f.txtDistrict.Text
                        End Sub)
-        Assert.Equal(1, intOrders)
+        Assert.Equal({"7|Platinum Mathematics Grade 4 Learners Book|9780636141004"}, arrOrders)
         Assert.Equal({"Rustenburg Book Centre", "Bojanala Educational Suppliers", "Mahikeng School Books"}, lstSellers)
         Assert.Equal({CStr(Now.Year), CStr(Now.Year + 1)}, lstYears)
         Assert.Equal("Bojanala", strDistrict)
     End Sub
 
+    ' Browsing again lists the folder afresh.
     <Fact> Public Sub BrowseListsTheSchoolsOrderDatabases()
         Harness.NewWorkFolder()
         Dim strFolder As String = MakeOrderDBs()
         Dim lstFiles As New List(Of String)
         OpenIntegrator(Sub(f)
+                           Browse(f, strFolder)
                            Browse(f, strFolder)
                            lstFiles.AddRange(f.lsbLTSMOrders.Items.Cast(Of String).Select(Function(s) IO.Path.GetFileName(s)).OrderBy(Function(s) s))
                        End Sub)
