@@ -90,8 +90,12 @@ Public Class Library
         ' ExecuteNonQuery needs an open connection, unlike Fill. The returned count is the
         ' procedure's affected-row total.
         SQLCon.Open()
-        Dim intRows As Integer = SQLComm.ExecuteNonQuery
-        SQLCon.Close()
+        Dim intRows As Integer
+        Try
+            intRows = SQLComm.ExecuteNonQuery
+        Finally
+            SQLCon.Close()
+        End Try
 
         Return intRows
 
@@ -110,8 +114,12 @@ Public Class Library
         SQLComm.Parameters.Add("@Username", SqlDbType.VarChar, 255).Value = strUsername
 
         SQLCon.Open()
-        Dim IntResult As Integer = SQLComm.ExecuteNonQuery
-        SQLCon.Close()
+        Dim IntResult As Integer
+        Try
+            IntResult = SQLComm.ExecuteNonQuery
+        Finally
+            SQLCon.Close()
+        End Try
 
         Return IntResult
 
