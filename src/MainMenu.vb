@@ -393,8 +393,6 @@ Public Class MainMenu
                 If (PERSAL = "" Or PERSAL = "0") And Remun = "Paid by State" Then
                     MessageBox.Show(FName & " " & SName & " does not have a Persal No and is paid by state")
                 End If
-                UpdateStr = "Update tbl_educators Set Uploaded = '1' Where PersalNo = '" & PERSAL & "'"
-                intResultID = libr.Updater(strLeaveDB, UpdateStr)
             Next M
             Dim X, Y As Integer
             For X = 0 To intHRT - 1
@@ -409,6 +407,13 @@ Public Class MainMenu
             If intHRT > 0 Then
                 Dim UploadEducatorInfo As New ALTS.Service1
                 intResultID = UploadEducatorInfo.UpdateEducatorInfo(ds, strEmisCode)
+                For M = 0 To intHRT - 1
+                    If ds.Tables(0).Rows(M).RowState <> DataRowState.Deleted Then
+                        PERSAL = ds.Tables(0).Rows(M)("PersalNumber").ToString
+                        UpdateStr = "Update tbl_educators Set Uploaded = '1' Where PersalNo = '" & PERSAL & "'"
+                        intResultID = libr.Updater(strLeaveDB, UpdateStr)
+                    End If
+                Next M
             End If
         Catch ex As Exception
             If ex.Message.ToString.Contains("remote") Then
@@ -420,7 +425,9 @@ Public Class MainMenu
         Dim dsSubjectCat As New DataSet
         If CheckCreditsAvail() = False Then
             dsSubjectCat = GetOnlineLeaveCredits()
-            SaveLeaveCredits(dsSubjectCat)
+            If dsSubjectCat.Tables.Count > 0 Then
+                SaveLeaveCredits(dsSubjectCat)
+            End If
         End If
     End Sub
 
@@ -499,7 +506,9 @@ Public Class MainMenu
         Dim dsSubjectCat As New DataSet
         If CheckCreditsAvail() = False Then
             dsSubjectCat = GetOnlineLeaveCredits()
-            SaveLeaveCredits(dsSubjectCat)
+            If dsSubjectCat.Tables.Count > 0 Then
+                SaveLeaveCredits(dsSubjectCat)
+            End If
         End If
     End Sub
 
@@ -575,7 +584,7 @@ Public Class MainMenu
                 crSBAWeight = dsTemp.Tables(0).Rows(0)("SBAWeight")
                 DateAdded = dsTemp.Tables(0).Rows(0)("DateAdded")
                 strInsertSQL = "INSERT INTO SubjectCriteria (Subjectid, Description, Grade, Weighting, SubjectLevel, CriterionScore, DataYear, SubHeading, DateAdded, Type, UseActivities, SBATask, SBAWeight, FixedWeight, FixedSBAWeight, OffSubjectID, RecLocked, Status, DescriptionVern, QuarterlyTest) Values (" _
-                & SubjLocalID & ", '" & strSubHeading & "', 10, " & crWeight & ", 'OG', " & intFixedCS & ", '2015', 'Term1', #" & DateAdded & "#, 'CASS', 0, -1, " & crSBAWeight & ", " & crWeight & ", " & crSBAWeight & ", " & SubjID & ", -1, 0, '" & strSubHeading & "', 0)"
+                & SubjLocalID & ", '" & strSubHeading & "', 10, " & crWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", 'OG', " & intFixedCS & ", '2015', 'Term1', #" & DateAdded & "#, 'CASS', 0, -1, " & crSBAWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & crWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & crSBAWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & SubjID & ", -1, 0, '" & strSubHeading & "', 0)"
                 newResultID = libr.Updater(strSourceDB, strInsertSQL)
             End If
         Next i
@@ -916,7 +925,7 @@ Public Class MainMenu
         Dim strSQL, strSubjCode, strInsertSQL As String
         strSQL = "Select Id, Code, OfficialSubjectID From Subjects"
         ds = libr.GetResult(strSourceDB, strSQL)
-        intRows = dsSubjects.Tables(0).Rows.Count
+        intRows = ds.Tables(0).Rows.Count
         For i = 0 To intRows - 1
             Try
                 intSubjID = Convert.ToInt32(ds.Tables(0).Rows(i)("Id"))
@@ -939,7 +948,7 @@ Public Class MainMenu
         Dim strSQL, strUpdateSQL As String
         strSQL = "Select Id, OfficialSubjectID From Subjects"
         ds = libr.GetResult(strSourceDB, strSQL)
-        intRows = dsSubjects.Tables(0).Rows.Count
+        intRows = ds.Tables(0).Rows.Count
         For i = 0 To intRows - 1
             Try
                 intSubjID = Convert.ToInt32(ds.Tables(0).Rows(i)("Id"))
