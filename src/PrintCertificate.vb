@@ -48,13 +48,28 @@ Public Class PrintCertificate
             rdDocument.Database.Tables(0).SetDataSource(MyVar.dtSchoolResult)
             rdDocument.Database.Tables(1).SetDataSource(MyVar.dtRD)
         Else
-            ' With no matching path, the viewer is still given a document that has no report
-            ' loaded.
+            ' With no matching path, no document is handed to the viewer.
             MessageBox.Show("No Report selected!")
+            rdDocument.Dispose()
+            Exit Sub
         End If
 
+        Dim oldDocument As ReportDocument = TryCast(crvPrintOrder.ReportSource, ReportDocument)
         crvPrintOrder.ReportSource = rdDocument
+        If oldDocument IsNot Nothing Then
+            oldDocument.Close()
+            oldDocument.Dispose()
+        End If
         crvPrintOrder.Refresh()
+    End Sub
+
+    Private Sub PrintCertificate_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rdDocument As ReportDocument = TryCast(crvPrintOrder.ReportSource, ReportDocument)
+        crvPrintOrder.ReportSource = Nothing
+        If rdDocument IsNot Nothing Then
+            rdDocument.Close()
+            rdDocument.Dispose()
+        End If
     End Sub
 
     Private Sub chbViewMax_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbViewMax.CheckedChanged

@@ -15,6 +15,15 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
         Public Sub SetDataSource(ByVal dataSource As Object)
             Database.Tables(0).SetDataSource(dataSource)
         End Sub
+
+        ' Closing unloads the report; the viewer then shows nothing of it.
+        Public Sub Close()
+            FileName = ""
+        End Sub
+
+        Public Sub Dispose()
+            Close()
+        End Sub
     End Class
 
     Public Class Database
