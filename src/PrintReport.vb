@@ -42,6 +42,15 @@ Public Class PrintReport
 
     End Sub
 
+    Private Sub PrintReport_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rdDocument As ReportDocument = TryCast(crvPrintOrder.ReportSource, ReportDocument)
+        crvPrintOrder.ReportSource = Nothing
+        If rdDocument IsNot Nothing Then
+            rdDocument.Close()
+            rdDocument.Dispose()
+        End If
+    End Sub
+
     Private Sub btnDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDone.Click
 
         Me.Close()
