@@ -331,12 +331,12 @@ Partial Public Class LTSM
 
                 ' The BalanceTransfer=False condition makes this a one-time change. Running it
                 ' again updates 0 rows and shows "Transfer Already done!".
-                strInsert = "UPDATE FinancialPeriod SET BalanceTransfer= True,CurrentBudget = " & AmountSpentOnTextBooks + AmountSpentOnStationery & ",StationeryBudget=" & dbBudgetStationery + (TransferAmount) & " Where EmisNo = '" & strEmisCode & "' and BalanceTransfer=False"
+                strInsert = "UPDATE FinancialPeriod SET BalanceTransfer= True,CurrentBudget = " & (AmountSpentOnTextBooks + AmountSpentOnStationery).ToString(System.Globalization.CultureInfo.InvariantCulture) & ",StationeryBudget=" & (dbBudgetStationery + TransferAmount).ToString(System.Globalization.CultureInfo.InvariantCulture) & " Where EmisNo = '" & strEmisCode & "' and BalanceTransfer=False"
                 intResult = libr.Updater("CheckToolDataSet.mdb", strInsert)
             ElseIf cmbTypeOfOrder.Text = "Grade R" Then
                 TransferAmount = dbGradeRBudget - (AmountSpentOnTextBooks + AmountSpentOnStationery) ' dictates the amount to be transferred
 
-                strInsert = "UPDATE FinancialPeriod SET BalanceTransferR= True,GradeRTextBook = " & AmountSpentOnTextBooks + AmountSpentOnStationery & ",GradeRStationery=" & dbGradeRStationery + (TransferAmount) & " Where EmisNo = '" & strEmisCode & "' and BalanceTransferR=False"
+                strInsert = "UPDATE FinancialPeriod SET BalanceTransferR= True,GradeRTextBook = " & (AmountSpentOnTextBooks + AmountSpentOnStationery).ToString(System.Globalization.CultureInfo.InvariantCulture) & ",GradeRStationery=" & (dbGradeRStationery + TransferAmount).ToString(System.Globalization.CultureInfo.InvariantCulture) & " Where EmisNo = '" & strEmisCode & "' and BalanceTransferR=False"
                 intResult = libr.Updater("CheckToolDataSet.mdb", strInsert)
             Else
                 ' -7 stands for an invalid order type, so neither result message below is shown.
@@ -402,7 +402,7 @@ Partial Public Class LTSM
             strInsert = _
             "Insert Into tblOrders (MaterialID, OrderType, EmisNo, ISBN, TextBookDesc, Subject, MType, Author, Publisher, LearnerNo, BooksAvail, QTY, UnitPrice, TotalPrice, OrderDate, DataYear) " & _
             "Values(" & intMat & ", '" & cmbTypeOfOrder.Text & "', '" & intEmis & "', '" & ISBN & "', '" & Title & "', '" & strDescr & "', '" & strCategory & "', '" & strAuthor & "', '" & strPublisher & _
-            "', " & intAvail & ", " & intQTY & ", " & intUpdate & ", " & TransferAmount2 & ", " & Price & ", '" & DateTime.Now.ToShortDateString & "', " & Convert.ToInt32(cmbOrderYear.Text) & ")"
+            "', " & intAvail & ", " & intQTY & ", " & intUpdate & ", " & TransferAmount2.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & Price.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", '" & DateTime.Now.ToShortDateString & "', " & Convert.ToInt32(cmbOrderYear.Text) & ")"
             intColumn = libr.Updater(strPaths, strInsert)
 
         Catch ex As Exception
@@ -807,8 +807,8 @@ Partial Public Class LTSM
                             strMDesc.Replace("'", "''") & "',  '" & _
                             strPublisher.Replace("'", "''") & "', " & _
                             intYear & ", " & _
-                            dblPrice & ", " & _
-                            dblTot & ", #" & _
+                            dblPrice.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & _
+                            dblTot.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", #" & _
                             Date.Now.ToShortDateString & "#, " & _
                             Convert.ToInt32(cmbOrderYearSup.Text) & ", '" & _
                             cmbOrderTypeSup.Text & "')"

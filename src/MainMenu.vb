@@ -761,7 +761,7 @@ Public Class MainMenu
             crSBAWeight = Convert.ToDouble(ds.Tables(0).Rows(i)("SBAWeight"))
             SubHead = ds.Tables(0).Rows(i)("SubHeading").ToString
             DaAdded = ds.Tables(0).Rows(i)("DateAdded").ToString
-            strSQL = "Update SubjectCriteria Set CriterionScore = " & intFixedCS & ", Weighting = " & crWeight & ", FixedWeight = " & crWeight & ", SBAWeight = " & crSBAWeight & ", FixedSBAWeight = " & crSBAWeight & ", SubHeading = '" & SubHead & "' Where OffSubjectID = 112 And DataYear = '2015' And Description = '" & Description & "' And SubHeading = '" & SubHead & "'"
+            strSQL = "Update SubjectCriteria Set CriterionScore = " & intFixedCS & ", Weighting = " & crWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", FixedWeight = " & crWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", SBAWeight = " & crSBAWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", FixedSBAWeight = " & crSBAWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", SubHeading = '" & SubHead & "' Where OffSubjectID = 112 And DataYear = '2015' And Description = '" & Description & "' And SubHeading = '" & SubHead & "'"
             resultID = libr.Updater(strSourceDB, strSQL)
         Next i
         strSQL = "Update SubjectCriteria Set  SubHeading = 'Term2', Weighting = 6, FixedWeight = 6, SBAWeight = 2, FixedSBAWeight = 2 Where OffSubjectID = 112 And DataYear = '2015' And Description = 'Oral 3'"
@@ -810,7 +810,7 @@ Public Class MainMenu
                     strTerm = ds.Tables(0).Rows(x)("Term").ToString
                     DateAdded = ds.Tables(0).Rows(x)("DateAdded").ToString
                     strInsertSQL = "INSERT INTO SubjectCriteria (Subjectid, Description, Grade, Weighting, SubjectLevel, CriterionScore, DataYear, SubHeading, DateAdded, Type, UseActivities, SBATask, SBAWeight, FixedWeight, FixedSBAWeight, OffSubjectID, RecLocked, Status, DescriptionVern, QuarterlyTest) Values (" _
-                                                        & SubjID & ", '" & strDescVern & "', " & intGrade & ", " & crWeight & ", 'OG', " & intFixedCS & ", '2015', '" & strTerm & "', #" & DateAdded & "#, 'CASS', " & intUseActivities & ", " & intSBATask & ", " & crSBAWeight & ", " & crWeight & ", " & crSBAWeight & ", " & intOffSubjID & ", -1, 0, '" & strDescVern & "', " & intCommonTest & ")"
+                                                        & SubjID & ", '" & strDescVern & "', " & intGrade & ", " & crWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", 'OG', " & intFixedCS & ", '2015', '" & strTerm & "', #" & DateAdded & "#, 'CASS', " & intUseActivities & ", " & intSBATask & ", " & crSBAWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & crWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & crSBAWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & intOffSubjID & ", -1, 0, '" & strDescVern & "', " & intCommonTest & ")"
                     newResultID = libr.Updater(strSourceDB, strInsertSQL)
                 Next x
             End If
@@ -861,7 +861,7 @@ Public Class MainMenu
                     strTerm = ds.Tables(0).Rows(x)("Term").ToString
                     DateAdded = ds.Tables(0).Rows(x)("DateAdded").ToString
                     strInsertSQL = "INSERT INTO SubjectCriteria (Subjectid, Description, Grade, Weighting, SubjectLevel, CriterionScore, DataYear, SubHeading, DateAdded, Type, UseActivities, SBATask, SBAWeight, FixedWeight, FixedSBAWeight, OffSubjectID, RecLocked, Status, DescriptionVern, QuarterlyTest) Values (" _
-                                       & SubjID & ", '" & strDescVern & "', " & intGrade & ", " & crWeight & ", 'OG', " & intFixedCS & ", '2015', '" & strTerm & "', #" & DateAdded & "#, 'CASS', " & intUseActivities & ", " & intSBATask & ", " & crSBAWeight & ", " & crWeight & ", " & crSBAWeight & ", " & intOffSubjID & ", -1, 0, '" & strDescVern & "', " & intCommonTest & ")"
+                                       & SubjID & ", '" & strDescVern & "', " & intGrade & ", " & crWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", 'OG', " & intFixedCS & ", '2015', '" & strTerm & "', #" & DateAdded & "#, 'CASS', " & intUseActivities & ", " & intSBATask & ", " & crSBAWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & crWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & crSBAWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & intOffSubjID & ", -1, 0, '" & strDescVern & "', " & intCommonTest & ")"
                     newResultID = libr.Updater(strSourceDB, strInsertSQL)
                 Next x
             End If
@@ -911,7 +911,7 @@ Public Class MainMenu
                     DateAdded = ds.Tables(0).Rows(x)("DateAdded").ToString
 
                     strInsertSQL = "INSERT INTO SubjectCriteria (Subjectid, Description, Grade, Weighting, SubjectLevel, CriterionScore, DataYear, SubHeading, DateAdded, Type, UseActivities, SBATask, SBAWeight, FixedWeight, FixedSBAWeight, OffSubjectID, RecLocked, Status, DescriptionVern, QuarterlyTest) Values (" _
-                                & SubjID & ", '" & strDescVern & "', " & intGrade & ", " & crWeight & ", 'OG', " & intFixedCS & ", '2015', '" & strTerm & "', #" & DateAdded & "#, 'CASS', " & intUseActivities & ", " & intSBATask & ", " & crSBAWeight & ", " & crWeight & ", " & crSBAWeight & ", " & intOffSubjID & ", -1, 0, '" & strDescVern & "', " & intCommonTest & ")"
+                                & SubjID & ", '" & strDescVern & "', " & intGrade & ", " & crWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", 'OG', " & intFixedCS & ", '2015', '" & strTerm & "', #" & DateAdded & "#, 'CASS', " & intUseActivities & ", " & intSBATask & ", " & crSBAWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & crWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & crSBAWeight.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", " & intOffSubjID & ", -1, 0, '" & strDescVern & "', " & intCommonTest & ")"
                     newResultID = libr.Updater(strSourceDB, strInsertSQL)
                 Next x
             End If
