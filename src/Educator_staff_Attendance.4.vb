@@ -627,6 +627,7 @@ Partial Public Class Educator_staff_Attendance
         Dim strPrinciple As String = ""
         Dim Tittle As String = ""
 
+        If Dgv_Termination.CurrentCell Is Nothing Then Exit Sub
         rowIndex = Dgv_Termination.CurrentCell.RowIndex
 
         ' Only the first principal row is used. With none, the Principal and Tittle fields print
