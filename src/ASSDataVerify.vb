@@ -1382,7 +1382,7 @@ Public Class ASSDataVerify
             Dim connector As New SAMSCheckToolTORBETIX.ALTS.Service1
             Dim fi As FileInfo = New FileInfo(strFileName)
             Dim numBytes As Long = fi.Length
-            Dim fSize As Double = Convert.ToDouble(fi.Length / 1000000)
+            Dim fSize As Double = fi.Length / 1000000
 
             Dim fStream As New FileStream(strFileName, FileMode.Open, FileAccess.Read)
             Dim br As New BinaryReader(fStream)

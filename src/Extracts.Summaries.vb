@@ -235,9 +235,9 @@ Partial Public Class Extracts
     Private Sub Progress(ByVal i As Integer, ByVal intRows As Integer)
         ' VB "/" divides as floating point, so 1 of 3 schools gives 33.33, and CInt then gives 33.
         ' When there are no schools the loop never runs, so this is never called with zero.
-        pbCounter.Value = CInt(Convert.ToDouble((i / intRows) * 100))
-        pbCounter_T.Value = CInt(Convert.ToDouble((i / intRows) * 100))
-        pbCounter_L.Value = CInt(Convert.ToDouble((i / intRows) * 100))
+        pbCounter.Value = CInt(i / intRows * 100)
+        pbCounter_T.Value = CInt(i / intRows * 100)
+        pbCounter_L.Value = CInt(i / intRows * 100)
     End Sub
 
     ''' <summary>

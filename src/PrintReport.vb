@@ -34,11 +34,11 @@ Public Class PrintReport
         Dim wF As Integer = Me.Size.Width
         Dim hF As Integer = Me.Size.Height
 
-        gbPrint.Width = CInt(wF) - 30
-        gbPrint.Height = CInt(hF) - 80
+        gbPrint.Width = wF - 30
+        gbPrint.Height = hF - 80
 
-        crvPrintOrder.Width = CInt(wF) - 30
-        crvPrintOrder.Height = CInt(hF) - 80
+        crvPrintOrder.Width = wF - 30
+        crvPrintOrder.Height = hF - 80
 
     End Sub
 
