@@ -16,7 +16,7 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
             Database.Tables(0).SetDataSource(dataSource)
         End Sub
 
-        ' Closing unloads the report; the viewer then shows nothing of it.
+        ' Closing unloads the report.
         Public Sub Close()
             FileName = ""
         End Sub
