@@ -35,7 +35,7 @@ Public Class DBBulkCount
     Dim qry6 As String = "SELECT * FROM Educators"
     Dim QryTermsMarks As String = "TRANSFORM Count(LearnerPromotion.LearnerId) AS CountOfLearnerId " & _
    "SELECT ReportCycles.DataYear FROM LearnerPromotion RIGHT JOIN ReportCycles ON LearnerPromotion.ReportId = ReportCycles.CycleId " & _
-   "WHERE (((ReportCycles.DataYear)='2022')) GROUP BY ReportCycles.DataYear PIVOT ReportCycles.Name;"
+   "WHERE (((ReportCycles.DataYear)='" & DateTime.Now.Year & "')) GROUP BY ReportCycles.DataYear PIVOT ReportCycles.Name;"
 
     Private Sub Progress()
         ProgressBar1.Minimum = 0
@@ -174,7 +174,7 @@ ErrHandler:
         Call Reset()
         FolderBrowserDialog1.ShowDialog()
         Txtpath.Text = FolderBrowserDialog1.SelectedPath
-        Call GetFilesDirectory()
+        If Txtpath.Text <> "" Then Call GetFilesDirectory()
     End Sub
     Public Sub DeleteCertRecords()
         Dim Qry As String = "Delete CountedDB.* FROM CounteCert;"
@@ -207,6 +207,8 @@ ErrHandler:
                 For i = 0 To Lstdatabase.Items.Count - 1
                     Try
                         strDB = Lstdatabase.Items(i).ToString
+                        School = ""
+                        CircuitSchool = ""
                         Dim QryEMIS As String = "SELECT EmisCode FROM General_Info"
                         Dim dsEMIS As DataSet = libr.GetResult(strDB, QryEMIS)
                         If dsEMIS.Tables(0).Rows.Count > 0 Then
@@ -387,10 +389,10 @@ ErrHandler:
                         Dim term4 As String = ""
 
                         If dsYear.Tables(0).Rows.Count <> 0 Then
-                            term1 = dsYear.Tables(0).Rows(0).Item(1).ToString()
-                            term2 = dsYear.Tables(0).Rows(0).Item(2).ToString()
-                            term3 = dsYear.Tables(0).Rows(0).Item(3).ToString()
-                            term4 = dsYear.Tables(0).Rows(0).Item(4).ToString()
+                            If dsYear.Tables(0).Columns.Count > 1 Then term1 = dsYear.Tables(0).Rows(0).Item(1).ToString()
+                            If dsYear.Tables(0).Columns.Count > 2 Then term2 = dsYear.Tables(0).Rows(0).Item(2).ToString()
+                            If dsYear.Tables(0).Columns.Count > 3 Then term3 = dsYear.Tables(0).Rows(0).Item(3).ToString()
+                            If dsYear.Tables(0).Columns.Count > 4 Then term4 = dsYear.Tables(0).Rows(0).Item(4).ToString()
                         End If
 
                         Dim strInsert As String = "INSERT INTO CountedDB (District, Region, Circuit, EmisCode, SchoolName,PrincipalCell,Email,Total_Learners, " & _
@@ -655,7 +657,7 @@ ErrHandler:
             Dim iPassed As Integer = 0
             For k = 0 To iRecCount - 1
                 StrCircuit = dsDT.Tables("DQCriteria").Rows(k).Item("Circuit").ToString
-                If strArea.IndexOf(StrCircuit) = -1 Then
+                If strArea.IndexOf("|" & StrCircuit & "|") = -1 Then
                     Dim dbRows() As DataRow = dsDT.Tables(0).Select("Circuit = '" & StrCircuit & "'")
                     Dim iFail As Integer = 0
                     Dim iPass As Integer = 0
@@ -686,7 +688,7 @@ ErrHandler:
                     dr2("CollectedFailed") = iCircuitFailed
                     dr2("Outstanding") = iMastCount - dbRows.Length + iCircuitFailed
                     tblDDQD.Rows.Add(dr2)
-                    strArea &= " " & StrCircuit
+                    strArea &= "|" & StrCircuit & "|"
                     strTotal += 1
 
                 End If
@@ -706,7 +708,7 @@ ErrHandler:
             dr3("CertDate") = (Date.Now.Day) & "/" & (Date.Now.Month) & "/" & (Date.Now.Year)
             dr3("CertVersion") = dsDT.Tables(0).Rows(0).Item("Circuit").ToString & dsVersionNo.Tables(0).Rows(0).Item(0) & Date.Now.Day & "/" & Date.Now.Month & "/" & Date.Now.Year
             dr3("VerNo") = dsVersionNo.Tables(0).Rows(0).Item(0).ToString
-            dr3("CollectionType") = cmbTerm.Text & " : " & "2022"
+            dr3("CollectionType") = cmbTerm.Text & " : " & Date.Now.Year
 
             tblDistrictDetail.Rows.Add(dr3)
             MyVar.dtRD = tblDistrictDetail
@@ -716,7 +718,7 @@ ErrHandler:
             Dim frm As New PrintCertificate
             frm.ShowDialog()
         Catch ex As Exception
-            ex.Message.ToString()
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -762,7 +764,7 @@ ErrHandler:
             Dim iPassed As Integer = 0
             For k = 0 To iRecCount - 1
                 StrAPO = dsDT.Tables("DQCriteria").Rows(k).Item("District").ToString
-                If strArea.IndexOf(StrAPO) = -1 Then
+                If strArea.IndexOf("|" & StrAPO & "|") = -1 Then
                     Dim dbRows() As DataRow = dsDT.Tables(0).Select("District = '" & StrAPO & "'")
                     Dim iFail As Integer = 0
                     Dim iPass As Integer = 0
@@ -793,7 +795,7 @@ ErrHandler:
                     dr2("CollectedFailed") = iCircuitFailed
                     dr2("Outstanding") = iMastCount - dbRows.Length + iCircuitFailed
                     tblDDQD.Rows.Add(dr2)
-                    strArea &= " " & StrAPO
+                    strArea &= "|" & StrAPO & "|"
                     strTotal += 1
 
                 End If
@@ -823,7 +825,7 @@ ErrHandler:
             Dim frm As New PrintCertificate
             frm.ShowDialog()
         Catch ex As Exception
-            ex.Message.ToString()
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 
@@ -865,7 +867,7 @@ ErrHandler:
             Dim iPassed As Integer = 0
             For k = 0 To iRecCount - 1
                 StrAPO = dsDT.Tables("DQCriteria").Rows(k).Item("District").ToString
-                If strArea.IndexOf(StrAPO) = -1 Then
+                If strArea.IndexOf("|" & StrAPO & "|") = -1 Then
                     Dim dbRows() As DataRow = dsDT.Tables(0).Select("District = '" & StrAPO & "'")
                     Dim iFail As Integer = 0
                     Dim iCircuitFailed As Integer = 0
@@ -895,7 +897,7 @@ ErrHandler:
                     dr2("ReceivedFailed") = iCircuitFailed
                     dr2("Outstanding") = iMastCount - dbRows.Length + iCircuitFailed
                     tblDDQD.Rows.Add(dr2)
-                    strArea &= " " & StrAPO
+                    strArea &= "|" & StrAPO & "|"
 
                 End If
             Next
@@ -914,7 +916,7 @@ ErrHandler:
             dr3("CertDate") = (Date.Now.Day) & "/" & (Date.Now.Month) & "/" & (Date.Now.Year)
             dr3("CertVersion") = dsDT.Tables(0).Rows(0).Item("Region").ToString & dsVersionNo.Tables(0).Rows(0).Item(0) & Date.Now.Day & "/" & Date.Now.Month & "/" & Date.Now.Year
             dr3("VerNo") = dsVersionNo.Tables(0).Rows(0).Item(0).ToString
-            dr3("CollecType") = cmbTerm.Text & " : " & "2022"
+            dr3("CollecType") = cmbTerm.Text & " : " & Date.Now.Year
 
             tblDistrictDetail.Rows.Add(dr3)
             MyVar.dtRD = tblDistrictDetail
@@ -924,7 +926,7 @@ ErrHandler:
             Dim frm As New PrintCertificate
             frm.ShowDialog()
         Catch ex As Exception
-            ex.Message.ToString()
+            MsgBox(ex.Message.ToString)
         End Try
     End Sub
 

@@ -13,10 +13,10 @@ Public Class GetEducators
     Private Sub btnBrowseSource_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseSource.Click
         Reset()
         FolderBrowserDialog1.ShowDialog()
-        ' SelectedPath is read even if the dialog was cancelled. An empty path makes
-        ' Directory.GetFiles throw.
+        ' SelectedPath is read even if the dialog was cancelled. While no folder has been picked
+        ' it is empty and nothing is listed.
         Txtpath.Text = FolderBrowserDialog1.SelectedPath
-        GetFilesDirectory()
+        If Txtpath.Text <> "" Then GetFilesDirectory()
     End Sub
 
     Private Sub BtnCountValidate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCountValidate.Click

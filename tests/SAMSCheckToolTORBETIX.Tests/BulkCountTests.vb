@@ -110,6 +110,7 @@ Public Class BulkCountTests
         Harness.NewWorkFolder()
         Dim strFolder As String = MakeSchools()
         Dim lstCount As List(Of String)
+        RunSql(Path.Combine(strFolder, "school3.mdb"), "DELETE FROM ReportCycles WHERE DataYear = '" & Now.Year & "' AND Term > 2")
         RunTool("btnBulkCount", Sub(f)
             Dim frm As DBBulkCount = CType(f, DBBulkCount)
             frm.btnBrowseSource.PerformClick()
@@ -119,11 +120,12 @@ Public Class BulkCountTests
             lstCount = Rows(frm.dgvCount)
             frm.btnExport.PerformClick()
         End Sub, PickFolder(strFolder))
-        ' Counting again replaces the rows of CountedDB; the 2022 promotions per term come last.
+        ' Counting again replaces the rows of CountedDB; this year's promotions per term come last,
+        ' and school3 has only two report cycles this year.
         Assert.Equal(4, lstCount.Count)
-        Assert.Contains("Moses Kotane|Bojanala|Mogwase|600100004|Mogwase Secondary School|0825550101|info@tlhabologo.example.org|15|0|0|0|20.2.0|0|0|5|0|0", lstCount)
-        Assert.Contains("Mahikeng|Ngaka Modiri Molema|Mahikeng 1|600100005|Lotlamoreng Primary School|0825550101|info@tlhabologo.example.org|15|1|1|1|20.2.0|1|0|0|0|0", lstCount)
-        Assert.Contains("Moses Kotane,Bojanala,Mogwase,600100004,Mogwase Secondary School,0825550101,info@tlhabologo.example.org,15,0,0,0,20.2.0,0,0,5,0,0", Exported())
+        Assert.Contains("Moses Kotane|Bojanala|Mogwase|600100004|Mogwase Secondary School|0825550101|info@tlhabologo.example.org|15|0|0|0|20.2.0|0|15|15||", lstCount)
+        Assert.Contains("Mahikeng|Ngaka Modiri Molema|Mahikeng 1|600100005|Lotlamoreng Primary School|0825550101|info@tlhabologo.example.org|15|1|1|1|20.2.0|1|15|15|15|15", lstCount)
+        Assert.Contains("Moses Kotane,Bojanala,Mogwase,600100004,Mogwase Secondary School,0825550101,info@tlhabologo.example.org,15,0,0,0,20.2.0,0,15,15,,", Exported())
     End Sub
 
     <Fact> Public Sub CircuitDistrictAndProvincialCertificates()
@@ -132,7 +134,9 @@ Public Class BulkCountTests
         File.Delete(Path.Combine(strFolder, "school2.mdb"))
         File.Delete(Path.Combine(strFolder, "school4.mdb"))
         Dim lstShown As New List(Of String)
+        Dim lstAreas As New List(Of String)
         Dim actShow As Action(Of Form) = Sub(f)
+            lstAreas.Add(String.Join(";", MyVar.dtDDD.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("AreaOffice"))).OrderBy(Function(s) s)))
             lstShown.Add(f.Controls.Find("lblReport", True)(0).Text)
             lstShown.Add(String.Join(";", Rows(f.Controls.Find("dgvTable0", True)(0))))
             lstShown.Add(String.Join(";", Rows(f.Controls.Find("dgvTable1", True)(0))))
@@ -145,14 +149,19 @@ Public Class BulkCountTests
             frm.btnCircuitCert.PerformClick()
             frm.btnDistrictCert.PerformClick()
             frm.btnProvCert.PerformClick()
-        End Sub, PickFolder(strFolder), actShow, actShow, actShow)
+            RunSql("CheckToolDataSet.mdb", "UPDATE SchoolInfo SET APO = '', CLUSTER = '' WHERE EMISNO = '600100004'")
+            frm.BtnCountValidate.PerformClick()
+            frm.btnCircuitCert.PerformClick()
+            frm.btnDistrictCert.PerformClick()
+            frm.btnProvCert.PerformClick()
+        End Sub, PickFolder(strFolder), actShow, actShow, actShow, actShow, actShow, actShow)
         Dim strToday As String = Now.Day & "/" & Now.Month & "/" & Now.Year
         ' Circuit: the schools' results and the circuit's details; District and Provincial: one row per area
         ' office (master list count, collected, passed, failed, outstanding) and the details.
-        Assert.Equal(9, lstShown.Count)
+        Assert.Equal(18, lstShown.Count)
         Assert.Equal("C:\Program Files\SAMSCheckToolTORBETIX\Reports\CDCVSC.rpt", lstShown(0))
         Assert.Contains("600100004|Mogwase Secondary School|Bojanala|Moses Kotane|Mogwase|15|0|0|0|0|||Pass", lstShown(1))
-        Assert.EndsWith("|100.00%|" & strToday & "|" & lstShown(2).Split("|"c)(0) & "1" & strToday & "|1|Term 1 : 2022", lstShown(2))
+        Assert.EndsWith("|100.00%|" & strToday & "|" & lstShown(2).Split("|"c)(0) & "1" & strToday & "|1|Term 1 : " & Now.Year, lstShown(2))
         Assert.EndsWith("\DDCVSC.rpt", lstShown(3))
         Assert.Contains("Rustenburg|3|1|1|0|2", lstShown(4))
         Assert.Contains("Moses Kotane|1|1|1|0|0", lstShown(4))
@@ -160,7 +169,9 @@ Public Class BulkCountTests
         Assert.EndsWith("\PDCVSC.rpt", lstShown(6))
         Assert.Contains("Rustenburg|3|1|1|0|2", lstShown(7))
         Assert.Contains("Moses Kotane|1|1|1|0|0", lstShown(7))
-        Assert.Equal("|100.00%|" & strToday & "|Bojanala3" & strToday & "|3|Term 1 : 2022", lstShown(8))
+        Assert.Equal("|100.00%|" & strToday & "|Bojanala3" & strToday & "|3|Term 1 : " & Now.Year, lstShown(8))
+        ' A school whose circuit and area office have no name still gets its row on each certificate.
+        Assert.Equal({"Mogwase;Rustenburg 1", "Moses Kotane;Rustenburg", "Moses Kotane;Rustenburg", ";Rustenburg 1", ";Rustenburg", ";Rustenburg"}, lstAreas)
     End Sub
 
     <Fact> Public Sub ViewDuplicatesViewMaxAndBack()
@@ -197,15 +208,25 @@ Public Class BulkCountTests
         RunTool("btnBulkCount", Sub(f)
             Dim frm As DBBulkCount = CType(f, DBBulkCount)
             frm.btnBrowseSource.PerformClick()
+            intShown = frm.Lstdatabase.Items.Count
+            ' The answering timer sees the folder dialog closed before it opens again.
+            Dim datEnd As Date = Now.AddMilliseconds(500)
+            While Now < datEnd
+                Application.DoEvents()
+            End While
+            Harness.Answers.Enqueue(PickFolder(strFolder))
+            frm.btnBrowseSource.PerformClick()
             frm.BtnCountValidate.PerformClick()
-            intShown = frm.Lstdatabase.Items.Count + Rows(frm.dgvCertificate).Count
+            intShown += frm.Lstdatabase.Items.Count + Rows(frm.dgvCertificate).Count
+            frm.btnCircuitCert.PerformClick()
             frm.chkCertificate.Checked = False
             frm.BtnCountValidate.PerformClick()
             intShown += Rows(frm.dgvCount).Count
-        End Sub, PickFolder(strFolder))
-        ' The code has no message for an empty folder: the list and both grids stay empty.
+        End Sub, Sub(d) d.DialogResult = DialogResult.Cancel)
+        ' Browse cancelled before a folder is picked lists nothing. The code has no message for an empty
+        ' folder: the list and both grids stay empty. A certificate of no schools shows its error.
         Assert.Equal(0, intShown)
-        Assert.Empty(Harness.Messages)
+        Assert.Single(Harness.Messages)
     End Sub
 
     ' A school fails when over 5% of its learners lack the term's promotion decision ("Monthly" skips that
@@ -224,10 +245,15 @@ Public Class BulkCountTests
             frm.cmbTerm.Text = "Monthly"
             frm.BtnCountValidate.PerformClick()
             lstMonthly = Rows(frm.dgvCertificate)
-        End Sub, PickFolder(strFolder), Sub(f) f.Close(), Sub(f) f.Close())
+            RunSql("CheckToolDataSet.mdb", "UPDATE NWMasterList SET [SCHOOL TYPE] = 'SPECIAL SCHOOL'; DELETE FROM NWMasterList WHERE [EMIS NUMBER] = 600100005")
+            frm.BtnCountValidate.PerformClick()
+            lstMonthly.AddRange(Rows(frm.dgvCertificate))
+        End Sub, PickFolder(strFolder), Sub(f) f.Close(), Sub(f) f.Close(), Sub(f) f.Close())
         Assert.Contains("600100004|Mogwase Secondary School|Bojanala|Moses Kotane|Mogwase|15|1|0|0|0|Fail||", lstTerm)
         Assert.Contains("600100005|Lotlamoreng Primary School|Ngaka Modiri Molema|Mahikeng|Mahikeng 1|15|0|1|1|0|Pass||", lstTerm)
         Assert.Contains("600100004|Mogwase Secondary School|Bojanala|Moses Kotane|Mogwase|15|0|0|0|0|Pass||", lstMonthly)
+        ' A school missing from the master list takes nothing from the special school counted before it.
+        Assert.Contains("600100005|Lotlamoreng Primary School|Ngaka Modiri Molema|Mahikeng|Mahikeng 1|15|0|1|1|0|Fail||", lstMonthly)
     End Sub
 
     <Fact> Public Sub GetEducatorsCountsEveryCurrentEducator()
@@ -276,15 +302,20 @@ Public Class BulkCountTests
     <Fact> Public Sub GetEducatorsViewMaxAndBack()
         Harness.NewWorkFolder()
         Dim intMax, intNormal As Integer
+        Dim intFiles As Integer = -1
         RunTool("btnGetEducators", Sub(f)
             Dim frm As GetEducators = CType(f, GetEducators)
+            frm.btnBrowseSource.PerformClick()
+            intFiles = frm.Lstdatabase.Items.Count
             frm.chbViewMax.Checked = True
             intMax = frm.Width - frm.dgvEducators.Width
             frm.Size = New Size(1100, 800)
             Assert.Equal(New Size(690, 590), frm.dgvEducators.Size)
             frm.chbViewMax.Checked = False
             intNormal = frm.dgvEducators.Width
-        End Sub)
+        End Sub, Sub(d) d.DialogResult = DialogResult.Cancel)
+        ' Browse cancelled before a folder is picked lists nothing.
+        Assert.Equal(0, intFiles)
         Assert.Equal(410, intMax)
         Assert.Equal(710, intNormal)
         Assert.True(blnBackClosed)
