@@ -319,7 +319,7 @@ Public Class ASSDataVerify
         intNSNP = 0
         intIDC = 0
 
-        strSQL = "SELECT Count(Learner_Info.ID) AS CountOfID FROM(Learner_Info) HAVING (((Learner_Info.Status)='C') AND ((Learner_Info.[Grade])>9))"
+        strSQL = "SELECT Count(Learner_Info.ID) AS CountOfID FROM(Learner_Info) WHERE (((Learner_Info.Status)='C') AND ((Learner_Info.[Grade])>9))"
         ds = libr.GetResult(strSourceDB, strSQL)
         intLNno = CInt(ds.Tables(0).Rows(0).Item(0))
 
@@ -342,7 +342,7 @@ Public Class ASSDataVerify
                 strBirthCo = ds1.Tables(0).Rows(intNugrade).Item(4).ToString.Trim
                 strGender = ds1.Tables(0).Rows(intNugrade).Item(6).ToString.Trim
                 intGrade = Convert.ToInt32(ds1.Tables(0).Rows(intNugrade).Item(10))
-                intAge = Year(Today) - CInt(ds1.Tables(0).Rows(intNugrade).Item(4).ToString.Substring(0, 4))
+                intAge = Year(Today) - Val(Mid(ds1.Tables(0).Rows(intNugrade).Item(4).ToString, 1, 4))
                 strNoID = ds1.Tables(0).Rows(intNugrade).Item(21).ToString.Trim.Replace("'", "`")
                 strDate = ds1.Tables(0).Rows(intNugrade).Item(22).ToString.Trim
                 strFlanguage = ds1.Tables(0).Rows(intNugrade).Item(8).ToString.Trim
@@ -393,12 +393,12 @@ Public Class ASSDataVerify
                     cumTRBoarder = cumTRBoarder + 1
                 End If
 
-                If CInt(strLURITSStatus) < 2 Then
+                If Val(strLURITSStatus) < 2 Then
                     dt1.Rows.Add("Not LURITS approved", strName & " " & strSurname & " - Grade " & intGrade.ToString, input, "", "")
                     intERRCounter = intERRCounter + 1
                 End If
 
-                If CDbl(strPSNP) = 0 Then
+                If Val(strPSNP) = 0 Then
                     intNSNP = intNSNP + 1
                 End If
 

@@ -297,8 +297,6 @@ Namespace Global.System.Data.OleDb
             ' UPDATE T SET T.col = ... -> SET col = ...
             Dim mUpdate As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(s, "^UPDATE\s+\[?(\w+)\]?\s+SET\b", RX)
             If mUpdate.Success Then s = Sub1(s, "(?<![\w\.\]])\[?" & mUpdate.Groups(1).Value & "\]?\.(?=[\w\[])", "")
-            ' HAVING without GROUP BY is a WHERE.
-            If Not Test(s, "\bGROUP\s+BY\b") AndAlso Not Test(s, "\bWHERE\b") Then s = Sub1(s, "\bHAVING\b", "WHERE")
             ' a & b & c -> AccCat(a, b, c); a + b -> AccAdd(a, b) (joins texts, adds numbers); any other & -> ||.
             s = Text.RegularExpressions.Regex.Replace(s, "(?<![\w\.\]\)\x02])" & OPERAND & "(?:\s*&\s*" & OPERAND & ")+", Function(m) "AccCat(" & String.Join(", ", m.Value.Split("&"c).Select(Function(x) x.Trim())) & ")", RX)
             s = Text.RegularExpressions.Regex.Replace(s, "(?<![\w\.\]\)\x02])" & OPERAND & "(?:\s*\+\s*" & OPERAND & ")+", Function(m) "AccAdd(" & String.Join(", ", m.Value.Split("+"c).Select(Function(x) x.Trim())) & ")", RX)

@@ -137,6 +137,15 @@ Public Class DataVerifyTests
         Assert.Equal("Please make sure LOLT and Population is SET", Harness.LastMessage())
     End Sub
 
+    ' A learner whose LURITS status, NSNP flag and birth date are empty is listed with his errors.
+    <Fact> Public Sub EmptyFieldsAreErrorsOfTheirLearner()
+        RunVerify(Sub(frm)
+                      libr.Updater(Find(Of TextBox)(frm, "txtSourceDB").Text, "UPDATE Learner_Info SET TSStatusFlag = Null, PSNP = Null, BirthDate = Null WHERE ID = 2")
+                      Process(frm)
+                      Assert.Equal({"Not LURITS approved | Tau Lesedi - Grade 1", "Date of Birth VS ID Number | Tau Lesedi - Grade 1", "Too Old 4 Grade | Tau Lesedi - Grade 1"}, Errors(frm))
+                  End Sub)
+    End Sub
+
     <Fact> Public Sub LoltAndPopulationSettingsDecideTheirChecks()
         RunVerify(Sub(frm)
                       SetLoltAndPopulation(frm, {"chkAfrFound", "chkEngSenior"}, "chkWhite")
