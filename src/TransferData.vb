@@ -107,8 +107,8 @@ Public Class TransferData
 
                     'add primary key
                     If IsPrimaryKeyColumn(ds.Tables(0), ds.Tables(0).Columns(i)) Then
-                        ' Each key column appends its own constraint clause after the column list.
-                        addPKey = addPKey & ", CONSTRAINT MyPK PRIMARY KEY (" & strColName & ")"
+                        ' Each key column is added to the one constraint clause after the column list.
+                        addPKey = addPKey & ", " & strColName
                     End If
 
                     'check for auto increment
@@ -124,7 +124,7 @@ Public Class TransferData
                 ' Drops the leading comma, e.g. ", ID Number, Name Text" becomes " ID Number, Name
                 ' Text"; the leftover space is harmless in SQL.
                 strSQLStructure = strSQLStructure.Remove(0, 1)
-                strSQLStructure = strSQLStructure & addPKey
+                If addPKey <> "" Then strSQLStructure = strSQLStructure & ", CONSTRAINT MyPK PRIMARY KEY (" & addPKey.Remove(0, 2) & ")"
                 createSQL = "Create Table " & tbl & " (" & strSQLStructure & ")"
                 excec = libr.Updater(strDestDB, createSQL)
             End If
@@ -195,7 +195,7 @@ Public Class TransferData
                 ' rowCount is reused here, but a VB For loop fixes its bounds when it starts, so
                 ' the outer loop still runs over every listed table.
                 rowCount = sourceTbl.Tables(0).Rows.Count
-                If rowCount > 0 Then
+                If rowCount > 0 And c > 1 Then
 
                     sqlStr = ""
 
@@ -206,8 +206,8 @@ Public Class TransferData
                         sqlStr = sqlStr & ", " & sourceTbl.Tables(0).Columns(a).ColumnName.ToString
                     Next
 
-                    ' Strips the leading ", ". This needs at least two columns; with one, sqlStr
-                    ' is empty and Remove raises outside any Try.
+                    ' Strips the leading ", ". A table with one column has nothing to copy and is
+                    ' passed over above.
                     sqlStr = sqlStr.Remove(0, 2)
                     For b = 0 To rowCount - 1
                         wrt = ""
@@ -222,10 +222,9 @@ Public Class TransferData
                                         wrt = wrt & ", " & c2.ToString
                                     End If
                                 Case "System.DateTime"
-                                    ' An empty date is written as an unquoted 0, not as a quoted
-                                    ' string.
+                                    ' An empty date is written as Null, not as a quoted string.
                                     If sourceTbl.Tables(0).Rows(b).Item(k).ToString = "" Then
-                                        wrt = wrt & ", " & 0
+                                        wrt = wrt & ", Null"
                                     Else
                                         ' The date is written in the current culture's ToString
                                         ' format.

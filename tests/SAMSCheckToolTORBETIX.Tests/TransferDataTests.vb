@@ -96,8 +96,14 @@ Public Class TransferDataTests
     End Sub
 
     <Fact> Public Sub TransferCopiesTheListedTables()
+        NewSchools()
+        ' A listed table of one column has nothing to copy; a leave without an end date keeps it empty.
+        Sql(strSource, "CREATE TABLE Notes (Note TEXT); INSERT INTO Notes VALUES ('Merged')")
+        Sql(Path.Combine(Harness.WorkFolder, "CheckToolDataSet.mdb"), "INSERT INTO DataTransferTables (TableName, TableOrder) VALUES ('Notes', 0)")
+        Sql(strSource, "UPDATE StaffLeave SET DateEnd = Null WHERE Type = 'Family Responsibility Leave'")
         Merge(Sub(f) Click(f, "btnTransfer"))
         Assert.Equal("Data Transfered", Harness.LastMessage())
+        Assert.Equal(2L, Sql(strDest, "SELECT count(*) FROM StaffLeave WHERE Type = 'Family Responsibility Leave' AND DateEnd IS NULL"))
         Assert.Equal(8L, Sql(strDest, "SELECT count(*) FROM Absentees"))
         ' Both schools capture every week from 2026 to the end of the current year (104 rows in 2026).
         Assert.Equal(2 * Sql(strSource, "SELECT count(*) FROM StaffAbsenteeStatistics"), Sql(strDest, "SELECT count(*) FROM StaffAbsenteeStatistics"))
