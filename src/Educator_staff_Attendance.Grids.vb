@@ -150,7 +150,7 @@ Partial Public Class Educator_staff_Attendance
             Dim strSelect As String =
                       " select EducatorAttendance.PersalNumber, BarcodeID, EducatorAttendance.Initials, EducatorAttendance.SName, EducatorAttendance.LeaveType as LType, EducatorAttendance.StartDate , EducatorAttendance.EndDate , EducatorAttendance.LeaveDays as LDays , tbl_Educators.EmpType as Employee_Type " & _
                       " FROM EducatorAttendance INNER JOIN tbl_Educators ON EducatorAttendance.PersalNumber = tbl_Educators.PersalNo " & _
-                      "WHERE EducatorAttendance.Uploaded=2 and EducatorAttendance.StartDate between #" & dtpStartdate.Value.Date & "# and #" & dtpEnddate.Value.Date & "#"
+                      "WHERE EducatorAttendance.Uploaded=2 and EducatorAttendance.StartDate between #" & dtpStartdate.Value.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and #" & dtpEnddate.Value.Date.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
             ds = libr.GetResult(MyVar.strLeaveDB, strSelect)
             Return ds
@@ -224,10 +224,10 @@ Partial Public Class Educator_staff_Attendance
         Dim StrSelect As String
         Dim StrEducatorsDB As String = "C:\ExportData\EducatorAttendance" & MyVar.strEmisCode & ".mdb"
 
-        ' Single quotes in EmpType are doubled so the string literal stays closed. The date is
-        ' turned into text in the current culture's format between # delimiters.
+        ' Single quotes in EmpType are doubled so the string literal stays closed. The date goes
+        ' between # delimiters month first.
         StrSelect = "Select UploadID, UploadDate, EmployeeType from Tbl_UploadLog" & _
-                    " WHERE Tbl_UploadLog.UploadDate=#" & strStartDate & "# and EmployeeType='" & Replace(EmpType, "'", "''") & "'"
+                    " WHERE Tbl_UploadLog.UploadDate=#" & strStartDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and EmployeeType='" & Replace(EmpType, "'", "''") & "'"
 
         ds = libr.GetResult(StrEducatorsDB, StrSelect)
         Return ds
@@ -239,7 +239,7 @@ Partial Public Class Educator_staff_Attendance
         Dim StrEducatorsDB As String = "C:\ExportData\EducatorAttendance" & MyVar.strEmisCode & ".mdb"
 
         StrSelect = "Select  PersalNo, DateAbsent from Tbl_Absentees" &
-            " WHERE Tbl_Absentees.DateAbsent=#" & strStartDate & "#"
+            " WHERE Tbl_Absentees.DateAbsent=#" & strStartDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
 
         ds = libr.GetResult(StrEducatorsDB, StrSelect)
         Return ds

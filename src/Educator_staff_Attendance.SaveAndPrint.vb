@@ -159,8 +159,8 @@ Partial Public Class Educator_staff_Attendance
         Next
     End Sub
     ''' <summary>
-    ''' The dates arrive as strings converted from Date, so their format follows the current
-    ''' culture. Only the first educator with that Persal number is used. If that number is not
+    ''' The dates arrive as strings converted from Date in the current culture and go into the
+    ''' SQL month first, as Access reads # dates. Only the first educator with that Persal number is used. If that number is not
     ''' found, or no leave has the same type and start date, nothing is changed.
     ''' </summary>
     Private Sub UpdateOnSAMSEducator(ByVal strPersalNo As String, ByVal strLeaveType As String, ByVal strStartDate As String, ByVal strEndDate As String, ByVal intDays As Integer)
@@ -172,7 +172,7 @@ Partial Public Class Educator_staff_Attendance
             'if data was found
             Dim strEdID As Integer = Convert.ToInt32(ds.Tables(0).Rows(0)("EdID"))
             'find all dates for a given educator ID for that leave type
-            Dim strSQl As String = "Update StaffLeave Set DateEnd = #" & strEndDate & "#, Days = " & intDays & " Where LinkId = " & strEdID & " And Type = '" & Replace(strLeaveType, "'", "''") & "' And DateStart = #" & strStartDate & "#"
+            Dim strSQl As String = "Update StaffLeave Set DateEnd = #" & CDate(strEndDate).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#, Days = " & intDays & " Where LinkId = " & strEdID & " And Type = '" & Replace(strLeaveType, "'", "''") & "' And DateStart = #" & CDate(strStartDate).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             Dim res As Integer = libr.Updater(strSourceDB, strSQl)
         End If
     End Sub
@@ -190,7 +190,7 @@ Partial Public Class Educator_staff_Attendance
             'if data was found
             Dim strEdID As Integer = Convert.ToInt32(ds.Tables(0).Rows(0)("StaffID"))
             'find all dates for a given staff ID for that leave type
-            Dim strSQl As String = "Update StaffLeave Set DateEnd = #" & strEndDate & "#, Days = " & intDays & " Where LinkId = " & strEdID & " And Type = '" & Replace(strLeaveType, "'", "''") & "' And DateStart = #" & strStartDate & "#"
+            Dim strSQl As String = "Update StaffLeave Set DateEnd = #" & CDate(strEndDate).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#, Days = " & intDays & " Where LinkId = " & strEdID & " And Type = '" & Replace(strLeaveType, "'", "''") & "' And DateStart = #" & CDate(strStartDate).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             Dim res As Integer = libr.Updater(strSourceDB, strSQl)
         End If
     End Sub
@@ -233,9 +233,9 @@ Partial Public Class Educator_staff_Attendance
     End Sub
     Private Function ManageHolidays(ByVal strStartDate As Date, ByVal strEndDate As Date) As Integer
         Dim intNoHol As Integer = 0
-        ' The dates go into Access #...# literals as text in the current culture, and "between"
-        ' includes both end dates.
-        Dim strHol As String = "Select * From Holidays Where Holiday between #" & strStartDate & "# And #" & strEndDate & "#"
+        ' The dates go into Access #...# literals month first, and "between" includes both end
+        ' dates.
+        Dim strHol As String = "Select * From Holidays Where Holiday between #" & strStartDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# And #" & strEndDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         Dim ds As New DataSet
         ' The relative path is resolved against the process working directory, not the executable
         ' folder.
@@ -243,17 +243,17 @@ Partial Public Class Educator_staff_Attendance
         Dim counts As Integer = ds.Tables(0).Rows.Count
         Dim Weekedn As Integer = ds.Tables(0).Rows.Count
         For x As Integer = 0 To counts - 1
-            ' A holiday on a Saturday is already covered by the weekend count below, so it is
-            ' taken off here to avoid counting that day twice.
-            If Convert.ToDateTime(ds.Tables(0).Rows(x)("Holiday")).DayOfWeek = DayOfWeek.Saturday Then
+            ' A holiday on a Saturday or Sunday is already covered by the weekend count below, so
+            ' it is taken off here to avoid counting that day twice.
+            If Convert.ToDateTime(ds.Tables(0).Rows(x)("Holiday")).DayOfWeek = DayOfWeek.Saturday Or Convert.ToDateTime(ds.Tables(0).Rows(x)("Holiday")).DayOfWeek = DayOfWeek.Sunday Then
                 Weekedn = Weekedn - 1
             End If
         Next
         intNoHol = GetSaturdays(strStartDate, strEndDate)
-        ' Each Saturday in the range counts as two weekend days, Saturday and Sunday. Example:
-        ' Monday 1st to Sunday 14th has Saturdays on the 6th and 13th, so 4 weekend days; with no
-        ' holidays the row gets 14 - 4 = 10 days.
-        Weekedn = Weekedn + (intNoHol * 2)
+        ' The Saturdays in the range, then its Sundays, which are the Saturdays of the range a day
+        ' earlier. Example: Monday 1st to Sunday 14th has Saturdays on the 6th and 13th and
+        ' Sundays on the 7th and 14th, so 4 weekend days; with no holidays the row gets 14 - 4 = 10.
+        Weekedn = Weekedn + intNoHol + GetSaturdays(strStartDate.AddDays(-1), strEndDate.AddDays(-1))
         Return Weekedn
     End Function
     Private Function GetSaturdays(ByVal dtSD As Date, ByVal dtED As Date) As Integer
@@ -588,7 +588,7 @@ Partial Public Class Educator_staff_Attendance
 
                 strIns = "Insert into Tbl_Termination (Educator, Reason, PersalNumber, TerminationDate) " & _
                     "Values ('" & Replace(cmbEducators.SelectedItem.ToString, "'", "''") & "', '" & _
-                    Replace(cmbReason.SelectedItem.ToString, "'", "''") & "', '" & Replace(strPersal, "'", "''") & "', #" & dtpMovDate.Value & "#)"
+                    Replace(cmbReason.SelectedItem.ToString, "'", "''") & "', '" & Replace(strPersal, "'", "''") & "', #" & dtpMovDate.Value.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#)"
 
                 ' The local insert happens before the upload. If the service call fails or returns
                 ' 0, the termination stays recorded locally.

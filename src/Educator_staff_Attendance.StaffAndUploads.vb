@@ -357,7 +357,7 @@ Partial Public Class Educator_staff_Attendance
         Dim SourceDB As String = "C:\ExportData\EducatorAttendance" & MyVar.strEmisCode & ".mdb"
         df = GetLeaveTypes()
 
-        Dim StartDate As String = Convert.ToDateTime(Me.dtpTransDate.Text).ToShortDateString()
+        Dim StartDate As String = Convert.ToDateTime(Me.dtpTransDate.Text).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
         ' The inner join swaps the leave type name for its ID from tbl_LeaveTypes, so a record
         ' whose type name is missing there is dropped. Only approved records starting on the
         ' chosen day are returned.
@@ -379,7 +379,7 @@ Partial Public Class Educator_staff_Attendance
         Dim SourceDB As String = "C:\ExportData\EducatorAttendance" & MyVar.strEmisCode & ".mdb"
         df = GetLeaveTypes()
 
-        Dim StartDate As String = Convert.ToDateTime(Me.dtpTransDateStaff.Text).ToShortDateString()
+        Dim StartDate As String = Convert.ToDateTime(Me.dtpTransDateStaff.Text).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
         sql = "Select BarcodeID, PersalNumber, LeaveType, StartDate, EndDate, LeaveDays, TheDaTe " & _
                      "From EducatorAttendance " & _
                      "Where Approval > 0 And StartDate = #" & StartDate & "#"
@@ -388,17 +388,16 @@ Partial Public Class Educator_staff_Attendance
 
         item_count = ds.Tables(0).Rows.Count
         If item_count > 0 Then
-            ID = 0
             For counter = 0 To item_count - 1
+                ID = 0
                 ' Types are trimmed so padding does not stop the match against tbl_LeaveTypes.
                 LeaveTyp = ds.Tables(0).Rows(counter).Item(2).ToString().Trim()
                 Dim LTIn() As DataRow = df.Tables(0).Select("LeaveType = '" & LeaveTyp & "'")
                 For Each dr As DataRow In LTIn
                     ID = dr("ID").ToString()
                 Next
-                ' Each saved leave's type name is replaced by its ID. ID is set once before the
-                ' loop, so a type with no match keeps the previous row's ID, or "0" on the first
-                ' row. With several matches the last one wins.
+                ' Each saved leave's type name is replaced by its ID, or "0" when the type has no
+                ' match. With several matches the last one wins.
                 ds.Tables(0).Rows(counter).Item(2) = ID
             Next
         End If

@@ -150,7 +150,7 @@ Partial Public Class LTSM
             ' one record. This UPDATE has no WHERE, so every row in the table gets the same stamp.
             If intResults > 0 Then
                 MessageBox.Show(intResults & " Record(s) succesfully uploaded!")
-                strUpdate = "Update tbl_OrderStationery Set UploadDate = #" & Date.Now.ToString & "# ,UploadVersion = '17.0.0'"
+                strUpdate = "Update tbl_OrderStationery Set UploadDate = #" & Date.Now.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# ,UploadVersion = '17.0.0'"
                 intRes = libr.Updater(strPath, strUpdate)
             End If
         Catch ex As Exception
@@ -179,7 +179,7 @@ Partial Public Class LTSM
             ' tblOrders unstamped and shows nothing.
             If intResults > 0 Then
                 MessageBox.Show(intResults & " Record(s) succesfully uploaded!")
-                strUpdate = "Update tblOrders Set UploadDate = #" & Date.Now.ToString & "# ,UploadVersion = '17.0.0'"
+                strUpdate = "Update tblOrders Set UploadDate = #" & Date.Now.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# ,UploadVersion = '17.0.0'"
                 uploaddate = libr.Updater(strPath, strUpdate)
             End If
         Catch ex As Exception
@@ -204,7 +204,7 @@ Partial Public Class LTSM
             ' Stamps all of tbl_Supplementary, and only after a positive service result.
             If intResults > 0 Then
                 MessageBox.Show(intResults & " Records succesfully uploaded!")
-                strUpdate = "Update tbl_Supplementary Set UploadDate = #" & Date.Now.ToString & "# ,UploadVersion = '17.0.0'"
+                strUpdate = "Update tbl_Supplementary Set UploadDate = #" & Date.Now.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "# ,UploadVersion = '17.0.0'"
                 uploadDate = libr.Updater(strPath, strUpdate)
             End If
         Catch ex As Exception

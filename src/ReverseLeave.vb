@@ -29,14 +29,11 @@ Public Class ReverseLeave
         End Try
 
         ' iResult stays 0 when the call throws, so only a positive service result shows the
-        ' success message.
+        ' success message and marks the local row reversed.
         If iResult > 0 Then
             MessageBox.Show("Leave Application Reversed Succesfully!")
+            SaveReversal()
         End If
-
-        ' This runs whether the service call succeeded, returned zero or threw, so the local row
-        ' is updated in every case.
-        SaveReversal()
     End Sub
 
     Sub SaveReversal()

@@ -160,9 +160,27 @@ Public Class LeavePrintTests
         Dim strBarcode As String = "1" & Now.ToString("HHmmssfff")
         Dim strLeaveID As String = Nothing
         OnAttendance(Sub(f)
-                         ' An uploaded leave, in the leave database and on the web service.
+                         ' An uploaded leave in the leave database, not yet on the web service: the service
+                         ' reverses nothing, so the leave stays listed.
                          Call New SAMSCheckToolTORBETIX.Library().Updater(LeaveDB, "Insert into EducatorAttendance (BarcodeID, EmisNo, PersalNumber, Initials, SName, LeaveType, StartDate, EndDate, LeaveDays, Approval, Uploaded) " &
                                                                  "Values (?, '600100001', '23450912', 'K.', 'Sithole', 'Sick', ?, ?, 2, 1, 2)", strBarcode, #11/18/2026#, #11/19/2026#)
+                         CType(Ctl(f, "TbEducator"), TabControl).SelectedIndex = 2
+                         CType(Ctl(f, "dtpStartdate"), DateTimePicker).Value = #11/1/2026#
+                         CType(Ctl(f, "dtpEnddate"), DateTimePicker).Value = #11/30/2026#
+                         Ctl(f, "BtnGo_Uploads").PerformClick()
+                         Dim dgv As DataGridView = Ctl(f, "dgvLeave_Uploaded")
+                         dgv.CurrentCell = dgv(0, 0)
+                         Harness.Answers.Enqueue(Sub(r)
+                                                     Ctl(r, "txtReason").Text = "Captured twice"
+                                                     Ctl(r, "BtnSave_Reversal").PerformClick()
+                                                     Ctl(r, "BtnDoneR").PerformClick()
+                                                 End Sub)
+                         Ctl(f, "BtnReverse").PerformClick()
+                         Assert.DoesNotContain("Leave Application Reversed Succesfully!", Harness.Messages)
+                         Ctl(f, "BtnGo_Uploads").PerformClick()
+                         Assert.Equal(1, dgv.Rows.Count)
+
+                         ' On the web service too.
                          Dim dtLeave As New DataTable
                          dtLeave.Columns.Add("BarcodeID")
                          dtLeave.Rows.Add(strBarcode)
@@ -170,13 +188,6 @@ Public Class LeavePrintTests
                          dsLeave.Tables.Add(dtLeave)
                          Dim srv As New SAMSCheckToolTORBETIX.ALTS.Service1
                          srv.UpdateAttandance(dsLeave, New DataSet, "600100001", "LeavePrintTests")
-
-                         CType(Ctl(f, "TbEducator"), TabControl).SelectedIndex = 2
-                         CType(Ctl(f, "dtpStartdate"), DateTimePicker).Value = #11/1/2026#
-                         CType(Ctl(f, "dtpEnddate"), DateTimePicker).Value = #11/30/2026#
-                         Ctl(f, "BtnGo_Uploads").PerformClick()
-                         Dim dgv As DataGridView = Ctl(f, "dgvLeave_Uploaded")
-                         Assert.Equal(1, dgv.Rows.Count)
                          dgv.CurrentCell = dgv(0, 0)
                          Harness.Answers.Enqueue(Sub(r)
                                                      strLeaveID = Ctl(r, "txtLeaveID").Text

@@ -82,6 +82,27 @@ Public Class LeaveTests
                     End Sub)
     End Sub
 
+    ' E2: the days recounted leave out the weekend and the holidays on weekdays (a Sunday one here), also where
+    ' the machine writes the day before the month.
+    <Fact> Public Sub LeaveDaysLeaveOutWeekendsAndHolidays()
+        Dim culSaved As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            OnLeaveForm(Sub(f)
+                            libr.Updater("school1.mdb", "INSERT INTO StaffLeave (LinkId, Category, Type, DateStart, DateEnd, Days) VALUES (2, 'E', 'Sick', ?, ?, 6), (3, 'E', 'Sick', ?, ?, 8)", #10/5/2026#, #10/10/2026#, #10/5/2026#, #10/12/2026#)
+                            libr.Updater("CheckToolDataSet.mdb", "INSERT INTO Holidays (Holiday, HolidayName) VALUES (?, 'Sunday holiday')", #10/11/2026#)
+                            f.btnUpdateEducatorInfo.PerformClick()
+                            f.dtpTransDate.Value = #10/5/2026#
+                            f.RdbLeave.Checked = True
+                            f.btnGo.PerformClick()
+                            Assert.Equal({"22019834|5", "23450912|6"}, Rows(f.dgvLeave, "PersalNo", "Days"))
+                            Assert.Equal({"5", "6", "2"}, Rows("school1.mdb", "SELECT Days FROM StaffLeave WHERE LinkId IN (2, 3) AND Type = 'Sick' ORDER BY DateEnd"))
+                        End Sub)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culSaved
+        End Try
+    End Sub
+
     ' E2: nothing ticked saves nothing; "Select All" and "Save Leave" store the rows with their barcodes.
     <Fact> Public Sub EducatorsSaveLeave()
         OnLeaveForm(Sub(f)
@@ -148,7 +169,8 @@ Public Class LeaveTests
                     End Sub)
     End Sub
 
-    ' E3: the staff upload sends the absentees alone when no leave is saved, then the saved leave; both shown uploaded.
+    ' E3: the staff upload sends the absentees alone when no leave is saved, then the saved leave (a type
+    ' missing from tbl_LeaveTypes as 0); both shown uploaded.
     <Fact> Public Sub StaffUpload()
         OnLeaveForm(Sub(f)
                         f.btnUpdateEducatorInfo.PerformClick()
@@ -159,12 +181,14 @@ Public Class LeaveTests
                         Assert.Equal("Information Uploaded Succesfully", Harness.LastMessage())
                         Assert.Equal({"27104456|True", "28830127|True"}, Rows(f.dgvLeave_Staff, "PersalNoStaff", "UploadedStaff"))
                         Assert.Equal({"27104456", "28830127"}, Rows(MyVar.strLeaveDB, "SELECT PersalNo FROM Tbl_Absentees"))
+                        libr.Updater("school1.mdb", "UPDATE StaffLeave SET Type = 'Temporary Incapacity Leave' WHERE LinkId = 103")
                         f.RdbLeave_Staff.Checked = True
                         f.chkSelectAll_Staff.Checked = True
                         f.btnSaveStaff.PerformClick()
                         f.btnUploadStaff.PerformClick()
                         Assert.Equal({"27104456|True", "28830127|True"}, Rows(f.dgvLeave_Staff, "PersalNoStaff", "UploadedStaff"))
-                        Assert.Equal("3", Store("SELECT LeaveType FROM Leaves WHERE EmisNo = '600100001' AND PersalNumber = '28830127' AND StartDate LIKE '2026-10-14%' ORDER BY rowid DESC"))
+                        Assert.Equal("2", Store("SELECT LeaveType FROM Leaves WHERE EmisNo = '600100001' AND PersalNumber = '27104456' AND StartDate LIKE '2026-10-14%' ORDER BY rowid DESC"))
+                        Assert.Equal("0", Store("SELECT LeaveType FROM Leaves WHERE EmisNo = '600100001' AND PersalNumber = '28830127' AND StartDate LIKE '2026-10-14%' ORDER BY rowid DESC"))
                     End Sub)
     End Sub
 
