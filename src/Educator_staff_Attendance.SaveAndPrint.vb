@@ -160,8 +160,9 @@ Partial Public Class Educator_staff_Attendance
     End Sub
     ''' <summary>
     ''' The dates arrive as strings converted from Date in the current culture and go into the
-    ''' SQL month first, as Access reads # dates. Only the first educator with that Persal number is used. If that number is not
-    ''' found, or no leave has the same type and start date, nothing is changed.
+    ''' SQL month first, as Access reads # dates. Only the first educator with that Persal number
+    ''' is used. If that number is not found, or no leave has the same type and start date,
+    ''' nothing is changed.
     ''' </summary>
     Private Sub UpdateOnSAMSEducator(ByVal strPersalNo As String, ByVal strLeaveType As String, ByVal strStartDate As String, ByVal strEndDate As String, ByVal intDays As Integer)
         Dim strsqlTotTicked As String = "Select * From Educators Where PersalNumber = '" & Replace(strPersalNo, "'", "''") & "'"
