@@ -219,14 +219,16 @@ Public Class BulkCountTests
             frm.BtnCountValidate.PerformClick()
             intShown += frm.Lstdatabase.Items.Count + Rows(frm.dgvCertificate).Count
             frm.btnCircuitCert.PerformClick()
+            frm.btnDistrictCert.PerformClick()
+            frm.btnProvCert.PerformClick()
             frm.chkCertificate.Checked = False
             frm.BtnCountValidate.PerformClick()
             intShown += Rows(frm.dgvCount).Count
         End Sub, Sub(d) d.DialogResult = DialogResult.Cancel)
         ' Browse cancelled before a folder is picked lists nothing. The code has no message for an empty
-        ' folder: the list and both grids stay empty. A certificate of no schools shows its error.
+        ' folder: the list and both grids stay empty. Each certificate of no schools shows its error.
         Assert.Equal(0, intShown)
-        Assert.Single(Harness.Messages)
+        Assert.Equal(3, Harness.Messages.Count)
     End Sub
 
     ' A school fails when over 5% of its learners lack the term's promotion decision ("Monthly" skips that
